@@ -1,0 +1,121 @@
+Imports System.Data.OleDb
+Partial Public Class Liquidaciones
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents NumericUpDown1 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents TextBox6 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox5 As System.Windows.Forms.TextBox
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents Label12 As System.Windows.Forms.Label
+    Friend WithEvents Label17 As System.Windows.Forms.Label
+    Friend WithEvents TextBox20 As System.Windows.Forms.TextBox
+    Friend WithEvents Label36 As System.Windows.Forms.Label
+    Friend WithEvents Label38 As System.Windows.Forms.Label
+    Friend WithEvents TextBox43 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox44 As System.Windows.Forms.TextBox
+    Friend WithEvents Label57 As System.Windows.Forms.Label
+    Friend WithEvents TextBox57 As System.Windows.Forms.TextBox
+    Friend WithEvents Label76 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox13 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label71 As System.Windows.Forms.Label
+    Friend WithEvents TextBox53 As System.Windows.Forms.TextBox
+    Friend WithEvents Label72 As System.Windows.Forms.Label
+    Friend WithEvents TextBox54 As System.Windows.Forms.TextBox
+    Friend WithEvents Label73 As System.Windows.Forms.Label
+    Friend WithEvents Label74 As System.Windows.Forms.Label
+    Friend WithEvents Label75 As System.Windows.Forms.Label
+    Friend WithEvents TextBox58 As System.Windows.Forms.TextBox
+    Friend WithEvents Label77 As System.Windows.Forms.Label
+    Friend WithEvents TextBox55 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox56 As System.Windows.Forms.TextBox
+    Friend WithEvents GroupBox14 As System.Windows.Forms.GroupBox
+    Friend WithEvents TextBox62 As System.Windows.Forms.TextBox
+    Friend WithEvents Label78 As System.Windows.Forms.Label
+    Friend WithEvents Label79 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox16 As System.Windows.Forms.GroupBox
+    Friend WithEvents TextBox59 As System.Windows.Forms.TextBox
+    Friend WithEvents Label80 As System.Windows.Forms.Label
+    Friend WithEvents Label58 As System.Windows.Forms.Label
+    Friend WithEvents Label81 As System.Windows.Forms.Label
+    Friend WithEvents Label63 As System.Windows.Forms.Label
+    Friend WithEvents Label62 As System.Windows.Forms.Label
+    Friend WithEvents Label83 As System.Windows.Forms.Label
+    Friend WithEvents Label82 As System.Windows.Forms.Label
+    Friend WithEvents Label84 As System.Windows.Forms.Label
+    Friend WithEvents Label85 As System.Windows.Forms.Label
+    Friend WithEvents Label86 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox17 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label69 As System.Windows.Forms.Label
+    Friend WithEvents TextBox42 As System.Windows.Forms.TextBox
+    Friend WithEvents Label70 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox18 As System.Windows.Forms.GroupBox
+    Friend WithEvents TextBox46 As System.Windows.Forms.TextBox
+    Friend WithEvents Button2 As System.Windows.Forms.Button
+    Friend WithEvents Button3 As System.Windows.Forms.Button
+    Friend WithEvents Label87 As System.Windows.Forms.Label
+    Friend WithEvents TextBox52 As System.Windows.Forms.TextBox
+    Friend WithEvents Label89 As System.Windows.Forms.Label
+    Friend WithEvents TextBox51 As System.Windows.Forms.TextBox
+    Friend WithEvents Label88 As System.Windows.Forms.Label
+    Friend WithEvents Label90 As System.Windows.Forms.Label
+    Friend WithEvents Label91 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox19 As System.Windows.Forms.GroupBox
+    Friend WithEvents TextBox60 As System.Windows.Forms.TextBox
+    Friend WithEvents Label92 As System.Windows.Forms.Label
+    Friend WithEvents Label94 As System.Windows.Forms.Label
+    Friend WithEvents Label93 As System.Windows.Forms.Label
+
+    Dim Con21 As String
+    Dim MiConexion21 As System.Data.OleDb.OleDbConnection
+    ''' <summary>
+    ''' Returns True when at least one Liquidaciones row has Mes equal to AnoMes, so a caller can
+    ''' tell whether that month was already issued.
+    ''' </summary>
+    Private Function BuscarAnoMes(ByVal AnoMes As Integer) As Boolean
+        Dim encontrado As Boolean = False
+        Con21 = "Provider=Microsoft.ACE.OLEDB.12.0;Data Source=" & Vprincipal.Strip2.Text
+        Dim Sql4 As String = ""
+        Sql4 = "SELECT COUNT(*) " &
+                        "FROM Liquidaciones " &
+                        "WHERE Mes = @MesAno"
+        MiConexion21 = New OleDb.OleDbConnection(Con21)
+        MiConexion21.Open()
+        Dim QRYSS As OleDb.OleDbCommand = New OleDb.OleDbCommand(Sql4, MiConexion21)
+
+        ' OLE DB binds parameters by position, not by name, so the order of Add calls must match
+        ' the order of placeholders in Sql4.
+        QRYSS.Parameters.AddWithValue("@MesAno", AnoMes)
+        Dim linerecord As Integer = QRYSS.ExecuteScalar() 'recogemos el dato
+        MiConexion21.Close()
+        If linerecord = 0 Then
+            encontrado = False
+        Else
+            encontrado = True
+        End If
+        Return encontrado
+    End Function
+
+    Private Sub Calculos()
+        ' Daily wage assumes a 30-day month, rounded to cents, for example 500000 / 30 = 16666.67.
+        Me.Label12.Text = Math.Round(Me.Label10.Text / 30.0, 2, MidpointRounding.AwayFromZero)
+        TextBox6.Text = Format((CDbl(Me.Label12.Text)), "###,#####0.00")
+        ' Label11 keeps the unrounded product, for example 16666.67 * 30 = 500000.1, so pay for a
+        ' full month can differ slightly from the monthly amount.
+        Label11.Text = ((Me.Label12.Text) * NumericUpDown1.Value).ToString
+        ' The "###,###" format drops decimals and shows an empty box for zero.
+        TextBox5.Text = Format((CDbl(Me.Label11.Text)), "###,###")
+        Suma_Benef_Imponible()
+        ' CInt rounds half to even and throws if any of these labels holds non-numeric text.
+        Me.Label78.Text = CInt(Me.Label11.Text) + CInt(Me.TextBox20.Text) + CInt(Me.Label17.Text) 'Total Ingresos
+        TextBox62.Text = Format(CDbl(Me.Label78.Text), "###,###")
+        Me.Label79.Text = CInt(Me.Label36.Text) + CInt(Me.Label38.Text) + CInt(Me.Label78.Text) 'Liquido a pagar
+        TextBox59.Text = Format(CDbl(Me.Label79.Text), "###,###")
+        ' TextBox44 is read as a percentage of total income, rounded to whole units, for example
+        ' 333333 * 7 / 100 = 23333.31, shown as 23333.
+        Me.Label57.Text = Math.Round(Me.Label78.Text * (Me.TextBox44.Text / 100), 0, MidpointRounding.AwayFromZero)
+        TextBox43.Text = Format(CInt(Me.Label57.Text), "###,###")
+    End Sub
+
+
+End Class
