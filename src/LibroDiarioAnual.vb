@@ -128,19 +128,21 @@ Public Class LibroDiarioAnual
 
                     '2 VALIDAMOS QUE EL TABLA ESTE CON REGISTROS O VACIA
                     If Not FilasC1 = 0 Then
+                        Dim TotalMes As Integer = 0
                         For Each row1 As DataRow In DataCD.Tables("OtraTabla").Rows
                             'AÑADIMOS EL VALOR DEL CODIGO DEVIDO AL ROW0
                             row0.Cells(0).Value = row("CodCuenta") + " " + row("DesCuenta")
                             'AGREGAMOS VALORES DEL MES
                             If row1("Debe") <> 0 Then
-                                ' Debe is shown when it is non-zero, otherwise Haber; the two are
-                                ' never added together.
-                                row0.Cells(x).Value = FormatNumber(row1("Debe"), 0)
+                                ' Each line counts its Debe when it is non-zero, otherwise its
+                                ' Haber; the month's cell holds the sum of its lines.
+                                TotalMes = TotalMes + row1("Debe")
                                 Total1 = Total1 + row1("Debe")
                             Else
-                                row0.Cells(x).Value = FormatNumber(row1("Haber"), 0)
+                                TotalMes = TotalMes + row1("Haber")
                                 Total1 = Total1 + row1("Haber")
                             End If
+                            row0.Cells(x).Value = FormatNumber(TotalMes, 0)
                         Next
                     Else
                         row0.Cells(x).Value = 0

@@ -15,7 +15,7 @@ Partial Public Class Vprincipal
     ''' succeeds and cleared on every failure path, so Label1 never holds a path that failed to
     ''' open.
     ''' </summary>
-    Private Sub ListControl2_ItemClick(ByVal sender As Object, ByVal Index As String)
+    Private Sub ListControl2_ItemClick(ByVal sender As Object, ByVal Index As String) Handles ListControl2.ItemClick
         Label1.Text = Index
 
         Try
@@ -291,7 +291,7 @@ Partial Public Class Vprincipal
     ''' This uses the same guard as the file open: the annual journal opens only when TextBox1 holds
     ''' a formatted RutEmp, that is, when a company file is open.
     ''' </summary>
-    Private Sub anualLibroDiarioToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub anualLibroDiarioToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles anualLibroDiarioToolStripMenuItem.Click
         If Me.TextBox1.Text.Length > 6 Then ' ya ha abierto un base
             My.Forms.LibroDiarioAnual.ShowDialog()
         Else
@@ -304,6 +304,46 @@ Partial Public Class Vprincipal
             botones = MessageBoxButtons.OK
             result = MessageBox.Show(mensaje, titulo, botones, MessageBoxIcon.Asterisk)
         End If
+    End Sub
+
+    ''' <summary>
+    ''' Llena la lista con las tres empresas recientes de My.Settings.
+    ''' </summary>
+    Private Sub Vprincipal_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        Dim S = My.Settings
+        If S.Ruta1 <> "Sin Inf." Then ListControl2.Add(S.Rut1, S.Desc1, S.Ruta1)
+        If S.Ruta2 <> "Sin Inf." Then ListControl2.Add(S.Rut2, S.Desc2, S.Ruta2)
+        If S.Ruta3 <> "Sin Inf." Then ListControl2.Add(S.Rut3, S.desc3, S.Ruta3)
+    End Sub
+
+    Private Sub AbrirToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles AbrirToolStripMenuItem.Click, BtnAbrir.Click
+        OpenFileDialog1.Filter = "Empresas ContabioBio3 (*.accdb)|*.accdb|Todos los archivos (*.*)|*.*"
+        If OpenFileDialog1.ShowDialog() = DialogResult.OK Then
+            ListControl2_ItemClick(sender, OpenFileDialog1.FileName)
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Cierra la empresa activa: vacía sus datos y deja los menús como sin empresa.
+    ''' </summary>
+    Private Sub CerrarToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles CerrarToolStripMenuItem.Click, BtnCerrar.Click
+        For Each Caja As TextBox In {TextBox1, TextBox2, TextBox3, TextBox4, TextBox5, TextBox6, TextBox7, TextBox9, TextBox12, TextBox14, TextBox15}
+            Caja.Text = ""
+        Next
+        Me.Strip2.Text = "No Existe Empresa Selecionada"
+        Label1.Text = ""
+        Call MenuDesactiva()
+        Me.AbrirToolStripMenuItem.Enabled = True
+        Me.CrearToolStripMenuItem.Enabled = True
+        For Each Item As ToolStripMenuItem In {CerrarToolStripMenuItem, ModificarToolStripMenuItem, FoliaciónHojasDeContabilidadToolStripMenuItem,
+            IngresoCDToolStripMenuItem, EliminarToolStripMenuItem1, LibroDiarioToolStripMenuItem, anualLibroDiarioToolStripMenuItem,
+            LibroMayorToolStripMenuItem, anualLibroMayorToolStripMenuItem, BalanceGeneralToolStripMenuItem, LibroDeInventarioToolStripMenuItem,
+            CuentaContableToolStripMenuItem, CuentasContablesToolStripMenuItem1, CajaToolStripMenuItem, AsientosSuplementariosToolStripMenuItem,
+            LibroCajaToolStripMenuItem, CPropioInicialToolStripMenuItem, AsientosCMToolStripMenuItem, ParámetrosToolStripMenuItem1,
+            VentasToolStripMenuItem, ComprasToolStripMenuItem, VerVentasToolStripMenuItem, VerComprasToolStripMenuItem,
+            InforImpAdicionalesToolStripMenuItem, ImpAdicionalesToolStripMenuItem}
+            Item.Enabled = False
+        Next
     End Sub
 
     Private Delegate Sub setLabelTxtInvoker(ByVal text As String, ByVal lbl As System.Windows.Forms.Label)

@@ -246,5 +246,5 @@ Partial Public Class Vprincipal
     ''' A BindingSource keeps a single current position. Every control bound to it follows that
     ''' position, so moving it in code changes what all of those controls show at once.
     ''' </summary>
-    Dim Recorre As BindingSource
+    Dim Recorre As New BindingSource
 End Class

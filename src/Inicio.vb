@@ -1,0 +1,15 @@
+Public Class Inicio
+
+    Private Sub Inicio_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        Label4.Text = My.Settings.NomUsuario
+        Label6.Text = TipoLic()
+    End Sub
+
+    ' Al cerrar la ventana principal termina el programa.
+    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
+        Me.Hide()
+        Vprincipal.ShowDialog()
+        Me.Close()
+    End Sub
+
+End Class

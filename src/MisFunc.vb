@@ -1,0 +1,73 @@
+Imports System.IO
+
+''' <summary>
+''' Funciones comunes de la ventana principal y de los libros.
+''' </summary>
+Module MisFunc
+
+    ''' <summary>
+    ''' Tipo de licencia. La licencia registrada se guarda cifrada y no se lee aquí, así que el
+    ''' programa trabaja con la licencia restringida "14357".
+    ''' </summary>
+    Public Function TipoLic() As String
+        Return "14357"
+    End Function
+
+    ''' <summary>
+    ''' True cuando la ruta es un archivo de empresa (.accdb).
+    ''' </summary>
+    Public Function ValidarArchivo(ByVal Ruta As String) As Boolean
+        Return Path.GetExtension(Ruta).ToLower = ".accdb"
+    End Function
+
+    ''' <summary>
+    ''' Deja el archivo abierto como el más reciente de los tres que guarda My.Settings y devuelve
+    ''' su ruta.
+    ''' </summary>
+    Public Function Actualizar3(ByVal Ruta As String) As String
+        Dim S = My.Settings
+        Dim Ruts As New List(Of String) From {S.Rut1, S.Rut2, S.Rut3}
+        Dim Descs As New List(Of String) From {S.Desc1, S.Desc2, S.desc3}
+        Dim Rutas As New List(Of String) From {S.Ruta1, S.Ruta2, S.Ruta3}
+        Dim Anterior As Integer = Rutas.IndexOf(Ruta)
+        If Anterior < 0 Then Anterior = 2
+        Ruts.RemoveAt(Anterior)
+        Descs.RemoveAt(Anterior)
+        Rutas.RemoveAt(Anterior)
+        Ruts.Insert(0, Vprincipal.TextBox1.Text)
+        Descs.Insert(0, Vprincipal.TextBox2.Text)
+        Rutas.Insert(0, Ruta)
+        S.Rut1 = Ruts(0) : S.Desc1 = Descs(0) : S.Ruta1 = Rutas(0)
+        S.Rut2 = Ruts(1) : S.Desc2 = Descs(1) : S.Ruta2 = Rutas(1)
+        S.Rut3 = Ruts(2) : S.desc3 = Descs(2) : S.Ruta3 = Rutas(2)
+        S.Save()
+        Return Ruta
+    End Function
+
+    ''' <summary>
+    ''' Botones de la barra que necesitan una empresa abierta: activos. Abrir y Crear quedan inactivos.
+    ''' </summary>
+    Public Sub MenuActivar()
+        BotonesEmpresa(True)
+    End Sub
+
+    ''' <summary>
+    ''' Sin empresa abierta: solo Abrir y Crear quedan activos en la barra.
+    ''' </summary>
+    Public Sub MenuDesactiva()
+        BotonesEmpresa(False)
+    End Sub
+
+    Private Sub BotonesEmpresa(ByVal Abierta As Boolean)
+        With Vprincipal
+            .BtnAbrir.Enabled = Not Abierta
+            .BtnCrear.Enabled = Not Abierta
+            .BtnCerrar.Enabled = Abierta
+            .BtnCD.Enabled = Abierta
+            .BtnDiario.Enabled = Abierta
+            .BtnMayor.Enabled = Abierta
+            .BtnBalance.Enabled = Abierta
+        End With
+    End Sub
+
+End Module
