@@ -412,9 +412,9 @@ Public Class LibroCaja
 
             For I As Integer = 0 To Filas - 1
                 For J As Integer = 0 To Columnas - 1
-                    ' Haber, Debe-Haber and Saldo are written as numbers when the cell has text.
-                    ' Empty summary cells are copied as they are.
-                    If J = 6 Or J = 7 Or J = 8 Then
+                    ' Debe, Haber, Debe-Haber and Saldo are written as numbers when the cell has
+                    ' text. Empty summary cells are copied as they are.
+                    If J = 5 Or J = 6 Or J = 7 Or J = 8 Then
                         If Me.DataGridView1.Rows(I).Cells(J).Value <> "" Then
                             ApHoja.Cells(I + 2, J + 1) = CInt(Me.DataGridView1.Rows(I).Cells(J).Value)
                         Else

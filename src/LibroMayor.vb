@@ -371,7 +371,7 @@ Public Class LibroMayor
 
             For f As Integer = 0 To numcolumnas - 1 ' Recorremosn las filas en positivas para recorrer las lineas de los registros arrojados
                 For C As Integer = 0 To numfilas - 1 '''''''estos 2 for, recorren cada una de los datos de las columnas del grid en orden.
-                    If C = 6 Or C = 7 Or C = 8 Then               ''''''''' llenamos con los valores las filas de exel y creamos cada registro subido en las dilas
+                    If C = 5 Or C = 6 Or C = 7 Then               ''''''''' llenamos con los valores las filas de exel y creamos cada registro subido en las dilas
                         ' Blank separator and total-label cells are empty strings, which CInt
                         ' cannot convert, so they are written as they are.
                         If DataGridView1.Rows(f).Cells(C).Value <> "" Then

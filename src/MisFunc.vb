@@ -1,4 +1,5 @@
 Imports System.IO
+Imports System.Data.OleDb
 
 ''' <summary>
 ''' Funciones comunes de la ventana principal y de los libros.
@@ -69,5 +70,20 @@ Module MisFunc
             .BtnBalance.Enabled = Abierta
         End With
     End Sub
+
+    ''' <summary>
+    ''' Dice si el diario de la empresa abierta tiene asientos de corrección monetaria (Cm = "1").
+    ''' </summary>
+    Public Function HayCM() As String
+        Using Cn As New OleDbConnection("Provider=Microsoft.ACE.OLEDB.12.0;Data Source=" & Vprincipal.Strip2.Text)
+            Cn.Open()
+            Dim Cmd As New OleDbCommand("SELECT COUNT(*) FROM CompDiario WHERE Cm = ?", Cn)
+            Cmd.Parameters.AddWithValue("@Cm", "1")
+            If CInt(Cmd.ExecuteScalar()) > 0 Then
+                Return "Con Corrección Monetaria"
+            End If
+            Return "Sin Corrección Monetaria"
+        End Using
+    End Function
 
 End Module

@@ -346,6 +346,27 @@ Partial Public Class Vprincipal
         Next
     End Sub
 
+    ''' <summary>
+    ''' True con una empresa abierta; si no, avisa como el Libro Diario Anual.
+    ''' </summary>
+    Private Function EmpresaAbierta() As Boolean
+        If Me.TextBox1.Text.Length > 6 Then Return True
+        MessageBox.Show("Debe Seleccionar una empresa", "Información", MessageBoxButtons.OK, MessageBoxIcon.Asterisk)
+        Return False
+    End Function
+
+    Private Sub LibroMayorToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles LibroMayorToolStripMenuItem.Click, BtnMayor.Click
+        If EmpresaAbierta() Then LibroMayor.ShowDialog()
+    End Sub
+
+    Private Sub LibroCajaToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles LibroCajaToolStripMenuItem.Click
+        If EmpresaAbierta() Then LibroCaja.ShowDialog()
+    End Sub
+
+    Private Sub BalanceGeneralToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles BalanceGeneralToolStripMenuItem.Click, BtnBalance.Click
+        If EmpresaAbierta() Then BalanceGeneral.ShowDialog()
+    End Sub
+
     Private Delegate Sub setLabelTxtInvoker(ByVal text As String, ByVal lbl As System.Windows.Forms.Label)
 
 End Class

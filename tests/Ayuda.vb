@@ -1,6 +1,7 @@
 Imports System.IO
 Imports System.Reflection
 Imports System.Threading
+Imports System.Drawing
 
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
@@ -68,13 +69,16 @@ Friend Module Ayuda
                         If Boton Is Nothing Then Boton = Botones(0)
                         Boton.PerformClick()
                     ElseIf Tipo IsNot Nothing AndAlso Tipo.IsInstanceOfType(F) AndAlso F.Visible AndAlso F.Modal AndAlso Vistos.Add(F) Then
-                        Try
-                            AlAbrir(F)
-                        Catch ex As Exception
-                            Fallo = ex
-                        Finally
-                            F.Close()
-                        End Try
+                        ' Fuera del Tick, para que el reloj siga respondiendo los modales que abra.
+                        F.BeginInvoke(New MethodInvoker(Sub()
+                                                            Try
+                                                                AlAbrir(F)
+                                                            Catch ex As Exception
+                                                                Fallo = ex
+                                                            Finally
+                                                                F.Close()
+                                                            End Try
+                                                        End Sub))
                     End If
                 Next
             End Sub
@@ -88,6 +92,58 @@ Friend Module Ayuda
         End Try
         If Fallo IsNot Nothing Then Throw New Exception(Fallo.Message, Fallo)
         Return Textos
+    End Function
+
+    ReadOnly Property Formularios As DorroTro.My.MyProject.MyForms
+        Get
+            Return DorroTro.My.MyProject.Forms
+        End Get
+    End Property
+
+    '''<summary>Deja la empresa en la lista de recientes, muestra la ventana principal y pulsa su
+    ''' entrada. Devuelve los mensajes.</summary>
+    Function Abrir(Ruta As String) As List(Of String)
+        With DorroTro.My.MySettings.Default
+            .Rut1 = "76543210-5" : .Desc1 = "Comercial Ejemplo Ltda." : .Ruta1 = Ruta
+        End With
+        Dim V = Formularios.Vprincipal
+        V.Show()
+        Return Responder(Sub() CType(V.ListControl2.Controls(0), Button).PerformClick())
+    End Function
+
+    '''<summary>Abre la empresa de ejemplo, pulsa el menú y trabaja en el formulario modal que abre.</summary>
+    Sub ConFormulario(Of T As Form)(Menu As Func(Of ToolStripItem), Trabajo As Action(Of T))
+        Abrir(Preparar())
+        Responder(Sub() Menu().PerformClick(), AlAbrir:=Sub(F) Trabajo(CType(F, T)), Tipo:=GetType(T))
+    End Sub
+
+    '''<summary>Los textos de las celdas de cada fila.</summary>
+    Function Filas(Grilla As DataGridView) As List(Of String())
+        Return Grilla.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells.Cast(Of DataGridViewCell).Select(Function(c) If(c.Value, "").ToString).ToArray()).ToList()
+    End Function
+
+    '''<summary>Pulsa el botón y devuelve el CSV que escribe Excel al hacerse visible.</summary>
+    Function Exportar(Boton As Button) As String()
+        Dim Salida As New StringWriter
+        Dim Antes = Console.Out
+        Console.SetOut(Salida)
+        Try
+            Boton.PerformClick()
+        Finally
+            Console.SetOut(Antes)
+        End Try
+        Return File.ReadAllLines(Salida.ToString().Trim())
+    End Function
+
+    '''<summary>Cuenta las páginas que imprime el documento, sin impresora.</summary>
+    Function Paginas(Documento As Printing.PrintDocument) As Integer
+        Dim N As Integer = 0
+        Dim Contar As Printing.PrintPageEventHandler = Sub() N += 1
+        AddHandler Documento.PrintPage, Contar
+        Documento.PrintController = New Printing.PreviewPrintController()
+        Documento.Print()
+        RemoveHandler Documento.PrintPage, Contar
+        Return N
     End Function
 
 End Module

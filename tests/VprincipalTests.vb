@@ -3,22 +3,6 @@ Imports DorroTro
 
 Public Class VprincipalTests
 
-    Private Shared ReadOnly Property Formularios As DorroTro.My.MyProject.MyForms
-        Get
-            Return DorroTro.My.MyProject.Forms
-        End Get
-    End Property
-
-    ' Deja la empresa en la lista de recientes, muestra la ventana principal y pulsa su entrada.
-    Friend Shared Function Abrir(Ruta As String) As List(Of String)
-        With DorroTro.My.MySettings.Default
-            .Rut1 = "76543210-5" : .Desc1 = "Comercial Ejemplo Ltda." : .Ruta1 = Ruta
-        End With
-        Dim V = Formularios.Vprincipal
-        V.Show()
-        Return Responder(Sub() CType(V.ListControl2.Controls(0), Button).PerformClick())
-    End Function
-
     <Fact>
     Sub AbrirEmpresaLlenaDatosYActivaMenus()
         EnHilo(Sub()
