@@ -367,6 +367,10 @@ Partial Public Class Vprincipal
         If EmpresaAbierta() Then BalanceGeneral.ShowDialog()
     End Sub
 
+    Private Sub IngresoCDToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles IngresoCDToolStripMenuItem.Click, BtnCD.Click
+        If EmpresaAbierta() Then IngresoCD.ShowDialog()
+    End Sub
+
     Private Delegate Sub setLabelTxtInvoker(ByVal text As String, ByVal lbl As System.Windows.Forms.Label)
 
 End Class

@@ -53,16 +53,21 @@ Friend Module Ayuda
     ''' primero). Cuando se abre un formulario modal de tipo T, llama a AlAbrir con él y lo cierra.
     ''' Devuelve los textos de los mensajes.
     ''' </summary>
+    ' Los mensajes los responde el Responder más interno.
+    <ThreadStatic> Private Profundidad As Integer
+
     Function Responder(Accion As Action, Optional Respuesta As DialogResult = DialogResult.None,
                        Optional AlAbrir As Action(Of Form) = Nothing, Optional Tipo As Type = Nothing) As List(Of String)
         Dim Textos As New List(Of String)
         Dim Vistos As New HashSet(Of Form)
         Dim Fallo As Exception = Nothing
+        Profundidad += 1
+        Dim Nivel As Integer = Profundidad
         Dim Reloj As New System.Windows.Forms.Timer With {.Interval = 50}
         AddHandler Reloj.Tick,
             Sub()
                 For Each F As Form In Application.OpenForms.Cast(Of Form).ToList()
-                    If F.GetType().Name = "MessageBoxForm" AndAlso F.Visible AndAlso Vistos.Add(F) Then
+                    If F.GetType().Name = "MessageBoxForm" AndAlso Nivel = Profundidad AndAlso F.Visible AndAlso Vistos.Add(F) Then
                         Textos.Add(CStr(F.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(F)))
                         Dim Botones = CType(F.GetType().GetField("buttons", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(F), Button())
                         Dim Boton = Botones.FirstOrDefault(Function(b) b IsNot Nothing AndAlso b.DialogResult = Respuesta)
@@ -76,7 +81,7 @@ Friend Module Ayuda
                                                             Catch ex As Exception
                                                                 Fallo = ex
                                                             Finally
-                                                                F.Close()
+                                                                If Not F.IsDisposed Then F.Close()
                                                             End Try
                                                         End Sub))
                     End If
@@ -84,11 +89,12 @@ Friend Module Ayuda
             End Sub
         Reloj.Start()
         Try
+            ' Sin DoEvents: en Mono, DoEvents tras cerrar y desechar un modal deja colgado su ShowDialog.
             Accion()
-            Application.DoEvents()
         Finally
             Reloj.Stop()
             Reloj.Dispose()
+            Profundidad -= 1
         End Try
         If Fallo IsNot Nothing Then Throw New Exception(Fallo.Message, Fallo)
         Return Textos
@@ -145,5 +151,26 @@ Friend Module Ayuda
         RemoveHandler Documento.PrintPage, Contar
         Return N
     End Function
+
+    '''<summary>Lee la empresa de ejemplo de la carpeta de trabajo: una fila por línea, columnas separadas por |.</summary>
+    Function Consulta(Sql As String) As String()
+        Using Cn As New Mono.Data.Sqlite.SqliteConnection("Data Source=Ejemplo.accdb;Version=3"),
+              Cmd As New Mono.Data.Sqlite.SqliteCommand(Sql, Cn)
+            Cn.Open()
+            Dim Filas As New List(Of String)
+            Using Lector = Cmd.ExecuteReader()
+                While Lector.Read()
+                    Filas.Add(String.Join("|", Enumerable.Range(0, Lector.FieldCount).Select(Function(i) Convert.ToString(Lector.GetValue(i)))))
+                End While
+            End Using
+            Return Filas.ToArray()
+        End Using
+    End Function
+
+    '''<summary>Doble clic en una celda, como el usuario.</summary>
+    Sub DobleClic(Grilla As DataGridView, Fila As Integer)
+        Grilla.CurrentCell = Grilla.Rows(Fila).Cells(1)
+        GetType(DataGridView).GetMethod("OnCellDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Grilla, {New DataGridViewCellEventArgs(1, Fila)})
+    End Sub
 
 End Module

@@ -35,3 +35,26 @@ INSERT INTO CompDiario (NumCD, NumAS, FechaCD, Glosa, CodCuenta, DesCuenta, Debe
     (8, 2, '2026-03-20', 'Intereses ganados', '4102101', 'Otros Ingresos', 0, 40000, '0', '0', 'IngresoCD'),
     (9, 1, '2026-03-31', 'Corrección monetaria', '1201101', 'Muebles y Útiles', 30000, 0, '0', '1', 'AsientosCM'),
     (9, 2, '2026-03-31', 'Corrección monetaria', '3501101', 'Corrección Monetaria', 0, 30000, '0', '1', 'AsientosCM');
+INSERT INTO CompDiario (NumCD, NumAS, FechaCD, Glosa, CodCuenta, DesCuenta, Debe, Haber, Apertura, Cm, Origen) VALUES
+    (10, 1, '2026-04-06', 'Ventas facturas 102 y 103', '1102101', 'Clientes', 952000, 0, '0', '0', 'ContabilizadoVt'),
+    (10, 2, '2026-04-06', 'Ventas facturas 102 y 103', '2101303', 'Iva Débito Fiscal', 0, 152000, '0', '0', 'ContabilizadoVt'),
+    (10, 3, '2026-04-06', 'Ventas facturas 102 y 103', '4101101', 'Ventas', 0, 800000, '0', '0', 'ContabilizadoVt'),
+    (11, 1, '2026-04-08', 'Compras facturas 502 y 503', '1104101', 'Mercaderías', 600000, 0, '0', '0', 'ContabilizadoCp'),
+    (11, 2, '2026-04-08', 'Compras facturas 502 y 503', '1103103', 'Iva Crédito Fiscal', 114000, 0, '0', '0', 'ContabilizadoCp'),
+    (11, 3, '2026-04-08', 'Compras facturas 502 y 503', '2101101', 'Proveedores', 0, 714000, '0', '0', 'ContabilizadoCp');
+
+-- Documentos de venta y de compra (Tdoc 33 factura, 61 nota de crédito).
+CREATE TABLE Ventas (Id INTEGER PRIMARY KEY, Tdoc TEXT, Tventa TEXT, Rutc TEXT, Rsocial TEXT, Folio INT, Fdoc DATETIME,
+    Mneto INT, Miva INT, Mtotal INT, Pagado TEXT, Contabilizado TEXT, AsContableP INT, AsContableF INT, CuentaAsignada TEXT);
+INSERT INTO Ventas (Tdoc, Tventa, Rutc, Rsocial, Folio, Fdoc, Mneto, Miva, Mtotal, Pagado, Contabilizado, AsContableP, AsContableF, CuentaAsignada) VALUES
+    ('33', 'Del Giro', '11111111-1', 'Cliente Uno SpA', 101, '2026-01-15', 1000000, 190000, 1190000, 'Si', 'Si', 3, 5, '4101101'),
+    ('33', 'Del Giro', '11111111-1', 'Cliente Uno SpA', 102, '2026-04-06', 500000, 95000, 595000, 'No', 'Si', 10, 0, '4101101'),
+    ('33', 'Del Giro', '22222222-2', 'Cliente Dos Ltda.', 103, '2026-04-06', 300000, 57000, 357000, 'No', 'Si', 10, 0, '4101101'),
+    ('61', 'Del Giro', '22222222-2', 'Cliente Dos Ltda.', 11, '2026-04-07', 100000, 19000, 119000, 'No', 'Si', 10, 0, '4101101');
+CREATE TABLE Compra (Id INTEGER PRIMARY KEY, Tdoc TEXT, Tventa TEXT, Rutc TEXT, Rsocial TEXT, Folio INT, Fdoc DATETIME,
+    Neto INT, Iva INT, Total INT, Pagado TEXT, Contabilizado TEXT, AsContableP INT, AsContableF INT, CuentaAsignada TEXT);
+INSERT INTO Compra (Tdoc, Tventa, Rutc, Rsocial, Folio, Fdoc, Neto, Iva, Total, Pagado, Contabilizado, AsContableP, AsContableF, CuentaAsignada) VALUES
+    ('33', 'Del Giro', '33333333-3', 'Proveedor Uno SA', 501, '2026-01-20', 500000, 95000, 595000, 'Si', 'Si', 4, 7, '1104101'),
+    ('33', 'Del Giro', '33333333-3', 'Proveedor Uno SA', 502, '2026-04-08', 400000, 76000, 476000, 'No', 'Si', 11, 0, '1104101'),
+    ('33', 'Del Giro', '44444444-4', 'Proveedor Dos Ltda.', 503, '2026-04-08', 200000, 38000, 238000, 'No', 'Si', 11, 0, '1104101'),
+    ('61', 'Del Giro', '44444444-4', 'Proveedor Dos Ltda.', 21, '2026-04-09', 50000, 9500, 59500, 'No', 'Si', 11, 0, '1104101');
