@@ -173,6 +173,8 @@ Public Class IngresoCD
     ' Los diálogos que contabilizan el mes; al cerrarse dejan ComboBox2 en 0.
     Private Sub ComboBox2_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboBox2.SelectedIndexChanged
         Select Case ComboBox2.Text
+            Case "Ventas del Mes"
+                ImportarValoresVenta.ShowDialog()
             Case "Pago Clientes"
                 PagoClientes.ShowDialog()
             Case "Pago Proveedores"

@@ -99,7 +99,7 @@ Public Class IngresoCDTests
         EnHilo(Sub() ConFormulario(Of IngresoCD)(Function() Formularios.Vprincipal.BtnCD,
             Sub(F)
                 F.ComboBox1.SelectedIndex = 3
-                Responder(Sub() F.ComboBox2.SelectedIndex = 1, Tipo:=GetType(PagoClientes),
+                Responder(Sub() F.ComboBox2.SelectedItem = "Pago Clientes", Tipo:=GetType(PagoClientes),
                           AlAbrir:=Sub(D)
                                        Dim P = CType(D, PagoClientes)
                                        P.Button1.PerformClick()
@@ -123,7 +123,7 @@ Public Class IngresoCDTests
         EnHilo(Sub() ConFormulario(Of IngresoCD)(Function() Formularios.Vprincipal.IngresoCDToolStripMenuItem,
             Sub(F)
                 F.ComboBox1.SelectedIndex = 3
-                Responder(Sub() F.ComboBox2.SelectedIndex = 2, Tipo:=GetType(PagoProvedores),
+                Responder(Sub() F.ComboBox2.SelectedItem = "Pago Proveedores", Tipo:=GetType(PagoProvedores),
                           AlAbrir:=Sub(D)
                                        Dim P = CType(D, PagoProvedores)
                                        P.Button1.PerformClick()

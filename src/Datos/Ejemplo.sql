@@ -50,7 +50,10 @@ INSERT INTO Ventas (Tdoc, Tventa, Rutc, Rsocial, Folio, Fdoc, Mneto, Miva, Mtota
     ('33', 'Del Giro', '11111111-1', 'Cliente Uno SpA', 101, '2026-01-15', 1000000, 190000, 1190000, 'Si', 'Si', 3, 5, '4101101'),
     ('33', 'Del Giro', '11111111-1', 'Cliente Uno SpA', 102, '2026-04-06', 500000, 95000, 595000, 'No', 'Si', 10, 0, '4101101'),
     ('33', 'Del Giro', '22222222-2', 'Cliente Dos Ltda.', 103, '2026-04-06', 300000, 57000, 357000, 'No', 'Si', 10, 0, '4101101'),
-    ('61', 'Del Giro', '22222222-2', 'Cliente Dos Ltda.', 11, '2026-04-07', 100000, 19000, 119000, 'No', 'Si', 10, 0, '4101101');
+    ('61', 'Del Giro', '22222222-2', 'Cliente Dos Ltda.', 11, '2026-04-07', 100000, 19000, 119000, 'No', 'Si', 10, 0, '4101101'),
+    ('33', 'Del Giro', '11111111-1', 'Cliente Uno SpA', 104, '2026-05-04', 200000, 38000, 238000, 'No', 'No', 0, 0, ''),
+    ('33', 'Del Giro', '22222222-2', 'Cliente Dos Ltda.', 105, '2026-05-12', 100000, 19000, 119000, 'No', 'No', 0, 0, ''),
+    ('34', 'Exenta', '22222222-2', 'Cliente Dos Ltda.', 106, '2026-05-20', 50000, 9500, 60000, 'No', 'No', 0, 0, '');
 CREATE TABLE Compra (Id INTEGER PRIMARY KEY, Tdoc TEXT, Tventa TEXT, Rutc TEXT, Rsocial TEXT, Folio INT, Fdoc DATETIME,
     Neto INT, Iva INT, Total INT, Pagado TEXT, Contabilizado TEXT, AsContableP INT, AsContableF INT, CuentaAsignada TEXT);
 INSERT INTO Compra (Tdoc, Tventa, Rutc, Rsocial, Folio, Fdoc, Neto, Iva, Total, Pagado, Contabilizado, AsContableP, AsContableF, CuentaAsignada) VALUES
