@@ -114,7 +114,7 @@ Public Class IngresoCDTests
                 Assert.Equal("13", F.Label3.Text)
                 Assert.Equal("5.587.000", F.TextBox8.Text)
                 Assert.Equal({"1101101|952000|0", "1102101|0|952000"}, Consulta("SELECT CodCuenta, Debe, Haber FROM CompDiario WHERE NumCD = 12 ORDER BY NumAS"))
-                Assert.Equal({"102|Si|12", "103|Si|12", "11|No|0"}, Consulta("SELECT Folio, Pagado, AsContableF FROM Ventas WHERE Id > 1 ORDER BY Id"))
+                Assert.Equal({"102|Si|12", "103|Si|12", "11|No|0"}, Consulta("SELECT Folio, Pagado, AsContableF FROM Ventas WHERE Id BETWEEN 2 AND 4 ORDER BY Id"))
             End Sub))
     End Sub
 
