@@ -175,6 +175,8 @@ Public Class IngresoCD
         Select Case ComboBox2.Text
             Case "Ventas del Mes"
                 ImportarValoresVenta.ShowDialog()
+            Case "Compras del Mes"
+                ComprasDelMes.ShowDialog()
             Case "Pago Clientes"
                 PagoClientes.ShowDialog()
             Case "Pago Proveedores"

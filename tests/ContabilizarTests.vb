@@ -70,4 +70,58 @@ Public Class ContabilizarTests
                End Sub)
     End Sub
 
+    Private Shared Sub LlevarCompra(C As ComprasDelMes, Folio As String, Cuenta As String)
+        Llevar(C.DataGridView1, Folio)
+        C.ComboBox1.SelectedValue = Cuenta
+        C.Button1.PerformClick()
+    End Sub
+
+    <Fact>
+    Sub ComprasDelMesConImpuestosEspecificos()
+        EnHilo(Sub()
+                   EnMayo("Compras del Mes", GetType(ComprasDelMes),
+                       Sub(D)
+                           Dim C = CType(D, ComprasDelMes)
+                           Assert.Equal({"504", "505", "506", "507"}, Filas(C.DataGridView1).Select(Function(r) r(4)).ToArray())
+                           LlevarCompra(C, "504", "1104101")
+                           LlevarCompra(C, "505", "3101101")
+                           LlevarCompra(C, "506", "3101101")
+                           Assert.Equal({"76.000", "9.500", "582.500"}, {C.Label22.Text, C.Label24.Text, C.Label25.Text})
+                           Responder(Sub() C.Button2.PerformClick(), Tipo:=GetType(VerComprasDelMes),
+                                     AlAbrir:=Sub(V)
+                                                  Dim P = CType(V, VerComprasDelMes)
+                                                  P.TextBox1.Text = ""
+                                                  Assert.Equal({"GLOSA deben tener un valor"}, Responder(Sub() P.Button2.PerformClick()))
+                                                  P.TextBox1.Text = "Compras de mayo"
+                                                  Assert.Equal({"C.Diario Nº: 12 Contabilizado"}, Responder(Sub() P.Button2.PerformClick()))
+                                              End Sub)
+                       End Sub)
+                   ' El impuesto 28 (Imp28 = 1) tiene su línea; el 35 (Imp35 = 0) va con el IVA no
+                   ' recuperable a Impuestos No recuperables.
+                   Assert.Equal({"1|2101101|0|582500|0", "2|1103103|76000|0|0", "3|3202105|21500|0|0", "4|1104101|300000|0|1",
+                                 "5|3101101|160000|0|0", "6|1103105|25000|0|0"},
+                                Consulta("SELECT NumAS, CodCuenta, Debe, Haber, Cm FROM CompDiario WHERE NumCD = 12 ORDER BY NumAS"))
+                   Assert.Equal({"504|Si|12|1104101", "505|Si|12|3101101", "506|Si|12|3101101", "507|No|0|"},
+                                Consulta("SELECT Folio, Contabilizado, AsContableP, CuentaAsignada FROM Compra WHERE Folio > 503 ORDER BY Folio"))
+               End Sub)
+    End Sub
+
+    <Fact>
+    Sub ComprasQueNoCuadranNoSeContabilizan()
+        EnHilo(Sub()
+                   EnMayo("Compras del Mes", GetType(ComprasDelMes),
+                       Sub(D)
+                           Dim C = CType(D, ComprasDelMes)
+                           LlevarCompra(C, "507", "1104101")
+                           Responder(Sub() C.Button2.PerformClick(), Tipo:=GetType(VerComprasDelMes),
+                                     AlAbrir:=Sub(V)
+                                                  Dim P = CType(V, VerComprasDelMes)
+                                                  Assert.Equal({"47.600", "50.000"}, {P.TextBox3.Text, P.TextBox2.Text})
+                                                  Assert.False(P.Button2.Enabled)
+                                              End Sub)
+                       End Sub)
+                   Assert.Empty(Consulta("SELECT * FROM CompDiario WHERE NumCD = 12"))
+               End Sub)
+    End Sub
+
 End Class

@@ -1,12 +1,12 @@
 -- Empresa de ejemplo, ejercicio 2026.
 CREATE TABLE Empresas (RutEmp TEXT, NombreEmp TEXT, GiroEmpresa TEXT, DomicilioEmp TEXT, CiudadEmp TEXT,
-    RegionEmp TEXT, CorreoEmp TEXT, FonoEmp TEXT, Campo1 TEXT, "1m" TEXT, "1c" TEXT);
+    RegionEmp TEXT, CorreoEmp TEXT, FonoEmp TEXT, Campo1 TEXT, "1m" TEXT, "1c" TEXT, Imp28 INT, Imp35 INT);
 INSERT INTO Empresas VALUES ('765432105', 'Comercial Ejemplo Ltda.', 'Venta de artículos de oficina', 'Av. Libertad 123',
-    'Concepción', 'Biobío', 'contacto@ejemplo.cl', '412345678', '2026', '10-03-2026', '02-01-2026');
+    'Concepción', 'Biobío', 'contacto@ejemplo.cl', '412345678', '2026', '10-03-2026', '02-01-2026', 1, 0);
 
 CREATE TABLE PCuenta (Cod TEXT PRIMARY KEY, Descr TEXT, Cm TEXT);
 INSERT INTO PCuenta VALUES
-    ('1101101', 'Caja', '0'), ('1102101', 'Clientes', '0'), ('1103103', 'Iva Crédito Fiscal', '0'),
+    ('1101101', 'Caja', '0'), ('1102101', 'Clientes', '0'), ('1103103', 'Iva Crédito Fiscal', '0'), ('1103105', 'Impuesto Específico por Recuperar', '0'),
     ('1104101', 'Mercaderías', '1'), ('1201101', 'Muebles y Útiles', '1'),
     ('2101101', 'Proveedores', '0'), ('2101303', 'Iva Débito Fiscal', '0'), ('2301101', 'Capital', '1'),
     ('3101101', 'Gastos Generales', '0'), ('3202105', 'Impuestos No recuperables', '0'),
@@ -54,10 +54,17 @@ INSERT INTO Ventas (Tdoc, Tventa, Rutc, Rsocial, Folio, Fdoc, Mneto, Miva, Mtota
     ('33', 'Del Giro', '11111111-1', 'Cliente Uno SpA', 104, '2026-05-04', 200000, 38000, 238000, 'No', 'No', 0, 0, ''),
     ('33', 'Del Giro', '22222222-2', 'Cliente Dos Ltda.', 105, '2026-05-12', 100000, 19000, 119000, 'No', 'No', 0, 0, ''),
     ('34', 'Exenta', '22222222-2', 'Cliente Dos Ltda.', 106, '2026-05-20', 50000, 9500, 60000, 'No', 'No', 0, 0, '');
+-- OtroImp es un impuesto específico de código CodImp; la columna Imp<CodImp> de Empresas dice si
+-- la empresa lo recupera.
 CREATE TABLE Compra (Id INTEGER PRIMARY KEY, Tdoc TEXT, Tventa TEXT, Rutc TEXT, Rsocial TEXT, Folio INT, Fdoc DATETIME,
-    Neto INT, Iva INT, Total INT, Pagado TEXT, Contabilizado TEXT, AsContableP INT, AsContableF INT, CuentaAsignada TEXT);
-INSERT INTO Compra (Tdoc, Tventa, Rutc, Rsocial, Folio, Fdoc, Neto, Iva, Total, Pagado, Contabilizado, AsContableP, AsContableF, CuentaAsignada) VALUES
-    ('33', 'Del Giro', '33333333-3', 'Proveedor Uno SA', 501, '2026-01-20', 500000, 95000, 595000, 'Si', 'Si', 4, 7, '1104101'),
-    ('33', 'Del Giro', '33333333-3', 'Proveedor Uno SA', 502, '2026-04-08', 400000, 76000, 476000, 'No', 'Si', 11, 0, '1104101'),
-    ('33', 'Del Giro', '44444444-4', 'Proveedor Dos Ltda.', 503, '2026-04-08', 200000, 38000, 238000, 'No', 'Si', 11, 0, '1104101'),
-    ('61', 'Del Giro', '44444444-4', 'Proveedor Dos Ltda.', 21, '2026-04-09', 50000, 9500, 59500, 'No', 'Si', 11, 0, '1104101');
+    Exento INT, Neto INT, Iva INT, IvaNoRec INT, OtroImp INT, CodImp TEXT, Total INT, Pagado TEXT, Contabilizado TEXT,
+    AsContableP INT, AsContableF INT, CuentaAsignada TEXT);
+INSERT INTO Compra (Tdoc, Tventa, Rutc, Rsocial, Folio, Fdoc, Exento, Neto, Iva, IvaNoRec, OtroImp, CodImp, Total, Pagado, Contabilizado, AsContableP, AsContableF, CuentaAsignada) VALUES
+    ('33', 'Del Giro', '33333333-3', 'Proveedor Uno SA', 501, '2026-01-20', 0, 500000, 95000, 0, 0, '', 595000, 'Si', 'Si', 4, 7, '1104101'),
+    ('33', 'Del Giro', '33333333-3', 'Proveedor Uno SA', 502, '2026-04-08', 0, 400000, 76000, 0, 0, '', 476000, 'No', 'Si', 11, 0, '1104101'),
+    ('33', 'Del Giro', '44444444-4', 'Proveedor Dos Ltda.', 503, '2026-04-08', 0, 200000, 38000, 0, 0, '', 238000, 'No', 'Si', 11, 0, '1104101'),
+    ('61', 'Del Giro', '44444444-4', 'Proveedor Dos Ltda.', 21, '2026-04-09', 0, 50000, 9500, 0, 0, '', 59500, 'No', 'Si', 11, 0, '1104101'),
+    ('33', 'Del Giro', '33333333-3', 'Proveedor Uno SA', 504, '2026-05-05', 0, 300000, 57000, 0, 0, '', 357000, 'No', 'No', 0, 0, ''),
+    ('33', 'Del Giro', '55555555-5', 'Combustibles del Sur SA', 505, '2026-05-15', 10000, 100000, 19000, 0, 25000, '28', 154000, 'No', 'No', 0, 0, ''),
+    ('33', 'Del Giro', '55555555-5', 'Combustibles del Sur SA', 506, '2026-05-18', 0, 50000, 0, 9500, 12000, '35', 71500, 'No', 'No', 0, 0, ''),
+    ('33', 'Del Giro', '44444444-4', 'Proveedor Dos Ltda.', 507, '2026-05-25', 0, 40000, 7600, 0, 0, '', 50000, 'No', 'No', 0, 0, '');
