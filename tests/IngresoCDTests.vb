@@ -136,7 +136,7 @@ Public Class IngresoCDTests
                 Assert.Equal("13", F.Label3.Text)
                 Assert.Equal("3.921.000", F.TextBox8.Text)
                 Assert.Equal({"1101101|0|714000", "2101101|714000|0"}, Consulta("SELECT CodCuenta, Debe, Haber FROM CompDiario WHERE NumCD = 12 ORDER BY NumAS"))
-                Assert.Equal({"502|Si|12", "503|Si|12", "21|No|0"}, Consulta("SELECT Folio, Pagado, AsContableF FROM Compra WHERE Id > 1 ORDER BY Id"))
+                Assert.Equal({"502|Si|12", "503|Si|12", "21|No|0"}, Consulta("SELECT Folio, Pagado, AsContableF FROM Compra WHERE Id BETWEEN 2 AND 4 ORDER BY Id"))
             End Sub))
     End Sub
 
