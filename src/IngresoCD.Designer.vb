@@ -125,7 +125,7 @@ Partial Class IngresoCD
         'ComboBox2
         '
         Me.ComboBox2.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
-        Me.ComboBox2.Items.AddRange(New Object() {"Ninguno", "Ventas del Mes", "Compras del Mes", "Pago Clientes", "Pago Proveedores"})
+        Me.ComboBox2.Items.AddRange(New Object() {"Ninguno", "Ventas del Mes", "Compras del Mes", "Pago Clientes", "Pago Proveedores", "Nota de Crédito"})
         Me.ComboBox2.Location = New System.Drawing.Point(90, 58)
         Me.ComboBox2.Size = New System.Drawing.Size(314, 21)
         Me.ComboBox2.Name = "ComboBox2"

@@ -177,6 +177,8 @@ Public Class IngresoCD
                 ImportarValoresVenta.ShowDialog()
             Case "Compras del Mes"
                 ComprasDelMes.ShowDialog()
+            Case "Nota de Crédito"
+                NotadeCredito.ShowDialog()
             Case "Pago Clientes"
                 PagoClientes.ShowDialog()
             Case "Pago Proveedores"

@@ -124,4 +124,50 @@ Public Class ContabilizarTests
                End Sub)
     End Sub
 
+    ' Elige la nota por su fila (número y cuenta) y abre VerACNcredito.
+    Private Shared Sub Nota(Proveedor As Boolean, Folio As String, Trabajo As Action(Of VerACNcredito))
+        EnMayo("Nota de Crédito", GetType(NotadeCredito),
+            Sub(D)
+                Dim N = CType(D, NotadeCredito)
+                If Not Proveedor Then N.RadioButton2.Checked = True
+                Assert.Equal(If(Proveedor, "Compra", "Ventas"), N.Label23.Text)
+                N.TextBox1.Text = Folio
+                N.ComboBox1.SelectedValue = If(Proveedor, "1104101", "4101101")
+                N.Button1.PerformClick()
+                Assert.Equal(1, N.DataGridView1.RowCount)
+                Responder(Sub() N.Button2.PerformClick(), Tipo:=GetType(VerACNcredito), AlAbrir:=Sub(V) Trabajo(CType(V, VerACNcredito)))
+            End Sub)
+    End Sub
+
+    <Fact>
+    Sub NotaDeCreditoDeProveedor()
+        EnHilo(Sub()
+                   Nota(True, "22", Sub(V) Assert.Equal({"C.Diario Nº: 12 Contabilizado"}, Responder(Sub() V.Button2.PerformClick())))
+                   Assert.Equal({"2101101|119000|0", "1103103|0|19000", "1104101|0|100000", "1101101|119000|0", "2101101|0|119000"},
+                                Consulta("SELECT CodCuenta, Debe, Haber FROM CompDiario WHERE NumCD = 12 ORDER BY Id"))
+                   Assert.Equal({"Si|Si|12|12"}, Consulta("SELECT Contabilizado, Pagado, AsContableP, AsContableF FROM Compra WHERE Folio = 22"))
+               End Sub)
+    End Sub
+
+    <Fact>
+    Sub NotaDeCreditoDeCliente()
+        EnHilo(Sub()
+                   Nota(False, "12", Sub(V) Assert.Equal({"C.Diario Nº: 12 Contabilizado"}, Responder(Sub() V.Button2.PerformClick())))
+                   Assert.Equal({"1102101|0|59500", "2101303|9500|0", "4101101|50000|0", "1101101|0|59500", "1102101|59500|0"},
+                                Consulta("SELECT CodCuenta, Debe, Haber FROM CompDiario WHERE NumCD = 12 ORDER BY Id"))
+                   Assert.Equal({"12|Si|Si|12", "13|No|No|0"}, Consulta("SELECT Folio, Contabilizado, Pagado, AsContableF FROM Ventas WHERE Tdoc = '61' AND Folio > 11 ORDER BY Folio"))
+               End Sub)
+    End Sub
+
+    <Fact>
+    Sub NotaDeCreditoQueNoCuadraNoSeContabiliza()
+        EnHilo(Sub()
+                   Nota(False, "13", Sub(V)
+                                         Assert.Equal({"53.800", "60.000"}, {V.TextBox3.Text, V.TextBox2.Text})
+                                         Assert.False(V.Button2.Enabled)
+                                     End Sub)
+                   Assert.Empty(Consulta("SELECT * FROM CompDiario WHERE NumCD = 12"))
+               End Sub)
+    End Sub
+
 End Class

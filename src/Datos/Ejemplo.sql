@@ -53,7 +53,9 @@ INSERT INTO Ventas (Tdoc, Tventa, Rutc, Rsocial, Folio, Fdoc, Mneto, Miva, Mtota
     ('61', 'Del Giro', '22222222-2', 'Cliente Dos Ltda.', 11, '2026-04-07', 100000, 19000, 119000, 'No', 'Si', 10, 0, '4101101'),
     ('33', 'Del Giro', '11111111-1', 'Cliente Uno SpA', 104, '2026-05-04', 200000, 38000, 238000, 'No', 'No', 0, 0, ''),
     ('33', 'Del Giro', '22222222-2', 'Cliente Dos Ltda.', 105, '2026-05-12', 100000, 19000, 119000, 'No', 'No', 0, 0, ''),
-    ('34', 'Exenta', '22222222-2', 'Cliente Dos Ltda.', 106, '2026-05-20', 50000, 9500, 60000, 'No', 'No', 0, 0, '');
+    ('34', 'Exenta', '22222222-2', 'Cliente Dos Ltda.', 106, '2026-05-20', 50000, 9500, 60000, 'No', 'No', 0, 0, ''),
+    ('61', 'Del Giro', '11111111-1', 'Cliente Uno SpA', 12, '2026-05-22', 50000, 9500, 59500, 'No', 'No', 0, 0, '4101101'),
+    ('61', 'Del Giro', '22222222-2', 'Cliente Dos Ltda.', 13, '2026-05-26', 20000, 3800, 30000, 'No', 'No', 0, 0, '4101101');
 -- OtroImp es un impuesto específico de código CodImp; la columna Imp<CodImp> de Empresas dice si
 -- la empresa lo recupera.
 CREATE TABLE Compra (Id INTEGER PRIMARY KEY, Tdoc TEXT, Tventa TEXT, Rutc TEXT, Rsocial TEXT, Folio INT, Fdoc DATETIME,
@@ -67,4 +69,5 @@ INSERT INTO Compra (Tdoc, Tventa, Rutc, Rsocial, Folio, Fdoc, Exento, Neto, Iva,
     ('33', 'Del Giro', '33333333-3', 'Proveedor Uno SA', 504, '2026-05-05', 0, 300000, 57000, 0, 0, '', 357000, 'No', 'No', 0, 0, ''),
     ('33', 'Del Giro', '55555555-5', 'Combustibles del Sur SA', 505, '2026-05-15', 10000, 100000, 19000, 0, 25000, '28', 154000, 'No', 'No', 0, 0, ''),
     ('33', 'Del Giro', '55555555-5', 'Combustibles del Sur SA', 506, '2026-05-18', 0, 50000, 0, 9500, 12000, '35', 71500, 'No', 'No', 0, 0, ''),
-    ('33', 'Del Giro', '44444444-4', 'Proveedor Dos Ltda.', 507, '2026-05-25', 0, 40000, 7600, 0, 0, '', 50000, 'No', 'No', 0, 0, '');
+    ('33', 'Del Giro', '44444444-4', 'Proveedor Dos Ltda.', 507, '2026-05-25', 0, 40000, 7600, 0, 0, '', 50000, 'No', 'No', 0, 0, ''),
+    ('61', 'Del Giro', '33333333-3', 'Proveedor Uno SA', 22, '2026-05-27', 0, 100000, 19000, 0, 0, '', 119000, 'No', 'No', 0, 0, '1104101');
