@@ -371,6 +371,10 @@ Partial Public Class Vprincipal
         If EmpresaAbierta() Then IngresoCD.ShowDialog()
     End Sub
 
+    Private Sub EliminarToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles EliminarToolStripMenuItem1.Click
+        If EmpresaAbierta() Then ModificaCD.ShowDialog()
+    End Sub
+
     Private Delegate Sub setLabelTxtInvoker(ByVal text As String, ByVal lbl As System.Windows.Forms.Label)
 
 End Class
