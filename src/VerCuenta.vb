@@ -327,10 +327,11 @@ Public Class VerCuenta
                             Button4.Enabled = True
                             LineasV = archivo.ReadLine
                             ' The first ReadLine skips the header, and this one loads the first
-                            ' data line, which the loop processes before reading the next.
+                            ' data line, which the loop processes before reading the next, up to
+                            ' the last line.
                             LineasV = archivo.ReadLine
 
-                            While archivo.Peek <> -1
+                            While LineasV IsNot Nothing
                                 Lin = Split(LineasV, L_Separador)
 
 
@@ -433,7 +434,7 @@ Public Class VerCuenta
                             LineasV = archivo.ReadLine
                             LineasV = archivo.ReadLine
 
-                            While archivo.Peek <> -1
+                            While LineasV IsNot Nothing
                                 Lin = Split(LineasV, L_Separador)
 
 
@@ -570,7 +571,7 @@ Public Class VerCuenta
     ''' Compares the imported sum in TextBox4 with the balance in TextBox3. Only an exact match
     ''' enables Button3 and shows the OK icon, and any other difference shows the error icon.
     ''' </summary>
-    Private Sub CuadrarExp()
+    Friend Sub CuadrarExp()
 
         If CInt(TextBox4.Text) = Int(TextBox3.Text) Then
             Button3.Enabled = True

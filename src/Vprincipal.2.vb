@@ -375,6 +375,10 @@ Partial Public Class Vprincipal
         If EmpresaAbierta() Then ModificaCD.ShowDialog()
     End Sub
 
+    Private Sub LibroDeInventarioToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles LibroDeInventarioToolStripMenuItem.Click
+        If EmpresaAbierta() Then LibroInventario.ShowDialog()
+    End Sub
+
     Private Delegate Sub setLabelTxtInvoker(ByVal text As String, ByVal lbl As System.Windows.Forms.Label)
 
 End Class

@@ -3,7 +3,8 @@
 ' Only the members the program calls are declared. What the program sends keeps Access's
 ' meaning: parameters bind by position (? and @name alike), #date# literals are read with the
 ' current culture, Month() and Year() work on dates, dates are stored as yyyy-MM-dd text and
-' read back as Date, and Month()/Year() compare equal to quoted digits.
+' read back as Date, Month()/Year() compare equal to quoted digits, and a number written with
+' thousands separators is stored as a number.
 Imports System.ComponentModel
 Imports System.Globalization
 Imports System.Text
@@ -138,6 +139,10 @@ Namespace Global.System.Data.OleDb
             If TypeOf v Is String Then
                 Dim d As Date
                 Dim cultura = CultureInfo.CurrentCulture
+                ' Un número con separadores de miles ("1.234.567") entra como número, como en Access.
+                If Regex.IsMatch(CStr(v), "^-?\d{1,3}(" & Regex.Escape(cultura.NumberFormat.NumberGroupSeparator) & "\d{3})+$") Then
+                    Return Long.Parse(CStr(v), NumberStyles.AllowThousands Or NumberStyles.AllowLeadingSign, cultura)
+                End If
                 If Date.TryParseExact(CStr(v), cultura.DateTimeFormat.ShortDatePattern, cultura, DateTimeStyles.None, d) OrElse
                    (p.OleDbType = OleDbType.Date AndAlso Date.TryParse(CStr(v), cultura, DateTimeStyles.None, d)) Then Return Fecha(d)
             End If

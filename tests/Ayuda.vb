@@ -50,14 +50,16 @@ Friend Module Ayuda
 
     ''' <summary>
     ''' Ejecuta la acción y responde los cuadros de mensaje que abra con el botón de Respuesta (o el
-    ''' primero). Cuando se abre un formulario modal de tipo T, llama a AlAbrir con él y lo cierra.
+    ''' primero) y el diálogo de archivo con Archivo. Cuando se abre un formulario modal de tipo T,
+    ''' llama a AlAbrir con él y lo cierra.
     ''' Devuelve los textos de los mensajes.
     ''' </summary>
     ' Los mensajes los responde el Responder más interno.
     <ThreadStatic> Private Profundidad As Integer
 
     Function Responder(Accion As Action, Optional Respuesta As DialogResult = DialogResult.None,
-                       Optional AlAbrir As Action(Of Form) = Nothing, Optional Tipo As Type = Nothing) As List(Of String)
+                       Optional AlAbrir As Action(Of Form) = Nothing, Optional Tipo As Type = Nothing,
+                       Optional Archivo As String = Nothing) As List(Of String)
         Dim Textos As New List(Of String)
         Dim Vistos As New HashSet(Of Form)
         Dim Fallo As Exception = Nothing
@@ -73,6 +75,12 @@ Friend Module Ayuda
                         Dim Boton = Botones.FirstOrDefault(Function(b) b IsNot Nothing AndAlso b.DialogResult = Respuesta)
                         If Boton Is Nothing Then Boton = Botones(0)
                         Boton.PerformClick()
+                    ElseIf Archivo IsNot Nothing AndAlso F.GetType().Name = "DialogForm" AndAlso F.Visible AndAlso Vistos.Add(F) Then
+                        ' El diálogo de archivo: su nombre y Abrir.
+                        Dim Dialogo = F.GetType().GetField("owner", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(F)
+                        Dim Campo = Function(Nombre As String) GetType(FileDialog).GetField(Nombre, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(Dialogo)
+                        CType(Campo("fileNameComboBox"), ComboBox).Text = Archivo
+                        CType(Campo("openSaveButton"), Button).PerformClick()
                     ElseIf Tipo IsNot Nothing AndAlso Tipo.IsInstanceOfType(F) AndAlso F.Visible AndAlso F.Modal AndAlso Vistos.Add(F) Then
                         ' Fuera del Tick, para que el reloj siga respondiendo los modales que abra.
                         F.BeginInvoke(New MethodInvoker(Sub()
@@ -166,6 +174,11 @@ Friend Module Ayuda
             Return Filas.ToArray()
         End Using
     End Function
+
+    '''<summary>Doble clic en el control, como el usuario.</summary>
+    Sub DobleClicControl(Control As Control)
+        GetType(Control).GetMethod("OnDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Control, {EventArgs.Empty})
+    End Sub
 
     '''<summary>Doble clic en una celda, como el usuario.</summary>
     Sub DobleClic(Grilla As DataGridView, Fila As Integer)

@@ -71,3 +71,9 @@ INSERT INTO Compra (Tdoc, Tventa, Rutc, Rsocial, Folio, Fdoc, Exento, Neto, Iva,
     ('33', 'Del Giro', '55555555-5', 'Combustibles del Sur SA', 506, '2026-05-18', 0, 50000, 0, 9500, 12000, '35', 71500, 'No', 'No', 0, 0, ''),
     ('33', 'Del Giro', '44444444-4', 'Proveedor Dos Ltda.', 507, '2026-05-25', 0, 40000, 7600, 0, 0, '', 50000, 'No', 'No', 0, 0, ''),
     ('61', 'Del Giro', '33333333-3', 'Proveedor Uno SA', 22, '2026-05-27', 0, 100000, 19000, 0, 0, '', 119000, 'No', 'No', 0, 0, '1104101');
+
+-- Libro de inventario: el detalle de cada cuenta por mes.
+CREATE TABLE Inventario (Id INTEGER PRIMARY KEY, Fecha DATETIME, Cod TEXT, Cuenta TEXT, Rut TEXT, NumDoc TEXT, "Desc" TEXT,
+    Monto INT, Debito INT, Credito INT);
+INSERT INTO Inventario (Fecha, Cod, Cuenta, Rut, NumDoc, "Desc", Monto, Debito, Credito) VALUES
+    ('2026-12-01', '1201101', 'Muebles y Útiles', '', '', 'Escritorios y sillas', 830000, 830000, 0);
