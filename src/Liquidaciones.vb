@@ -118,4 +118,103 @@ Partial Public Class Liquidaciones
     End Sub
 
 
+    ' El mes de la liquidación como AAAAMM, el de Liquidaciones.Mes y RemuIndices.Mes.
+    Private Function AnoMes() As Integer
+        Return CInt(Vprincipal.TextBox9.Text) * 100 + CInt(ComboBox2.Text)
+    End Function
+
+    Private Sub Liquidaciones_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        Dim Ad As New OleDbDataAdapter("Select * From Trabajadores ORDER BY Nombre", New OleDbConnection("Provider=Microsoft.ACE.OLEDB.12.0;Data Source=" & Vprincipal.Strip2.Text))
+        Dim Trabajadores As New DataTable
+        Ad.Fill(Trabajadores)
+        ComboBox1.ValueMember = "Rut"
+        ComboBox1.DisplayMember = "Nombre"
+        ComboBox1.DataSource = Trabajadores
+        ComboBox2.SelectedIndex = If(Year(Today) = CInt(Vprincipal.TextBox9.Text), Month(Today), 1) - 1
+    End Sub
+
+    ''' <summary>
+    ''' Los datos del trabajador elegido y los índices del mes (UF y tope de la gratificación de
+    ''' Parametros3.accdb). Avisa si la liquidación del mes ya fue emitida.
+    ''' </summary>
+    Private Sub ComboBox1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboBox1.SelectedIndexChanged, ComboBox2.SelectedIndexChanged
+        Dim Trabajador As DataRowView = TryCast(ComboBox1.SelectedItem, DataRowView)
+        If Trabajador Is Nothing OrElse ComboBox2.SelectedIndex < 0 Then Exit Sub
+        Label10.Text = Trabajador("Sueldo")
+        TextBox4.Text = Trabajador("Jornada")
+        TextBox51.Text = Trabajador("Contrato")
+        TextBox52.Text = Trabajador("Salud")
+        TextBox38.Text = Trabajador("TipoPlan")
+        TextBox39.Text = Trabajador("Plan")
+        TextBox44.Text = Trabajador("TasaAfp")
+        Label36.Text = Trabajador("Colacion")
+        Label38.Text = Trabajador("Movilizacion")
+        TextBox24.Text = Format(CDbl(Label36.Text), "###,###")
+        TextBox25.Text = Format(CDbl(Label38.Text), "###,###")
+        Label86.Text = Trabajador("Anticipo")
+        Label87.Text = Trabajador("Gratificacion")
+        Label92.Text = Trabajador("Seguro")
+        Suma_Desc_Laborales()
+
+        Dim Indices As New DataTable
+        Dim Ad As New OleDbDataAdapter("Select * From RemuIndices Where Mes = ?", New OleDbConnection("Provider=Microsoft.ACE.OLEDB.12.0;Data Source = Parametros3.accdb"))
+        Ad.SelectCommand.Parameters.AddWithValue("@Mes", AnoMes())
+        Ad.Fill(Indices)
+        If Indices.Rows.Count = 0 Then
+            MessageBox.Show("No hay índices para el mes " & ComboBox2.Text & "-" & Vprincipal.TextBox9.Text, "Liquidaciones", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+            Label24.Text = 0
+            Label28.Text = 0
+        Else
+            Label24.Text = Indices.Rows(0)("Uf")
+            Label28.Text = Indices.Rows(0)("TopeGratificacion")
+        End If
+        If BuscarAnoMes(AnoMes()) Then
+            MessageBox.Show("La liquidación del mes " & ComboBox2.Text & "-" & Vprincipal.TextBox9.Text & " ya fue emitida", "Liquidaciones", MessageBoxButtons.OK, MessageBoxIcon.Information)
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Calcula la liquidación: el pago del período, la gratificación, las horas extra y de nuevo
+    ''' los totales, que por TextBox62 y TextBox59 llevan a la salud, la AFP y el líquido.
+    ''' </summary>
+    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
+        Calculos()
+        Gratifica()
+        Nueva_Hora_Extra()
+        Calculos()
+    End Sub
+
+    ' Graba la liquidación del mes si no fue emitida.
+    Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
+        If BuscarAnoMes(AnoMes()) Then
+            MessageBox.Show("La liquidación del mes " & ComboBox2.Text & "-" & Vprincipal.TextBox9.Text & " ya fue emitida", "Liquidaciones", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            Exit Sub
+        End If
+        Using Cn As New OleDbConnection("Provider=Microsoft.ACE.OLEDB.12.0;Data Source=" & Vprincipal.Strip2.Text),
+              Cmd As New OleDbCommand("INSERT INTO Liquidaciones (Mes, Rut, Imponible, Liquido) VALUES (@Mes, @Rut, @Imponible, @Liquido)", Cn)
+            Cmd.Parameters.AddWithValue("@Mes", AnoMes())
+            Cmd.Parameters.AddWithValue("@Rut", ComboBox1.SelectedValue)
+            Cmd.Parameters.AddWithValue("@Imponible", CInt(Label78.Text))
+            Cmd.Parameters.AddWithValue("@Liquido", CInt(Label70.Text))
+            Cn.Open()
+            Cmd.ExecuteNonQuery()
+        End Using
+        MessageBox.Show("Liquidación grabada", "Liquidaciones", MessageBoxButtons.OK, MessageBoxIcon.Information)
+    End Sub
+
+    ' El total imponible cambió: la salud y la AFP se calculan sobre él.
+    Private Sub TextBox62_TextChanged(sender As Object, e As EventArgs) Handles TextBox62.TextChanged
+        CalculaSalud()
+        CalculaAFP()
+    End Sub
+
+    ' Al pulsar un descuento se selecciona su valor para escribir encima.
+    Private Sub TextBox54_Click(sender As Object, e As EventArgs) Handles TextBox54.Click, TextBox57.Click
+        CType(sender, TextBox).SelectAll()
+    End Sub
+
+    Private Sub Liquidaciones_Closed(sender As Object, e As EventArgs) Handles MyBase.Closed
+        Me.Dispose()
+    End Sub
+
 End Class

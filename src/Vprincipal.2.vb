@@ -379,6 +379,18 @@ Partial Public Class Vprincipal
         If EmpresaAbierta() Then LibroInventario.ShowDialog()
     End Sub
 
+    Private Sub IngresoToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles IngresoToolStripMenuItem.Click
+        If EmpresaAbierta() Then Liquidaciones.ShowDialog()
+    End Sub
+
+    Private Sub SaludToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SaludToolStripMenuItem.Click
+        Salud.ShowDialog()
+    End Sub
+
+    Private Sub CCAFToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles CCAFToolStripMenuItem.Click
+        Ccaf.ShowDialog()
+    End Sub
+
     Private Delegate Sub setLabelTxtInvoker(ByVal text As String, ByVal lbl As System.Windows.Forms.Label)
 
 End Class

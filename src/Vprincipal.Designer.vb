@@ -571,7 +571,7 @@ Partial Class Vprincipal
         Me.RemuneracionesToolStripMenuItem.Name = "RemuneracionesToolStripMenuItem"
         Me.RemuneracionesToolStripMenuItem.Size = New System.Drawing.Size(138, 25)
         Me.RemuneracionesToolStripMenuItem.Text = "Remuneraciones"
-        Me.RemuneracionesToolStripMenuItem.Visible = False
+        Me.RemuneracionesToolStripMenuItem.Visible = True
         '
         'NóminasToolStripMenuItem
         '

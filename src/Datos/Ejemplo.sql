@@ -77,3 +77,13 @@ CREATE TABLE Inventario (Id INTEGER PRIMARY KEY, Fecha DATETIME, Cod TEXT, Cuent
     Monto INT, Debito INT, Credito INT);
 INSERT INTO Inventario (Fecha, Cod, Cuenta, Rut, NumDoc, "Desc", Monto, Debito, Credito) VALUES
     ('2026-12-01', '1201101', 'Muebles y Útiles', '', '', 'Escritorios y sillas', 830000, 830000, 0);
+
+-- Trabajadores y liquidaciones emitidas (Mes AAAAMM).
+CREATE TABLE Trabajadores (Rut TEXT PRIMARY KEY, Nombre TEXT, Sueldo INT, Jornada TEXT, Contrato TEXT, Salud TEXT, TipoPlan TEXT,
+    Plan REAL, TasaAfp REAL, Colacion INT, Movilizacion INT, Anticipo INT, Gratificacion TEXT, Seguro TEXT);
+INSERT INTO Trabajadores VALUES
+    ('12345678-5', 'Ana Pérez Soto', 640000, '45', 'Indefinido', 'Normal', 'Pesos', 0, 11.44, 40000, 30000, 50000, 'Si', 'Si'),
+    ('13579246-8', 'Benito Rojas Lara', 1500000, '45', 'Indefinido', 'Normal', 'Uf', 4.5, 11.44, 0, 0, 0, 'Si', 'Si'),
+    ('15975346-2', 'Carla Muñoz Vera', 500000, '45', 'Plazo Fijo', 'Normal', 'Pesos', 0, 11.44, 0, 0, 0, 'No', 'Si');
+CREATE TABLE Liquidaciones (Id INTEGER PRIMARY KEY, Mes INT, Rut TEXT, Imponible INT, Liquido INT);
+INSERT INTO Liquidaciones (Mes, Rut, Imponible, Liquido) VALUES (202604, '12345678-5', 862222, 718055);
