@@ -25,6 +25,7 @@ Partial Class Inicio
         Me.Label5 = New System.Windows.Forms.Label()
         Me.Label6 = New System.Windows.Forms.Label()
         Me.Button1 = New System.Windows.Forms.Button()
+        Me.Button2 = New System.Windows.Forms.Button()
         Me.SuspendLayout()
         '
         'Label3
@@ -61,6 +62,14 @@ Partial Class Inicio
         Me.Button1.TabIndex = 0
         Me.Button1.Text = "Ingresar"
         '
+        'Button2
+        '
+        Me.Button2.Location = New System.Drawing.Point(260, 96)
+        Me.Button2.Name = "Button2"
+        Me.Button2.Size = New System.Drawing.Size(100, 32)
+        Me.Button2.TabIndex = 1
+        Me.Button2.Text = "Olvidé la clave"
+        '
         'Inicio
         '
         Me.AcceptButton = Me.Button1
@@ -70,6 +79,7 @@ Partial Class Inicio
         Me.Controls.Add(Me.Label5)
         Me.Controls.Add(Me.Label6)
         Me.Controls.Add(Me.Button1)
+        Me.Controls.Add(Me.Button2)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedDialog
         Me.MaximizeBox = False
         Me.Name = "Inicio"
@@ -85,4 +95,5 @@ Partial Class Inicio
     Friend WithEvents Label5 As System.Windows.Forms.Label
     Friend WithEvents Label6 As System.Windows.Forms.Label
     Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents Button2 As System.Windows.Forms.Button
 End Class

@@ -12,4 +12,10 @@ Public Class Inicio
         Me.Close()
     End Sub
 
+    ' Recuperar los datos de acceso: Recorreo vuelve a Inicio al cerrarse.
+    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
+        Me.Hide()
+        Recorreo.Show()
+    End Sub
+
 End Class

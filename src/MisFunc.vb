@@ -86,4 +86,37 @@ Module MisFunc
         End Using
     End Function
 
+    ''' <summary>
+    ''' Descifra los datos registrados (CorreoReg). Sin la clave de cifrado, que el programa no
+    ''' tiene, no descifra: falla como falla un descifrado sin su clave.
+    ''' </summary>
+    Public wrapper As New Cifrado
+
+    ''' <summary>El correo registrado, cifrado como se guarda en My.Settings.</summary>
+    Public ReadOnly Property CorreoReg As String
+        Get
+            Return My.Settings.CorreoUsuario
+        End Get
+    End Property
+
+    ''' <summary>La clave registrada, cifrada como se guarda en My.Settings.</summary>
+    Public ReadOnly Property PassUsuario As String
+        Get
+            Return My.Settings.ClaveUsuario
+        End Get
+    End Property
+
+    ''' <summary>True si el equipo tiene una red disponible.</summary>
+    Public Function HayInternet() As Boolean
+        Return System.Net.NetworkInformation.NetworkInterface.GetIsNetworkAvailable()
+    End Function
+
 End Module
+
+Public Class Cifrado
+
+    Public Function DecryptData(ByVal Texto As String) As String
+        Throw New System.Security.Cryptography.CryptographicException("No se puede descifrar el dato registrado sin su clave.")
+    End Function
+
+End Class
