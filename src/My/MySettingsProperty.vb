@@ -21,10 +21,10 @@ Namespace My
 
     Partial Friend NotInheritable Class MySettings
 
-        ' Mono guarda vacío el valor de un ajuste que no se ha leído; se leen todos antes de guardar.
+        ' Mono guarda vacío el valor de un ajuste que no se ha asignado; se asignan todos antes de guardar.
         Private Sub MySettings_SettingsSaving(sender As Object, e As Global.System.ComponentModel.CancelEventArgs) Handles Me.SettingsSaving
             For Each Ajuste As Global.System.Configuration.SettingsProperty In Me.Properties
-                Dim Valor As Object = Me(Ajuste.Name)
+                Me(Ajuste.Name) = Me(Ajuste.Name)
             Next
         End Sub
     End Class
