@@ -43,13 +43,7 @@ Public Class IngresoCD
     ''' comprobante.
     ''' </summary>
     Private Sub SaldoCaja()
-        Dim Ad As New OleDbDataAdapter("SELECT SUM(Debe) AS Debe, SUM(Haber) AS Haber FROM CompDiario WHERE CodCuenta = ? AND FechaCD BETWEEN ? AND ?", Conexion())
-        Ad.SelectCommand.Parameters.AddWithValue("@Cod", "1101101")
-        Ad.SelectCommand.Parameters.Add("@Desde", OleDbType.Date).Value = DateSerial(CInt(Vprincipal.TextBox9.Text), 1, 1)
-        Ad.SelectCommand.Parameters.Add("@Hasta", OleDbType.Date).Value = DateTimePicker1.Value.Date
-        Dim Tabla As New DataTable
-        Ad.Fill(Tabla)
-        Dim Saldo As Integer = Val(Tabla.Rows(0)("Debe") & "") - Val(Tabla.Rows(0)("Haber") & "")
+        Dim Saldo As Integer = MisFunc.SaldoCaja(DateTimePicker1.Value.Date, 0)
         For Each Fila As DataGridViewRow In DataGridView1.Rows
             If Fila.Cells(4).Value = "1101101" Then Saldo += CInt(Fila.Cells(6).Value) - CInt(Fila.Cells(7).Value)
         Next

@@ -87,6 +87,22 @@ Module MisFunc
     End Function
 
     ''' <summary>
+    ''' Saldo grabado de Caja (1101101): Debe menos Haber del año de la empresa abierta hasta la
+    ''' fecha, sin el comprobante SinNumCD.
+    ''' </summary>
+    Public Function SaldoCaja(ByVal Hasta As Date, ByVal SinNumCD As Integer) As Integer
+        Dim Ad As New OleDbDataAdapter("SELECT SUM(Debe) AS Debe, SUM(Haber) AS Haber FROM CompDiario WHERE CodCuenta = ? AND NumCD <> ? AND FechaCD BETWEEN ? AND ?",
+            New OleDbConnection("Provider=Microsoft.ACE.OLEDB.12.0;Data Source=" & Vprincipal.Strip2.Text))
+        Ad.SelectCommand.Parameters.AddWithValue("@Cod", "1101101")
+        Ad.SelectCommand.Parameters.AddWithValue("@NumCD", SinNumCD)
+        Ad.SelectCommand.Parameters.Add("@Desde", OleDbType.Date).Value = DateSerial(CInt(Vprincipal.TextBox9.Text), 1, 1)
+        Ad.SelectCommand.Parameters.Add("@Hasta", OleDbType.Date).Value = Hasta
+        Dim Tabla As New DataTable
+        Ad.Fill(Tabla)
+        Return Val(Tabla.Rows(0)("Debe") & "") - Val(Tabla.Rows(0)("Haber") & "")
+    End Function
+
+    ''' <summary>
     ''' Descifra los datos registrados (CorreoReg). Sin la clave de cifrado, que el programa no
     ''' tiene, no descifra: falla como falla un descifrado sin su clave.
     ''' </summary>

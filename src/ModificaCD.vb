@@ -67,14 +67,7 @@ Public Class ModificaCD
         TextBox6.Text = FormatNumber(SumaDebe, 0)
         TextBox7.Text = FormatNumber(SumaHaber, 0)
 
-        Dim Ad As New OleDbDataAdapter("SELECT SUM(Debe) AS Debe, SUM(Haber) AS Haber FROM CompDiario WHERE CodCuenta = ? AND NumCD <> ? AND FechaCD BETWEEN ? AND ?", Conexion())
-        Ad.SelectCommand.Parameters.AddWithValue("@Cod", "1101101")
-        Ad.SelectCommand.Parameters.AddWithValue("@NumCD", CInt(Val(TextBox1.Text)))
-        Ad.SelectCommand.Parameters.Add("@Desde", OleDbType.Date).Value = DateSerial(CInt(TextBox4.Text), 1, 1)
-        Ad.SelectCommand.Parameters.Add("@Hasta", OleDbType.Date).Value = Fecha
-        Dim Tabla As New DataTable
-        Ad.Fill(Tabla)
-        Dim Saldo As Integer = Val(Tabla.Rows(0)("Debe") & "") - Val(Tabla.Rows(0)("Haber") & "")
+        Dim Saldo As Integer = MisFunc.SaldoCaja(Fecha, CInt(Val(TextBox1.Text)))
         For Each Fila As DataGridViewRow In DataGridView1.Rows
             If Fila.Cells(0).Value = "1101101" Then Saldo += CInt(Fila.Cells(5).Value) - CInt(Fila.Cells(6).Value)
         Next
