@@ -71,7 +71,7 @@ Public Class ComprasDelMes
     End Sub
 
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
-        VerComprasDelMes.ShowDialog()
+        Dialogo(VerComprasDelMes)
     End Sub
 
     Private Sub ComprasDelMes_Closed(sender As Object, e As EventArgs) Handles MyBase.Closed

@@ -55,7 +55,7 @@ Public Class ImportarValoresVenta
     End Sub
 
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
-        IngresoPorVentas.ShowDialog()
+        Dialogo(IngresoPorVentas)
     End Sub
 
     Private Sub ImportarValoresVenta_Closed(sender As Object, e As EventArgs) Handles MyBase.Closed

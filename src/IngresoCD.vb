@@ -172,7 +172,7 @@ Public Class IngresoCD
             Case "Compras del Mes"
                 ComprasDelMes.ShowDialog()
             Case "Nota de Crédito"
-                NotadeCredito.ShowDialog()
+                Dialogo(NotadeCredito)
             Case "Pago Clientes"
                 PagoClientes.ShowDialog()
             Case "Pago Proveedores"

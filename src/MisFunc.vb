@@ -136,3 +136,24 @@ Public Class Cifrado
     End Function
 
 End Class
+
+''' <summary>
+''' Formulario que abre un diálogo que lo cierra al contabilizar. Mono no cierra un formulario
+''' desactivado bajo un modal (Close no hace nada); .NET lo cierra cuando el modal vuelve. Por eso
+''' el formulario guarda el pedido de cierre y lo cumple al volver el diálogo.
+''' </summary>
+Public Class FormularioDueno
+    Inherits Form
+
+    Private Cerrar As Boolean
+
+    Friend Shadows Sub Close()
+        Cerrar = True
+        MyBase.Close()
+    End Sub
+
+    Friend Sub Dialogo(Formulario As Form)
+        Formulario.ShowDialog()
+        If Cerrar Then MyBase.Close()
+    End Sub
+End Class

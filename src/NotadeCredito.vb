@@ -88,7 +88,7 @@ Public Class NotadeCredito
     End Sub
 
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
-        VerACNcredito.ShowDialog()
+        Dialogo(VerACNcredito)
     End Sub
 
     Private Sub NotadeCredito_Closed(sender As Object, e As EventArgs) Handles MyBase.Closed

@@ -2,13 +2,14 @@ Imports DorroTro
 
 Public Class ContabilizarTests
 
-    ' IngresoCD en mayo, con el diálogo de ComboBox2 abierto.
-    Private Shared Sub EnMayo(Item As String, Tipo As Type, Trabajo As Action(Of Form))
+    ' IngresoCD en mayo, con el diálogo de ComboBox2 abierto. Cierra: el diálogo cierra IngresoCD.
+    Private Shared Sub EnMayo(Item As String, Tipo As Type, Trabajo As Action(Of Form), Optional Cierra As Boolean = False)
         ConFormulario(Of IngresoCD)(Function() Formularios.Vprincipal.IngresoCDToolStripMenuItem,
             Sub(F)
                 F.ComboBox1.SelectedIndex = 4
                 Responder(Sub() F.ComboBox2.SelectedItem = Item, Tipo:=Tipo, AlAbrir:=Trabajo)
                 Assert.Equal(0, F.ComboBox2.SelectedIndex)
+                Assert.Equal(Cierra, F.IsDisposed)
             End Sub)
     End Sub
 
@@ -41,6 +42,7 @@ Public Class ContabilizarTests
                                                   P.TextBox1.Text = "Ventas de mayo"
                                                   Assert.Equal({"C.Diario Nº: 12 Contabilizado"}, Responder(Sub() P.Button1.PerformClick()))
                                               End Sub)
+                           Assert.True(V.IsDisposed)
                        End Sub)
                    Assert.Equal({"1102101|357000|0", "2101303|0|57000", "4101101|0|300000"},
                                 Consulta("SELECT CodCuenta, Debe, Haber FROM CompDiario WHERE NumCD = 12 ORDER BY NumAS"))
@@ -95,6 +97,7 @@ Public Class ContabilizarTests
                                                   P.TextBox1.Text = "Compras de mayo"
                                                   Assert.Equal({"C.Diario Nº: 12 Contabilizado"}, Responder(Sub() P.Button2.PerformClick()))
                                               End Sub)
+                           Assert.True(C.IsDisposed)
                        End Sub)
                    ' El impuesto 28 (Imp28 = 1) tiene su línea; el 35 (Imp35 = 0) va con el IVA no
                    ' recuperable a Impuestos No recuperables.
@@ -124,8 +127,9 @@ Public Class ContabilizarTests
                End Sub)
     End Sub
 
-    ' Elige la nota por su fila (número y cuenta) y abre VerACNcredito.
-    Private Shared Sub Nota(Proveedor As Boolean, Folio As String, Trabajo As Action(Of VerACNcredito))
+    ' Elige la nota por su fila (número y cuenta) y abre VerACNcredito; al contabilizar se cierran
+    ' NotadeCredito e IngresoCD.
+    Private Shared Sub Nota(Proveedor As Boolean, Folio As String, Trabajo As Action(Of VerACNcredito), Optional Contabiliza As Boolean = True)
         EnMayo("Nota de Crédito", GetType(NotadeCredito),
             Sub(D)
                 Dim N = CType(D, NotadeCredito)
@@ -136,7 +140,8 @@ Public Class ContabilizarTests
                 N.Button1.PerformClick()
                 Assert.Equal(1, N.DataGridView1.RowCount)
                 Responder(Sub() N.Button2.PerformClick(), Tipo:=GetType(VerACNcredito), AlAbrir:=Sub(V) Trabajo(CType(V, VerACNcredito)))
-            End Sub)
+                Assert.Equal(Contabiliza, N.IsDisposed)
+            End Sub, Contabiliza)
     End Sub
 
     <Fact>
@@ -165,7 +170,7 @@ Public Class ContabilizarTests
                    Nota(False, "13", Sub(V)
                                          Assert.Equal({"53.800", "60.000"}, {V.TextBox3.Text, V.TextBox2.Text})
                                          Assert.False(V.Button2.Enabled)
-                                     End Sub)
+                                     End Sub, False)
                    Assert.Empty(Consulta("SELECT * FROM CompDiario WHERE NumCD = 12"))
                End Sub)
     End Sub
