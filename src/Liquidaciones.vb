@@ -140,6 +140,14 @@ Partial Public Class Liquidaciones
     Private Sub ComboBox1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboBox1.SelectedIndexChanged, ComboBox2.SelectedIndexChanged
         Dim Trabajador As DataRowView = TryCast(ComboBox1.SelectedItem, DataRowView)
         If Trabajador Is Nothing OrElse ComboBox2.SelectedIndex < 0 Then Exit Sub
+        If sender Is ComboBox1 Then
+            ' Otro trabajador: los días, horas extra, bonos y descuentos escritos eran del anterior.
+            NumericUpDown1.Value = 30
+            NumericUpDown2.Value = 0
+            For Each Caja In {TextBox13, TextBox14, TextBox15, TextBox20, TextBox48, TextBox49, TextBox50, TextBox57, TextBox54, TextBox55, TextBox56}
+                Caja.Text = 0
+            Next
+        End If
         Label10.Text = Trabajador("Sueldo")
         TextBox4.Text = Trabajador("Jornada")
         TextBox51.Text = Trabajador("Contrato")
@@ -175,21 +183,29 @@ Partial Public Class Liquidaciones
 
     ''' <summary>
     ''' Calcula la liquidación: el pago del período, la gratificación, las horas extra y de nuevo
-    ''' los totales, que por TextBox62 y TextBox59 llevan a la salud, la AFP y el líquido.
+    ''' los totales, la salud, la AFP y el líquido. Cada cálculo parte como en un formulario recién
+    ''' abierto: Gratifica no lee las horas extra de un cálculo anterior.
     ''' </summary>
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
+        Label82.Text = 0
+        Label83.Text = 0
         Calculos()
         Gratifica()
         Nueva_Hora_Extra()
         Calculos()
+        ' TextBox62 y TextBox59 no cambian si solo cambió la UF del mes.
+        CalculaSalud()
+        CalculaAFP()
+        Sueldo_Liquido()
     End Sub
 
-    ' Graba la liquidación del mes si no fue emitida.
+    ' Graba la liquidación del mes si no fue emitida, calculada para el trabajador y el mes elegidos.
     Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
         If BuscarAnoMes(AnoMes()) Then
             MessageBox.Show("La liquidación del mes " & ComboBox2.Text & "-" & Vprincipal.TextBox9.Text & " ya fue emitida", "Liquidaciones", MessageBoxButtons.OK, MessageBoxIcon.Information)
             Exit Sub
         End If
+        Button2_Click(Button2, EventArgs.Empty)
         Using Cn As New OleDbConnection("Provider=Microsoft.ACE.OLEDB.12.0;Data Source=" & Vprincipal.Strip2.Text),
               Cmd As New OleDbCommand("INSERT INTO Liquidaciones (Mes, Rut, Imponible, Liquido) VALUES (@Mes, @Rut, @Imponible, @Liquido)", Cn)
             Cmd.Parameters.AddWithValue("@Mes", AnoMes())

@@ -41,6 +41,37 @@ Public Class RemuneracionesTests
     End Sub
 
     <Fact>
+    Sub CalcularDeNuevoDaLoMismo()
+        EnHilo(Sub() Liquidar("12345678-5", 10,
+            Sub(L)
+                L.Button2.PerformClick()
+                Assert.Equal({"160.000", "62.222", "718.055"}, {L.TextBox16.Text, L.TextBox17.Text, L.TextBox46.Text})
+            End Sub))
+    End Sub
+
+    <Fact>
+    Sub OtroMesCambiaElPlanEnUf()
+        ' Junio: 4,5 UF a 39.700 = 178.650.
+        EnHilo(Sub() Liquidar("13579246-8", 0,
+            Sub(L)
+                L.ComboBox2.SelectedIndex = 5
+                L.Button2.PerformClick()
+                Assert.Equal({"178.650", "58.992", "178.650"}, {L.TextBox40.Text, L.TextBox41.Text, L.TextBox35.Text})
+            End Sub))
+    End Sub
+
+    <Fact>
+    Sub GrabarOtroTrabajadorGrabaSuLiquidacion()
+        ' Carla: 500.000 sin gratificación ni horas extra; salud 35.000 y AFP 57.200.
+        EnHilo(Sub() Liquidar("12345678-5", 10,
+            Sub(L)
+                L.ComboBox1.SelectedValue = "15975346-2"
+                Assert.Equal({"Liquidación grabada"}, Responder(Sub() L.Button3.PerformClick()))
+                Assert.Equal({"202605|15975346-2|500000|407800"}, Consulta("SELECT Mes, Rut, Imponible, Liquido FROM Liquidaciones WHERE Mes = 202605"))
+            End Sub))
+    End Sub
+
+    <Fact>
     Sub ContratoAPlazoFijoSinSeguroDeCesantia()
         EnHilo(Sub() Liquidar("15975346-2", 0,
             Sub(L)
