@@ -193,9 +193,8 @@ Partial Public Class Liquidaciones
         Gratifica()
         Nueva_Hora_Extra()
         Calculos()
-        ' TextBox62 y TextBox59 no cambian si solo cambió la UF del mes.
+        ' TextBox62 y TextBox59 no cambian si solo cambió la UF del mes; la AFP ya la dejó Calculos.
         CalculaSalud()
-        CalculaAFP()
         Sueldo_Liquido()
     End Sub
 
