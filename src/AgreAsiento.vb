@@ -473,9 +473,9 @@ Public Class AgreAsiento
 
         Bs.MoveFirst()
 
-        ' Takes Cm from the first row matching the selected code, so the code must exist in
-        ' PCuenta for Bs.Current to have a row.
-        Label7.Text = Bs.Current("Cm")
+        ' Takes Cm from the first row matching the selected code; with no selection or a code
+        ' missing from PCuenta there is no row, and the account counts as without Cm.
+        Label7.Text = If(Bs.Current Is Nothing, "0", Bs.Current("Cm"))
         If Label7.Text = "1" Then
             Label4.Text = "Cm/" & ListBox2.SelectedValue & " - " & ListBox2.Text
         Else
@@ -570,6 +570,8 @@ Public Class AgreAsiento
         Traspaso.Cells(4).Value = TextBox1.Text
         Traspaso.Cells(5).Value = FormatNumber(TextBox4.Text, 0)
         Traspaso.Cells(6).Value = FormatNumber(TextBox5.Text, 0)
+        ' The Si/No column follows the account now on the row, as Button2_Click sets it.
+        Traspaso.Cells(7).Value = If(Label7.Text = "1", "Si", "No")
 
         ' Applies the new amounts to the balance that Load already reduced by the row's old
         ' amounts. Together the two steps replace the old effect rather than adding to it.

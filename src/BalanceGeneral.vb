@@ -369,9 +369,9 @@ Public Class BalanceGeneral
             Renglon = Renglon + 13
             paso = paso + 1
             Fila = Fila + 1
-            ' A new page starts after every 60 rows, but only when the grid has more than 60 rows.
-            ' With exactly 60 rows, everything fits on one page.
-            If paso = 60 And DataGridView1.Rows.Count > 60 Then
+            ' A new page starts after every 60 rows, but only when rows remain. With exactly 60
+            ' rows, everything fits on one page.
+            If paso = 60 And DataGridView1.Rows.Count > 60 And Fila <= x Then
                 e.Graphics.DrawLine(myPen, 39, Renglon + 5, 811, Renglon + 5)
                 Renglon = 210
                 e.HasMorePages = True
@@ -434,10 +434,9 @@ Public Class BalanceGeneral
                         ' Blank cells in spacer and result rows are copied as empty text instead
                         ' of 0.
                         If DataGridView1.Rows(i).Cells(u).Value <> "" Then
-                            ' CInt throws on amounts above the Integer range, and the Catch below
-                            ' reports that as an export error. Row i + 2 leaves sheet row 1 for
-                            ' the headers.
-                            oHoja.Cells(i + 2, u + 1) = CInt(DataGridView1.Rows(i).Cells(u).Value)
+                            ' CLng, as the sums are Long. Row i + 2 leaves sheet row 1 for the
+                            ' headers.
+                            oHoja.Cells(i + 2, u + 1) = CLng(DataGridView1.Rows(i).Cells(u).Value)
                         Else
                             oHoja.Cells(i + 2, u + 1) = DataGridView1.Rows(i).Cells(u).Value
                         End If

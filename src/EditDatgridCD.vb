@@ -161,8 +161,10 @@ Public Class EditDatgridCD
         DateTimePicker1.MinDate = New Date(CInt(Vprincipal.TextBox9.Text), CInt(IngresoCD.ComboBox1.Text), 1)
         DateTimePicker1.MaxDate = New Date(Maxdate.Year, Maxdate.Month, Maxdate.Day)
 
-        ' This value has to fall inside the chosen month, or setting it throws.
-        DateTimePicker1.Value = IngresoCD.DateTimePicker1.Value
+        ' The row's own date, which saving writes back. It has to fall inside the chosen month, or
+        ' setting it throws, so a row of another month takes the voucher's date.
+        Dim Fecha As Date = CDate(row.Cells(2).Value)
+        DateTimePicker1.Value = If(Fecha >= DateTimePicker1.MinDate And Fecha <= DateTimePicker1.MaxDate, Fecha, IngresoCD.DateTimePicker1.Value)
 
     End Sub
 

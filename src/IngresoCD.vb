@@ -127,12 +127,15 @@ Public Class IngresoCD
         Dim Cn As OleDbConnection = Conexion()
         Try
             Cn.Open()
+            ' Las líneas se graban juntas: cerrar sin confirmar no deja ninguna.
+            Dim Transaccion As OleDbTransaction = Cn.BeginTransaction()
             For Each Fila As DataGridViewRow In DataGridView1.Rows
                 Using comand As New OleDbCommand()
                     With comand
                         .CommandText = "INSERT INTO CompDiario(NumCD,NumAS,FechaCD,Glosa,CodCuenta,DesCuenta,Debe,Haber,Apertura,Cm,Origen) VALUES (@NumCD, @NumAS, @FechaCD, @Glosa, @CodCuenta, @DesCuenta, @Debe, @Haber, @Apertura, @Cm, @Origen)"
                         .CommandType = CommandType.Text
                         .Connection = Cn
+                        .Transaction = Transaccion
                         .Parameters.AddWithValue("@NumCD", OleDbType.Integer).Value = CInt(Fila.Cells("Column1").Value)
                         .Parameters.AddWithValue("@NumAS", OleDbType.Integer).Value = CInt(Fila.Cells("Column2").Value)
                         .Parameters.AddWithValue("@FechaCD", OleDbType.Date).Value = Fila.Cells("Column3").Value
@@ -148,6 +151,7 @@ Public Class IngresoCD
                     comand.ExecuteNonQuery()
                 End Using
             Next
+            Transaccion.Commit()
             Cn.Close()
             MessageBox.Show("C.Diario Nº: " & Label3.Text & " Contabilizado", "DorroTro", MessageBoxButtons.OK, MessageBoxIcon.Information)
             Numerar()

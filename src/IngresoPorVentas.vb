@@ -140,18 +140,20 @@ Public Class IngresoPorVentas
         Connection8 = New OleDbConnection("Provider=Microsoft.ACE.OLEDB.12.0;Data Source=" & Vprincipal.Strip2.Text)
         Try
             Connection8.Open()
+            ' El asiento y las facturas se graban juntos: si algo falla, cerrar la conexión sin
+            ' confirmar no deja nada grabado.
+            Dim Transaccion As OleDbTransaction = Connection8.BeginTransaction()
             Label1.Text = "Guardando Asiento Contable......"
             ProgressBar1.Maximum = DataGridView1.Rows.Count
             Dim Final2, Final3 As Integer
             Final2 = 0
-            ' Each INSERT runs on its own, with no transaction. Lines written before an exception
-            ' stay in CompDiario.
             For i = 0 To DataGridView1.Rows.Count - 1
                 Using comand As OleDbCommand = New OleDbCommand()
                     With comand
                         .CommandText = "INSERT INTO CompDiario(NumCD,NumAS,FechaCD,Glosa,CodCuenta,DesCuenta,Debe,Haber,Apertura,Cm,Origen) VALUES (@NumCD, @NumAS, @FechaCD, @Glosa, @CodCuenta, @DesCuenta, @Debe, @Haber, @Apertura, @Cm, @Origen)"
                         .CommandType = CommandType.Text
                         .Connection = Connection8
+                        .Transaction = Transaccion
 
                         ' OLE DB binds parameters by position, not by name. The order of these Add
                         ' calls must match the VALUES list.
@@ -176,12 +178,8 @@ Public Class IngresoPorVentas
                 ' stored on each posted invoice.
                 Final2 = DataGridView1.Rows(i).Cells("Column1").Value
             Next
-            Connection8.Close()
             ' Disabled right after saving so another click cannot insert the same entry twice.
             Button1.Enabled = False
-
-            Dim Connection9 As OleDbConnection
-            Connection9 = New OleDbConnection("Provider=Microsoft.ACE.OLEDB.12.0;Data Source=" & Vprincipal.Strip2.Text)
 
             Label1.Text = "Actualizando Facturas......"
             ProgressBar1.Maximum = ImportarValoresVenta.DataGridView1.Rows.Count
@@ -191,8 +189,6 @@ Public Class IngresoPorVentas
                 ' Only the hidden rows of the import grid are marked as posted. Cell 11 is the
                 ' invoice Id and cell 12 the assigned account.
                 If Not row.Visible Then
-                    Connection9.Open()
-
                     'Creamos la instruccion o comando a la base de datos
                     Using comando8 As OleDbCommand = New OleDbCommand()
                         'used the with statement to fill the parameters
@@ -207,17 +203,19 @@ Public Class IngresoPorVentas
                             .Parameters.AddWithValue("@Id", row.Cells(11).Value)
 
                             .CommandType = CommandType.Text
-                            .Connection = Connection9
+                            .Connection = Connection8
+                            .Transaction = Transaccion
                         End With
                         'Ejecutamos la sentencia
                         comando8.ExecuteNonQuery()
                     End Using
-                    Connection9.Close()
                 End If
                 ' Counts every row, hidden or not, so the bar reaches Maximum.
                 Final3 = Final3 + 1
                 ProgressBar1.Value = Final3
             Next
+            Transaccion.Commit()
+            Connection8.Close()
 
             Dim Mensaje8 As String = "C.Diario Nº: " & Label3.Text & " Contabilizado"
             Dim Titulo8 As String = "DorroTro"
@@ -261,8 +259,8 @@ Public Class IngresoPorVentas
             MessageBox.Show(ex.Message, "Advertencia", MessageBoxButtons.OK, MessageBoxIcon.Stop)
         Finally
             Me.Cursor = Cursors.Default
-            ' On success Connection8 was already closed after the inserts. This only closes it
-            ' when an exception left it open.
+            ' On success Connection8 was already closed after the commit. This only closes it,
+            ' undoing what was not committed, when an exception left it open.
             If Connection8.State = ConnectionState.Open = True Then
                 Connection8.Close()
                 Connection8.Dispose()

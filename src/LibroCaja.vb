@@ -359,7 +359,7 @@ Public Class LibroCaja
             Fila += 1
             ' A page holds 60 rows. When it is full the method returns with HasMorePages set, and
             ' Fila, Hoja and Paso carry over to the next call.
-            If Paso = 60 And DataGridView1.Rows.Count > 60 Then
+            If Paso = 60 And DataGridView1.Rows.Count > 60 And Fila <= TotalReg Then
                 e.Graphics.DrawLine(LPen, 45, Alinear + 5, 805, Alinear + 5)
                 Alinear = 210
                 e.HasMorePages = True
@@ -416,7 +416,7 @@ Public Class LibroCaja
                     ' text. Empty summary cells are copied as they are.
                     If J = 5 Or J = 6 Or J = 7 Or J = 8 Then
                         If Me.DataGridView1.Rows(I).Cells(J).Value <> "" Then
-                            ApHoja.Cells(I + 2, J + 1) = CInt(Me.DataGridView1.Rows(I).Cells(J).Value)
+                            ApHoja.Cells(I + 2, J + 1) = CLng(Me.DataGridView1.Rows(I).Cells(J).Value)
                         Else
                             ApHoja.Cells(I + 2, J + 1) = Me.DataGridView1.Rows(I).Cells(J).Value
                         End If

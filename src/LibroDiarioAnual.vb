@@ -113,9 +113,7 @@ Public Class LibroDiarioAnual
                 Dim row0 As New DataGridViewRow
                 row0.CreateCells(DataGridView1)
 
-                ' This is an Integer, so a yearly total above 2,147,483,647 throws an
-                ' OverflowException.
-                Dim Total1 As Integer = 0
+                Dim Total1 As Long = 0
                 For x As Integer = 1 To 12
                     'CONSULTA POR DISTINTOS SUB
                     Dim TablaCD1 As New OleDbDataAdapter("Select * FROM CompDiario WHERE CodCuenta = ? and MONTH(FechaCD)='" & x & "' ORDER BY FechaCD ASC;", MiConexion)
@@ -128,7 +126,7 @@ Public Class LibroDiarioAnual
 
                     '2 VALIDAMOS QUE EL TABLA ESTE CON REGISTROS O VACIA
                     If Not FilasC1 = 0 Then
-                        Dim TotalMes As Integer = 0
+                        Dim TotalMes As Long = 0
                         For Each row1 As DataRow In DataCD.Tables("OtraTabla").Rows
                             'AÑADIMOS EL VALOR DEL CODIGO DEVIDO AL ROW0
                             row0.Cells(0).Value = row("CodCuenta") + " " + row("DesCuenta")
@@ -154,6 +152,7 @@ Public Class LibroDiarioAnual
                 row0.Cells(13).Value = FormatNumber(Total1, 0)
                 row0.Cells(13).Style.Font = New Font(DataGridView1.Font, FontStyle.Bold)
                 DataGridView1.Rows.Add(row0)
+                ProgressBar1.Value += 1
 
             Next
             ' This closes the last group, which no later code change triggers.

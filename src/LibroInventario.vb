@@ -74,19 +74,24 @@ Public Class LibroInventario
     Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
         Dim Cuenta As DataGridViewRow = DataGridView1.CurrentRow
         If Cuenta Is Nothing OrElse Trim(TextBox2.Text) = "" OrElse Val(TextBox3.Text) = 0 Then Exit Sub
-        Using Cn As OleDbConnection = Conexion(), Cmd As New OleDbCommand("INSERT INTO Inventario([Fecha],[Cod],[Cuenta],[Rut],[NumDoc],[Desc],[Monto],[Debito],[Credito]) VALUES (@Fecha,@Cod,@Cuenta,@Rut,@NumDoc,@Desc,@Monto,@Debito,@Credito)", Cn)
-            Cmd.Parameters.Add("@Fecha", OleDbType.Date).Value = Periodo()
-            Cmd.Parameters.AddWithValue("@Cod", Cuenta.Cells(1).Value)
-            Cmd.Parameters.AddWithValue("@Cuenta", Cuenta.Cells(2).Value)
-            Cmd.Parameters.AddWithValue("@Rut", "")
-            Cmd.Parameters.AddWithValue("@NumDoc", "")
-            Cmd.Parameters.AddWithValue("@Desc", TextBox2.Text)
-            Cmd.Parameters.AddWithValue("@Monto", CInt(TextBox3.Text))
-            Cmd.Parameters.AddWithValue("@Debito", CInt(Cuenta.Cells(5).Value))
-            Cmd.Parameters.AddWithValue("@Credito", CInt(Cuenta.Cells(6).Value))
-            Cn.Open()
-            Cmd.ExecuteNonQuery()
-        End Using
+        Try
+            Using Cn As OleDbConnection = Conexion(), Cmd As New OleDbCommand("INSERT INTO Inventario([Fecha],[Cod],[Cuenta],[Rut],[NumDoc],[Desc],[Monto],[Debito],[Credito]) VALUES (@Fecha,@Cod,@Cuenta,@Rut,@NumDoc,@Desc,@Monto,@Debito,@Credito)", Cn)
+                Cmd.Parameters.Add("@Fecha", OleDbType.Date).Value = Periodo()
+                Cmd.Parameters.AddWithValue("@Cod", Cuenta.Cells(1).Value)
+                Cmd.Parameters.AddWithValue("@Cuenta", Cuenta.Cells(2).Value)
+                Cmd.Parameters.AddWithValue("@Rut", "")
+                Cmd.Parameters.AddWithValue("@NumDoc", "")
+                Cmd.Parameters.AddWithValue("@Desc", TextBox2.Text)
+                Cmd.Parameters.AddWithValue("@Monto", CInt(TextBox3.Text))
+                Cmd.Parameters.AddWithValue("@Debito", CInt(Cuenta.Cells(5).Value))
+                Cmd.Parameters.AddWithValue("@Credito", CInt(Cuenta.Cells(6).Value))
+                Cn.Open()
+                Cmd.ExecuteNonQuery()
+            End Using
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "Advertencia", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Exit Sub
+        End Try
         TextBox2.Text = ""
         TextBox3.Text = ""
         Rellenar2()

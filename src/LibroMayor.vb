@@ -248,6 +248,7 @@ Public Class LibroMayor
             Cursor = Cursors.Default
         Catch ex As Exception
             Cursor = Cursors.Default
+            If conexion1.State = ConnectionState.Open Then conexion1.Close()
             MsgBox(ex.Message)
         End Try
     End Sub
@@ -318,9 +319,9 @@ Public Class LibroMayor
             YPos += 13 'Incrementa la Varible de Alto para separar las líneas en la Impresión.
             paso += 1 'Incrementa el Paso para verificar cuando se cumplen la cantidad de líneas por pagina.
             Fila += 1 'Incrementa la fila para controlar el recorrido en el grid.
-            ' After 60 rows the page ends and the event asks for another; when the grid has 60
-            ' rows or fewer there is never a break.
-            If paso = 60 And DataGridView1.Rows.Count > 60 Then
+            ' After 60 rows the page ends and the event asks for another if rows remain; when the
+            ' grid has 60 rows or fewer there is never a break.
+            If paso = 60 And DataGridView1.Rows.Count > 60 And Fila <= linea1 Then
                 e.Graphics.DrawLine(lapizRecDelgado, 45, YPos + 5, 805, YPos + 5)
                 YPos = 210
                 e.HasMorePages = True
@@ -375,7 +376,7 @@ Public Class LibroMayor
                         ' Blank separator and total-label cells are empty strings, which CInt
                         ' cannot convert, so they are written as they are.
                         If DataGridView1.Rows(f).Cells(C).Value <> "" Then
-                            oSheet.Cells(f + 2, C + 1) = CInt(DataGridView1.Rows(f).Cells(C).Value)
+                            oSheet.Cells(f + 2, C + 1) = CLng(DataGridView1.Rows(f).Cells(C).Value)
                         Else
                             oSheet.Cells(f + 2, C + 1) = DataGridView1.Rows(f).Cells(C).Value
                         End If

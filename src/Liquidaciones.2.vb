@@ -202,8 +202,8 @@ Partial Public Class Liquidaciones
             TextBox9.Text = 0
             TextBox5.Text = 0
             TextBox6.Text = 0
-            Label82.Text = 0
-            TextBox16.Text = 0
+            Label83.Text = 0
+            TextBox17.Text = 0
         End If
     End Sub
 

@@ -92,7 +92,10 @@ Public Class ModificaCD
         Dim Cn As OleDbConnection = Conexion()
         Try
             Cn.Open()
-            Dim Borrar As New OleDbCommand("DELETE FROM CompDiario WHERE NumCD = ?", Cn)
+            ' Se borra y se vuelve a escribir junto: cerrar sin confirmar deja el comprobante como
+            ' estaba.
+            Dim Transaccion As OleDbTransaction = Cn.BeginTransaction()
+            Dim Borrar As New OleDbCommand("DELETE FROM CompDiario WHERE NumCD = ?", Cn) With {.Transaction = Transaccion}
             Borrar.Parameters.AddWithValue("@NumCD", CInt(Val(TextBox1.Text)))
             Borrar.ExecuteNonQuery()
             For Each Fila As DataGridViewRow In DataGridView1.Rows
@@ -101,6 +104,7 @@ Public Class ModificaCD
                         .CommandText = "INSERT INTO CompDiario(NumCD,NumAS,FechaCD,Glosa,CodCuenta,DesCuenta,Debe,Haber,Apertura,Cm,Origen) VALUES (@NumCD, @NumAS, @FechaCD, @Glosa, @CodCuenta, @DesCuenta, @Debe, @Haber, @Apertura, @Cm, @Origen)"
                         .CommandType = CommandType.Text
                         .Connection = Cn
+                        .Transaction = Transaccion
                         .Parameters.AddWithValue("@NumCD", OleDbType.Integer).Value = CInt(Val(TextBox1.Text))
                         .Parameters.AddWithValue("@NumAS", OleDbType.Integer).Value = CInt(Fila.Cells("Column4").Value)
                         .Parameters.AddWithValue("@FechaCD", OleDbType.Date).Value = Fila.Cells("Column3").Value
@@ -116,6 +120,7 @@ Public Class ModificaCD
                     comand.ExecuteNonQuery()
                 End Using
             Next
+            Transaccion.Commit()
             Cn.Close()
             MessageBox.Show("C.Diario Nº: " & TextBox1.Text & " Modificado", "DorroTro", MessageBoxButtons.OK, MessageBoxIcon.Information)
             Button4.Enabled = False

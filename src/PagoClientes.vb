@@ -121,6 +121,9 @@ Public Class PagoClientes
 
             Try
                 cnn.Open()
+                ' El asiento y las facturas se graban juntos: si algo falla, cerrar la conexión
+                ' sin confirmar no deja nada grabado.
+                Dim Transaccion As OleDb.OleDbTransaction = cnn.BeginTransaction()
 
                 Using command As New OleDb.OleDbCommand
 
@@ -130,6 +133,7 @@ Public Class PagoClientes
 
                         .CommandType = CommandType.Text
                         .Connection = cnn
+                        .Transaction = Transaccion
                         ' OLE DB ignores parameter names and binds by position, so these Add calls
                         ' must stay in the same order as the columns in the VALUES list.
                         .Parameters.AddWithValue("@NumCD", OleDb.OleDbType.Integer).Value = CInt(Label13.Text)
@@ -145,8 +149,6 @@ Public Class PagoClientes
                         .Parameters.AddWithValue("@Origen", OleDb.OleDbType.VarChar).Value = "PagoClientes"
 
                     End With
-                    ' Each insert and each invoice update runs on its own with no transaction, so
-                    ' a failure after this point leaves the rows already written in place.
                     command.ExecuteNonQuery()
                 End Using
 
@@ -158,6 +160,7 @@ Public Class PagoClientes
 
                         .CommandType = CommandType.Text
                         .Connection = cnn
+                        .Transaction = Transaccion
                         .Parameters.AddWithValue("@NumCD", OleDb.OleDbType.Integer).Value = CInt(Label13.Text)
                         .Parameters.AddWithValue("@NumAS", OleDb.OleDbType.Integer).Value = 2
                         .Parameters.AddWithValue("@FechaCD", OleDb.OleDbType.Date).Value = DateTimePicker1.Value.ToShortDateString
@@ -177,9 +180,6 @@ Public Class PagoClientes
                     command1.ExecuteNonQuery()
                 End Using
 
-                cnn.Close()
-
-                Dim cnn1 As New OleDb.OleDbConnection("Provider=Microsoft.ACE.OLEDB.12.0;Data Source=" & Vprincipal.Strip2.Text)
                 Label12.Text = "Actualizando Facturas......"
                 Label12.Refresh()
                 ' Label10 holds the count of ticked rows from the last recompute, so co reaches
@@ -188,7 +188,6 @@ Public Class PagoClientes
                 ProgressBar1.Value = 0
                 Dim co As Integer = 0
 
-                cnn1.Open()
                 For Each dgv As DataGridViewRow In DataGridView1.Rows
                     ' Only ticked rows are marked paid. Each one is stamped with the same entry
                     ' number that was used for both journal lines.
@@ -204,7 +203,8 @@ Public Class PagoClientes
                                 .Parameters.AddWithValue("@Id", dgv.Cells(8).Value)
 
                                 .CommandType = CommandType.Text
-                                .Connection = cnn1
+                                .Connection = cnn
+                                .Transaction = Transaccion
                             End With
                             command1.ExecuteNonQuery()
                         End Using
@@ -213,7 +213,8 @@ Public Class PagoClientes
                     End If
                 Next
 
-                cnn1.Close()
+                Transaccion.Commit()
+                cnn.Close()
 
                 Dim msg2 As String
                 msg2 = "C.Diario Nº: " & Label13.Text & " Contabilizado"
@@ -346,13 +347,14 @@ Public Class PagoClientes
     Private Sub DataGridView1_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles DataGridView1.CellClick
         Dim row As DataGridViewRow = DataGridView1.CurrentRow
 
-        If DataGridView1.CurrentRow Is Nothing Then
+        If DataGridView1.CurrentRow Is Nothing OrElse e.RowIndex < 0 Then
         Else
             If row.Cells(0).Value = True Then
                 row.Cells(0).Value = False
                 ' Unticking any row resets the select-all flag, so the next press of Button2 ticks
-                ' everything again.
+                ' everything again, as its caption then says.
                 Label15.Text = 0
+                Button2.Text = "🗹 Todo"
             Else
                 row.Cells(0).Value = True
             End If

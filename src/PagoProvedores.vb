@@ -246,13 +246,14 @@ SALIR:
         row1 = Me.DataGridView1.CurrentRow
 
 
-        If DataGridView1.CurrentRow Is Nothing Then
+        If DataGridView1.CurrentRow Is Nothing OrElse e.RowIndex < 0 Then
 
         Else
             ' sacar el check
             If row1.Cells(0).Value = True Then
                 row1.Cells(0).Value = False
                 Label15.Text = 0
+                Button2.Text = "🗹 Todo"
             Else
                 row1.Cells(0).Value = True
 
@@ -447,6 +448,9 @@ SALIR:
             Dim Cnn As New OleDbConnection(Dato)
             Try
                 Cnn.Open()
+                ' El asiento y las facturas se graban juntos: si algo falla, cerrar la conexión
+                ' sin confirmar no deja nada grabado.
+                Dim Transaccion As OleDbTransaction = Cnn.BeginTransaction()
 
 
                 Using com = New OleDbCommand()
@@ -456,6 +460,7 @@ SALIR:
                         .CommandText = "INSERT INTO CompDiario(NumCD,NumAS,FechaCD,Glosa,CodCuenta,DesCuenta,Debe,Haber,Apertura,Cm,Origen) VALUES (@NumCD, @NumAS, @FechaCD, @Glosa, @CodCuenta, @DesCuenta, @Debe, @Haber, @Apertura, @Cm, @Origen)"
                         .CommandType = CommandType.Text
                         .Connection = Cnn
+                        .Transaction = Transaccion
 
 
                         ' The type passed to AddWithValue only becomes the initial value, and
@@ -482,6 +487,7 @@ SALIR:
                         .CommandText = "INSERT INTO CompDiario(NumCD,NumAS,FechaCD,Glosa,CodCuenta,DesCuenta,Debe,Haber,Apertura,Cm,Origen) VALUES (@NumCD, @NumAS, @FechaCD, @Glosa, @CodCuenta, @DesCuenta, @Debe, @Haber, @Apertura, @Cm, @Origen)"
                         .CommandType = CommandType.Text
                         .Connection = Cnn
+                        .Transaction = Transaccion
 
 
                         .Parameters.AddWithValue("@NumCD", OleDbType.Integer).Value = CInt(Label13.Text)
@@ -500,13 +506,7 @@ SALIR:
                     com1.ExecuteNonQuery()
                 End Using
 
-                Cnn.Close()
 
-
-                Dim DOC As String
-
-                DOC = "Provider=Microsoft.ACE.OLEDB.12.0;Data Source=" & Vprincipal.Strip2.Text
-                Dim Cnn7 As New OleDbConnection(DOC)
 
                 Label12.Text = "Actualizando Facturas......"
                 Label10.Text = DataGridView1.Rows.Count()
@@ -516,7 +516,6 @@ SALIR:
                 ProgressBar1.Value = 0
                 Dim Contador_ As Integer = 0
 
-                Cnn7.Open()
 
                 For Each row As DataGridViewRow In DataGridView1.Rows
                     If row.Cells(0).Value = True Then
@@ -532,7 +531,8 @@ SALIR:
                                 .CommandText = "UPDATE Compra Set Pagado = 'Si' , AsContableF = @AsContableF WHERE Tdoc = @Tdoc AND Rutc = @Rutc AND Folio = @Folio"
 
                                 .CommandType = CommandType.Text
-                                .Connection = Cnn7
+                                .Connection = Cnn
+                                .Transaction = Transaccion
 
                                 .Parameters.AddWithValue("@AsContableF", CInt(Label13.Text))
                                 .Parameters.AddWithValue("@Tdoc", Convert.ToString(row.Cells(1).Value))
@@ -553,7 +553,8 @@ SALIR:
                 Next
 
 
-                Cnn7.Close()
+                Transaccion.Commit()
+                Cnn.Close()
 
                 '' Fin actualizar
 

@@ -51,12 +51,14 @@ Public Class Recorreo
                     Dim strippedtext As String = Regex.Replace(cuerpo, "<(.|\n)*?>", String.Empty)
                     Dim textview As AlternateView = AlternateView.CreateAlternateViewFromString(strippedtext, Nothing, Net.Mime.MediaTypeNames.Text.Plain)
                     Dim htmlView As AlternateView = AlternateView.CreateAlternateViewFromString(cuerpo, Nothing, Net.Mime.MediaTypeNames.Text.Html)
+                    correos.AlternateViews.Clear()
                     correos.AlternateViews.Add(textview)
                     correos.AlternateViews.Add(htmlView)
 
                     envios.UseDefaultCredentials = True
 
-                    envios.Credentials = New NetworkCredential("soporte@accounting.example", "SMTP_PASSWORD")
+                    ' La clave de la cuenta de envío es un ajuste de la instalación, no del programa.
+                    envios.Credentials = New NetworkCredential("soporte@accounting.example", My.Settings.ClaveCorreo)
                     envios.Host = "mail.accounting.example"
                     envios.Port = 587
                     envios.EnableSsl = True

@@ -116,7 +116,7 @@ Public Class VerACNcredito
                 DataGridView1.Rows.Add(Label3.Text, 2, DateTimePicker1.Value.ToShortDateString, TextBox1.Text, "2101303", "Iva Débito Fiscal", FormatNumber(CInt(NotadeCredito.Label19.Text), 0), FormatNumber(0, 0), "No")
             End If
             If CInt(NotadeCredito.Label21.Text) > 0 Then
-                DataGridView1.Rows.Add(Label3.Text, 3, DateTimePicker1.Value.ToShortDateString, TextBox1.Text, "3202105", "Impuestos No recuperables", FormatNumber(0, 0), FormatNumber(CInt(NotadeCredito.Label21.Text), 0), "No")
+                DataGridView1.Rows.Add(Label3.Text, 3, DateTimePicker1.Value.ToShortDateString, TextBox1.Text, "3202105", "Impuestos No recuperables", FormatNumber(CInt(NotadeCredito.Label21.Text), 0), FormatNumber(0, 0), "No")
             End If
             For Each row As DataGridViewRow In NotadeCredito.DataGridView4.Rows
                 _Asiento = _Asiento + 1
@@ -176,11 +176,12 @@ Public Class VerACNcredito
         Dim cnn As OleDbConnection = New OleDbConnection("Provider=Microsoft.ACE.OLEDB.12.0;Data Source=" & Vprincipal.Strip2.Text)
         Try
             cnn.Open()
+            ' El asiento y las notas se graban juntos: si algo falla, cerrar la conexión sin
+            ' confirmar no deja nada grabado.
+            Dim Transaccion As OleDbTransaction = cnn.BeginTransaction()
             Label1.Text = "Guardando Asiento Contable......"
             ProgressBar1.Maximum = DataGridView1.Rows.Count
             Dim _NumComp As Integer = 0
-            ' Each row is inserted and committed on its own. If one insert fails, the rows already
-            ' written stay in CompDiario.
             For i = 0 To DataGridView1.Rows.Count - 1
                 Dim _Cm As String
                 ' Only the exact text "Si" maps to Cm "1". Anything else stores "0".
@@ -196,6 +197,7 @@ Public Class VerACNcredito
                         .CommandText = "INSERT INTO CompDiario(NumCD,NumAS,FechaCD,Glosa,CodCuenta,DesCuenta,Debe,Haber,Apertura,Cm,Origen) VALUES (@NumCD, @NumAS, @FechaCD, @Glosa, @CodCuenta, @DesCuenta, @Debe, @Haber, @Apertura, @Cm, @Origen)"
                         .CommandType = CommandType.Text
                         .Connection = cnn
+                        .Transaction = Transaccion
                         .Parameters.AddWithValue("@NumCD", OleDbType.Integer).Value = CInt(DataGridView1.Rows(i).Cells("Column1").Value)
                         .Parameters.AddWithValue("@NumAS", OleDbType.Integer).Value = CInt(DataGridView1.Rows(i).Cells("Column2").Value)
                         Dim _Fechas As Date = CDate(DataGridView1.Rows(i).Cells("Column3").Value)
@@ -216,28 +218,21 @@ Public Class VerACNcredito
                 ' entry number used to tag the invoices.
                 _NumComp = CInt(DataGridView1.Rows(i).Cells("Column1").Value)
             Next
-            cnn.Close()
-            Dim _Message2 As String = "C.Diario Nº: " + Label3.Text + " Contabilizado"
-            Dim _Title2 As String = "DorroTro"
-            Dim _Style2 As MessageBoxButtons = MessageBoxButtons.OK
-            MessageBox.Show(_Message2, _Title2, _Style2, MessageBoxIcon.Information)
 
             Button2.Enabled = False
-            Dim cnn1 As OleDbConnection = New OleDbConnection("Provider=Microsoft.ACE.OLEDB.12.0;Data Source=" & Vprincipal.Strip2.Text)
             Label1.Text = "Actualizando Facturas......"
             ProgressBar1.Maximum = NotadeCredito.DataGridView1.Rows.Count
             ProgressBar1.Value = 0
             Dim _Item As Integer = 0
             For Each row As DataGridViewRow In NotadeCredito.DataGridView1.Rows
-                ' The connection is opened and closed once per invoice row.
-                cnn1.Open()
                 Using command = New OleDbCommand
                     With command
                         ' Parameters are positional here too: AsContableP, AsContableF, then Id.
                         ' Both entry fields receive the same entry number.
                         .CommandText = "UPDATE " + NotadeCredito.Label23.Text + " Set Contabilizado = 'Si', Pagado =  'Si', AsContableP = @AsContableP, AsContableF = @AsContableF WHERE Id = @Id"
                         .CommandType = CommandType.Text
-                        .Connection = cnn1
+                        .Connection = cnn
+                        .Transaction = Transaccion
                         .Parameters.AddWithValue("@AsContableP", _NumComp)
                         .Parameters.AddWithValue("@AsContableF", _NumComp)
                         ' Column 14 of the NotadeCredito invoice grid must hold the row Id in the
@@ -246,10 +241,16 @@ Public Class VerACNcredito
                     End With
                     command.ExecuteNonQuery() 'ADO.NET Sentencia Sql LifeCycle
                 End Using
-                cnn1.Close()
                 _Item = _Item + 1
                 ProgressBar1.Value = _Item
             Next
+            Transaccion.Commit()
+            cnn.Close()
+            Dim _Message2 As String = "C.Diario Nº: " + Label3.Text + " Contabilizado"
+            Dim _Title2 As String = "DorroTro"
+            Dim _Style2 As MessageBoxButtons = MessageBoxButtons.OK
+            MessageBox.Show(_Message2, _Title2, _Style2, MessageBoxIcon.Information)
+
             ' A second binding on the same Text property would throw, so any earlier binding is
             ' removed before binding again.
             IngresoCD.Label3.DataBindings.Clear()
@@ -291,8 +292,8 @@ Public Class VerACNcredito
             MessageBox.Show(ex.Message, "Advertencia", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
             Me.Cursor = Cursors.Default
-            ' Only the insert connection is closed here. cnn1 and dbconn are closed on the success
-            ' path above.
+            ' Only the posting connection is closed here, undoing what was not committed. dbconn
+            ' is closed on the success path above.
             If cnn.State = ConnectionState.Open Then
                 cnn.Close()
                 cnn.Dispose()

@@ -170,6 +170,9 @@ Public Class VerComprasDelMes
 
             Try
                 cn.Open()
+                ' El asiento y las facturas se graban juntos: si algo falla, cerrar la conexión
+                ' sin confirmar no deja nada grabado.
+                Dim Transaccion As OleDbTransaction = cn.BeginTransaction()
 
                 Label1.Text = "Guardando Asiento Contable......"
                 ProgressBar1.Maximum = DataGridView1.Rows.Count
@@ -189,6 +192,7 @@ Public Class VerComprasDelMes
                             .CommandText = "INSERT INTO CompDiario(NumCD,NumAS,FechaCD,Glosa,CodCuenta,DesCuenta,Debe,Haber,Apertura,Cm,Origen) VALUES (@NumCD, @NumAS, @FechaCD, @Glosa, @CodCuenta, @DesCuenta, @Debe, @Haber, @Apertura, @Cm, @Origen)"
                             .CommandType = CommandType.Text
                             .Connection = cn
+                            .Transaction = Transaccion
 
                             ' OLE DB binds parameters by position, not name. Their order must
                             ' match the VALUES list.
@@ -215,20 +219,10 @@ Public Class VerComprasDelMes
                     ' on the invoices below.
                     ultimaVenta = DataGridView1.Rows(i).Cells("Column1").Value
                 Next
-                ' Rows are inserted one by one with no transaction. An exception mid-loop keeps
-                ' the rows already written and skips the invoice update.
-                cn.Close()
-
-                msg = "C.Diario Nº: " + Label3.Text + " Contabilizado"   ' Define message.
-                style = MessageBoxButtons.OK ' Define buttons.
-                title = "DorroTro"   ' Define title.
-                ' Display message.
-                MessageBox.Show(msg, title, style, MessageBoxIcon.Information)
 
                 ' This prevents posting the same entry twice from this form.
                 Button2.Enabled = False
 
-                Dim cnU As New OleDbConnection("Provider=Microsoft.ACE.OLEDB.12.0;Data Source=" & Vprincipal.Strip2.Text)
                 Label1.Text = "Actualizando Facturas......"
                 ProgressBar1.Maximum = ComprasDelMes.DataGridView1.Rows.Count
                 ProgressBar1.Value = 0
@@ -239,26 +233,34 @@ Public Class VerComprasDelMes
                     ' Only invoices whose rows are hidden in ComprasDelMes are marked as posted.
                     ' Cell 14 is the Id and cell 15 the assigned account.
                     If row.Visible = False Then
-                        cnU.Open()
                         Using command As New OleDbCommand()
                             With command
                                 ' The parameter order must follow the placeholder order:
                                 ' AsContableP, CuentaAsignada, Id.
                                 .CommandText = "UPDATE Compra Set Contabilizado = 'Si' , AsContableP = @AsContableP, CuentaAsignada = @CuentaAsignada WHERE Id = @Id"
                                 .CommandType = CommandType.Text
-                                .Connection = cnU
+                                .Connection = cn
+                                .Transaction = Transaccion
                                 .Parameters.AddWithValue("@AsContableP", ultimaVenta)
                                 .Parameters.AddWithValue("@CuentaAsignada", Convert.ToString(row.Cells(15).Value))
                                 .Parameters.AddWithValue("@Id", row.Cells(14).Value)
                             End With
                             command.ExecuteNonQuery()
                         End Using
-                        cnU.Close()
                     End If
 
                     i2 += 1
                     ProgressBar1.Value = i2
                 Next
+                Transaccion.Commit()
+                cn.Close()
+
+                msg = "C.Diario Nº: " + Label3.Text + " Contabilizado"   ' Define message.
+                style = MessageBoxButtons.OK ' Define buttons.
+                title = "DorroTro"   ' Define title.
+                ' Display message.
+                MessageBox.Show(msg, title, style, MessageBoxIcon.Information)
+
                 ' The existing binding is removed first because a control accepts only one binding
                 ' per property.
                 IngresoCD.Label3.DataBindings.Clear()
@@ -313,7 +315,7 @@ Public Class VerComprasDelMes
                 ' release resources (even in case of exception)
                 If cn.State = ConnectionState.Open Then
                     ' The posting connection is closed here only if an early exit or exception
-                    ' left it open.
+                    ' left it open; what was not committed is undone.
                     cn.Close()
                     cn.Dispose()
                 End If

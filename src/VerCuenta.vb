@@ -322,6 +322,7 @@ Public Class VerCuenta
                             LineasV2 = archivo2.ReadLine
 
                         End While
+                        archivo2.Close()
 
                         If cont2 > 0 Then
                             Button4.Enabled = True
@@ -369,7 +370,7 @@ Public Class VerCuenta
 
                                     End If
 
-                                    If Miestado = "34" Then
+                                    If Miestado = "34" And Trim(Sn6) <> "" Then
                                         DataGridView2.Rows(DataGridView2.Rows.Count - 1).DefaultCellStyle.BackColor = Color.Aqua
                                     End If
 
@@ -404,6 +405,7 @@ Public Class VerCuenta
                         Else
                             MsgBox("Archivo Sin Registros", MsgBoxStyle.Information, "CSV NULO")
                         End If
+                        archivo.Close()
 
                     End If
 
@@ -428,6 +430,7 @@ Public Class VerCuenta
                             LineasV2 = archivo2.ReadLine
 
                         End While
+                        archivo2.Close()
 
                         If cont2 > 0 Then
                             Button4.Enabled = True
@@ -460,7 +463,7 @@ Public Class VerCuenta
                                         suma2 = suma2 + CInt(Sn5)
 
                                     End If
-                                    If Miestado = "34" Then
+                                    If Miestado = "34" And Trim(Sn5) <> "" Then
                                         DataGridView2.Rows(DataGridView2.Rows.Count - 1).DefaultCellStyle.BackColor = Color.Aqua
                                     End If
 
@@ -488,6 +491,7 @@ Public Class VerCuenta
                         Else
                             MsgBox("Archivo Sin Registros", MsgBoxStyle.Information, "CSV NULO")
                         End If
+                        archivo.Close()
                     End If
                     If DataGridView2.Rows.Count <> 0 Then
                         ' Column 5 holds Integer values, so the sort is numeric, with the largest
@@ -589,49 +593,56 @@ Public Class VerCuenta
 
         Dim Cadena3 As String = "Provider=Microsoft.ACE.OLEDB.12.0;" + "Data Source=" & Vprincipal.Strip2.Text
         MiConexion2x = New OleDbConnection(Cadena3)
-        MiConexion2x.Open()
+        Try
+            MiConexion2x.Open()
+            ' Los documentos se graban juntos: si uno falla, cerrar sin confirmar no deja ninguno.
+            Dim Transaccion As OleDbTransaction = MiConexion2x.BeginTransaction()
 
-        Dim originRow As DataGridViewRow = LibroInventario.DataGridView1.CurrentRow
+            Dim originRow As DataGridViewRow = LibroInventario.DataGridView1.CurrentRow
 
-        ' Each INSERT runs on its own with no transaction. If one fails, the documents already
-        ' written remain in Inventario.
-        For fila = 0 To DataGridView2.Rows.Count - 1
+            For fila = 0 To DataGridView2.Rows.Count - 1
 
-            Using consulta4 As New OleDbCommand
+                Using consulta4 As New OleDbCommand
 
-                With consulta4
-                    ' Parameters bind by position here too, so the order of the AddWithValue calls
-                    ' must match the column list.
-                    .CommandText = "INSERT INTO Inventario([Fecha],[Cod],[Cuenta],[Rut],[NumDoc],[Desc],[Monto],[Debito],[Credito]) VALUES (@Fecha,@Cod,@Cuenta,@Rut,@NumDoc,@Desc,@Monto,@Debito,@Credito)"
-                    .CommandType = CommandType.Text
-                    .Connection = MiConexion2x
-                    .Parameters.Clear()
+                    With consulta4
+                        ' Parameters bind by position here too, so the order of the AddWithValue calls
+                        ' must match the column list.
+                        .CommandText = "INSERT INTO Inventario([Fecha],[Cod],[Cuenta],[Rut],[NumDoc],[Desc],[Monto],[Debito],[Credito]) VALUES (@Fecha,@Cod,@Cuenta,@Rut,@NumDoc,@Desc,@Monto,@Debito,@Credito)"
+                        .CommandType = CommandType.Text
+                        .Connection = MiConexion2x
+                        .Transaction = Transaccion
+                        .Parameters.Clear()
 
-                    ' The text is built as day/month/year, so CDate reads it as the first day of
-                    ' the chosen month only under a culture that puts the day first.
-                    Dim FechaCompleta As Date = CDate("01/" & LibroInventario.ComboBox1.Text & "/" & Vprincipal.TextBox9.Text)
+                        ' The text is built as day/month/year, so CDate reads it as the first day of
+                        ' the chosen month only under a culture that puts the day first.
+                        Dim FechaCompleta As Date = CDate("01/" & LibroInventario.ComboBox1.Text & "/" & Vprincipal.TextBox9.Text)
 
-                    .Parameters.AddWithValue("@Fecha", OleDbType.Date).Value = FechaCompleta.ToShortDateString
-                    .Parameters.AddWithValue("@Cod", OleDbType.VarChar).Value = originRow.Cells(1).Value.ToString
-                    .Parameters.AddWithValue("@Cuenta", OleDbType.VarChar).Value = originRow.Cells(2).Value.ToString
-                    .Parameters.AddWithValue("@Rut", OleDbType.VarChar).Value = DataGridView2.Rows(fila).Cells(1).Value
-                    .Parameters.AddWithValue("@NumDoc", OleDbType.VarChar).Value = DataGridView2.Rows(fila).Cells(4).Value
-                    .Parameters.AddWithValue("@Desc", OleDbType.VarChar).Value = DataGridView2.Rows(fila).Cells(2).Value
-                    .Parameters.AddWithValue("@Monto", OleDbType.Integer).Value = CInt(DataGridView2.Rows(fila).Cells(5).Value)
-                    ' Debito and Credito repeat cells 5 and 6 of the LibroInventario row for every
-                    ' imported document.
-                    .Parameters.AddWithValue("@Debito", OleDbType.Integer).Value = originRow.Cells(5).Value.ToString
-                    .Parameters.AddWithValue("@Credito", OleDbType.Integer).Value = originRow.Cells(6).Value.ToString
+                        .Parameters.AddWithValue("@Fecha", OleDbType.Date).Value = FechaCompleta.ToShortDateString
+                        .Parameters.AddWithValue("@Cod", OleDbType.VarChar).Value = originRow.Cells(1).Value.ToString
+                        .Parameters.AddWithValue("@Cuenta", OleDbType.VarChar).Value = originRow.Cells(2).Value.ToString
+                        .Parameters.AddWithValue("@Rut", OleDbType.VarChar).Value = DataGridView2.Rows(fila).Cells(1).Value
+                        .Parameters.AddWithValue("@NumDoc", OleDbType.VarChar).Value = DataGridView2.Rows(fila).Cells(4).Value
+                        .Parameters.AddWithValue("@Desc", OleDbType.VarChar).Value = DataGridView2.Rows(fila).Cells(2).Value
+                        .Parameters.AddWithValue("@Monto", OleDbType.Integer).Value = CInt(DataGridView2.Rows(fila).Cells(5).Value)
+                        ' Debito and Credito repeat cells 5 and 6 of the LibroInventario row for every
+                        ' imported document.
+                        .Parameters.AddWithValue("@Debito", OleDbType.Integer).Value = originRow.Cells(5).Value.ToString
+                        .Parameters.AddWithValue("@Credito", OleDbType.Integer).Value = originRow.Cells(6).Value.ToString
 
-                End With
+                    End With
 
-                consulta4.ExecuteNonQuery()
+                    consulta4.ExecuteNonQuery()
 
-            End Using
+                End Using
 
-        Next
-
-        MiConexion2x.Close()
+            Next
+            Transaccion.Commit()
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "Advertencia", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Exit Sub
+        Finally
+            MiConexion2x.Close()
+        End Try
         LibroInventario.Rellenar2()
 
         'Chequeo

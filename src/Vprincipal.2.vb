@@ -72,7 +72,7 @@ Partial Public Class Vprincipal
                         'Empresas
                         Me.TextBox1.Text = Strings.Left(Recorre.Current("RutEmp"), Len(Recorre.Current("RutEmp")) - 1) & "-" & Strings.Right(Recorre.Current("RutEmp"), 1) 'rut de la empresa
                         ' A DBNull in any of these columns cannot be converted to String and
-                        ' throws. TextBox1 is already filled by then.
+                        ' throws. TextBox1 is already filled by then; the Catch empties it.
                         Me.TextBox2.Text = Recorre.Current("NombreEmp") ' razon social
                         Me.TextBox12.Text = Recorre.Current("GiroEmpresa") ' Actividad giro
                         Me.TextBox3.Text = Recorre.Current("DomicilioEmp") 'Direccion
@@ -178,6 +178,7 @@ Partial Public Class Vprincipal
                     ' After this Catch, execution falls through to the cursor reset after the If.
                     ' The wait cursor stays on while the message box is shown.
                     Label1.Text = ""
+                    Me.TextBox1.Text = ""
                     MessageBox.Show("Imposible abrir este archivo: " & ex.Message)
 
 

@@ -53,6 +53,11 @@ Namespace Global.System.Data.OleDb
             Sqlite.Open()
         End Sub
 
+        Public Function BeginTransaction() As OleDbTransaction
+            Return New OleDbTransaction With {.Sqlite = Sqlite.BeginTransaction()}
+        End Function
+
+        ' Closing with a transaction not committed rolls it back, as Access does.
         Public Sub Close()
             If Sqlite IsNot Nothing Then
                 Sqlite.Dispose()
@@ -63,6 +68,14 @@ Namespace Global.System.Data.OleDb
         Protected Overrides Sub Dispose(disposing As Boolean)
             If disposing Then Close()
             MyBase.Dispose(disposing)
+        End Sub
+    End Class
+
+    Public Class OleDbTransaction
+        Friend Sqlite As SqliteTransaction
+
+        Public Sub Commit()
+            Sqlite.Commit()
         End Sub
     End Class
 
@@ -94,6 +107,7 @@ Namespace Global.System.Data.OleDb
         Public Property CommandText As String
         Public Property CommandType As CommandType = CommandType.Text
         Public Property Connection As OleDbConnection
+        Public Property Transaction As OleDbTransaction
         Public ReadOnly Property Parameters As New OleDbParameterCollection
 
         Public Sub New()
@@ -122,6 +136,7 @@ Namespace Global.System.Data.OleDb
                 Throw New InvalidOperationException("La conexión no está abierta.")
             End If
             Dim c As New SqliteCommand(Traducir(CommandText), Connection.Sqlite)
+            If Transaction IsNot Nothing Then c.Transaction = Transaction.Sqlite
             For Each p As OleDbParameter In Parameters
                 c.Parameters.Add(New SqliteParameter With {.Value = Valor(p)})
             Next

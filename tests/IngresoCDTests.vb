@@ -28,7 +28,9 @@ Public Class IngresoCDTests
                 Assert.True(F.Button4.Enabled)
                 Assert.Equal({"12", "2", "30-04-2026", "Aporte adicional", "2301101", "Capital", "0", "100.000"}, Filas(F.DataGridView1)(1))
 
-                ' Se edita la línea de Caja: el comprobante deja de cuadrar y no se puede grabar.
+                ' Se edita la línea de Caja: el comprobante deja de cuadrar y no se puede grabar. La
+                ' edición conserva la fecha de la línea aunque el comprobante tenga otra.
+                F.DateTimePicker1.Value = #4/15/2026#
                 Responder(Sub() DobleClic(F.DataGridView1, 0), Tipo:=GetType(EditDatgridCD),
                           AlAbrir:=Sub(E)
                                        CType(E, EditDatgridCD).TextBox4.Text = "150000"

@@ -86,6 +86,28 @@ Public Class LibrosTests
             End Sub))
     End Sub
 
+    <Fact>
+    Sub MontosSobreDosMilMillones()
+        ' Dos aportes de 1.500 millones en marzo: el Libro Diario Anual y la exportación del
+        ' Balance llevan enteras las sumas.
+        EnHilo(Sub()
+                   Abrir(Preparar())
+                   For Each NumCD In {12, 13}
+                       Consulta("INSERT INTO CompDiario (NumCD, NumAS, FechaCD, Glosa, CodCuenta, DesCuenta, Debe, Haber, Apertura, Cm, Origen) VALUES " &
+                                $"({NumCD}, 1, '2026-03-10', 'Aporte', '1101101', 'Caja', 1500000000, 0, '0', '0', 'IngresoCD'), ({NumCD}, 2, '2026-03-10', 'Aporte', '2301101', 'Capital', 0, 1500000000, '0', '0', 'IngresoCD')")
+                   Next
+                   Dim Caja As String() = Nothing
+                   Responder(Sub() Formularios.Vprincipal.anualLibroDiarioToolStripMenuItem.PerformClick(), Tipo:=GetType(LibroDiarioAnual),
+                             AlAbrir:=Sub(L) Caja = Filas(CType(L, LibroDiarioAnual).DataGridView1).First(Function(r) r(0) = "1101101 Caja"))
+                   Assert.Equal({"3.000.635.000", "3.007.825.000"}, {Caja(3), Caja(13)})
+                   Responder(Sub() Formularios.Vprincipal.BalanceGeneralToolStripMenuItem.PerformClick(), Tipo:=GetType(BalanceGeneral),
+                             AlAbrir:=Sub(B)
+                                          CType(B, BalanceGeneral).ComboBox1.SelectedIndex = 2
+                                          Assert.StartsWith("1,""1101101"",""Caja"",3006230000,", Exportar(CType(B, BalanceGeneral).Button2)(1))
+                                      End Sub)
+               End Sub)
+    End Sub
+
     ' Las cadenas de los flujos comprimidos de un PDF.
     Private Shared Function TextoPdf(Ruta As String) As String
         Dim Bytes = File.ReadAllBytes(Ruta)

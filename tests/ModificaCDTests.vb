@@ -42,11 +42,19 @@ Public Class ModificaCDTests
                                               End Sub)
                            Assert.Equal("50.000", M.DataGridView1.Rows(0).Cells(5).Value)
                            Assert.Equal("5.240.000", M.TextBox8.Text)
+                           ' Otra cuenta, con corrección monetaria: la columna Si/No la sigue.
+                           M.DataGridView1.CurrentCell = M.DataGridView1.Rows(2).Cells(0)
+                           Asiento(M.Button5, Sub(A)
+                                                  A.RadioButton1.Checked = True
+                                                  A.ListBox2.SelectedValue = "1201101"
+                                                  A.Button4.PerformClick()
+                                              End Sub)
+                           Assert.Equal({"1201101", "Si"}, {M.DataGridView1.Rows(2).Cells(0).Value, M.DataGridView1.Rows(2).Cells(7).Value})
                            Assert.True(M.Button4.Enabled)
                            Assert.Equal({"C.Diario Nº: 8 Modificado"}, Responder(Sub() M.Button4.PerformClick()))
                        End Sub)
-                   Assert.Equal({"1|1101101|50000|0", "2|4102101|0|40000", "3|4102101|0|10000"},
-                                Consulta("SELECT NumAS, CodCuenta, Debe, Haber FROM CompDiario WHERE NumCD = 8 ORDER BY NumAS"))
+                   Assert.Equal({"1|1101101|50000|0|0", "2|4102101|0|40000|0", "3|1201101|0|10000|1"},
+                                Consulta("SELECT NumAS, CodCuenta, Debe, Haber, Cm FROM CompDiario WHERE NumCD = 8 ORDER BY NumAS"))
                    Dim Caja As String() = Nothing
                    Responder(Sub() Formularios.Vprincipal.anualLibroDiarioToolStripMenuItem.PerformClick(), Tipo:=GetType(LibroDiarioAnual),
                              AlAbrir:=Sub(L) Caja = Filas(CType(L, LibroDiarioAnual).DataGridView1).First(Function(r) r(0) = "1101101 Caja"))

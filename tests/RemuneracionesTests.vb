@@ -46,6 +46,10 @@ Public Class RemuneracionesTests
             Sub(L)
                 L.Button2.PerformClick()
                 Assert.Equal({"160.000", "62.222", "718.055"}, {L.TextBox16.Text, L.TextBox17.Text, L.TextBox46.Text})
+                ' Sin jornada no hay horas extra, pero sí gratificación.
+                L.TextBox4.Text = "0"
+                L.Button2.PerformClick()
+                Assert.Equal({"160.000", "0", "800.000"}, {L.TextBox16.Text, L.TextBox17.Text, L.TextBox62.Text})
             End Sub))
     End Sub
 

@@ -49,6 +49,20 @@ Public Class VprincipalTests
     End Sub
 
     <Fact>
+    Sub EmpresaConDatoVacioNoQuedaAbierta()
+        EnHilo(Sub()
+                   Dim Ruta = Preparar()
+                   Consulta("UPDATE Empresas SET GiroEmpresa = NULL")
+                   Assert.StartsWith("Imposible abrir este archivo", Abrir(Ruta).Single())
+                   Assert.Equal("", Formularios.Vprincipal.TextBox1.Text)
+                   ' Con el dato escrito, la empresa se abre sin cerrar otra antes.
+                   Consulta("UPDATE Empresas SET GiroEmpresa = 'Venta'")
+                   Assert.Empty(Abrir(Ruta))
+                   Assert.Equal("76543210-5", Formularios.Vprincipal.TextBox1.Text)
+               End Sub)
+    End Sub
+
+    <Fact>
     Sub LibroDiarioAnualSumaCadaMesPorCuenta()
         EnHilo(Sub()
                    Abrir(Preparar())
