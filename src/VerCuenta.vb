@@ -368,10 +368,9 @@ Public Class VerCuenta
                                         cont = cont + 1
                                         suma2 = suma2 + CInt(Sn6)
 
-                                    End If
-
-                                    If Miestado = "34" And Trim(Sn6) <> "" Then
-                                        DataGridView2.Rows(DataGridView2.Rows.Count - 1).DefaultCellStyle.BackColor = Color.Aqua
+                                        If Miestado = "34" Then
+                                            DataGridView2.Rows(DataGridView2.Rows.Count - 1).DefaultCellStyle.BackColor = Color.Aqua
+                                        End If
                                     End If
 
 
@@ -462,9 +461,9 @@ Public Class VerCuenta
                                         cont = cont + 1
                                         suma2 = suma2 + CInt(Sn5)
 
-                                    End If
-                                    If Miestado = "34" And Trim(Sn5) <> "" Then
-                                        DataGridView2.Rows(DataGridView2.Rows.Count - 1).DefaultCellStyle.BackColor = Color.Aqua
+                                        If Miestado = "34" Then
+                                            DataGridView2.Rows(DataGridView2.Rows.Count - 1).DefaultCellStyle.BackColor = Color.Aqua
+                                        End If
                                     End If
 
                                 End If
