@@ -191,6 +191,7 @@ Public Class VerCuenta
         Catch ex As Exception
 
             MsgBox(ex.Message)
+            MiConexion2.Close()
 
         End Try
 
@@ -693,12 +694,11 @@ Public Class VerCuenta
             Exit Sub
         End If
 
-        ValorFinal = DataGridView2.Rows(0).Cells(5).Value
+        ValorFinal = Math.Abs(Valor2 - CInt(DataGridView2.Rows(0).Cells(5).Value))
 
         For i = 0 To DataGridView2.Rows.Count - 1
-            ' The search is seeded with the first row's total, not its distance, so a row is
-            ' chosen only if its distance is below that seed. Example: a difference of 150 with
-            ' totals 1,000, 160 and 90 gives distances 850, 10 and 60, and the second row is
+            ' The search is seeded with the first row's distance. Example: a difference of 150
+            ' with totals 1,000, 160 and 90 gives distances 850, 10 and 60, and the second row is
             ' selected.
             If Math.Abs(CInt(Label6.Text) - CInt(DataGridView2.Rows(i).Cells(5).Value)) < ValorFinal Then
                 ValorFinal = Math.Abs(CInt(Label6.Text) - CInt(DataGridView2.Rows(i).Cells(5).Value))

@@ -50,18 +50,23 @@ Public Class InventarioTests
                                            Assert.Equal({"952.000", "952.000", "0"}, {V.TextBox4.Text, V.TextBox3.Text, V.Label6.Text})
                                            Assert.True(V.Button3.Enabled)
 
-                                           Dim Corregir = Sub(Total As String)
-                                                              V.DataGridView2.CurrentCell = V.DataGridView2.Rows(1).Cells(0)
+                                           Dim Corregir = Sub(Total As String, Fila As Integer)
+                                                              V.DataGridView2.CurrentCell = V.DataGridView2.Rows(Fila).Cells(0)
                                                               Responder(Sub() DobleClicControl(V.DataGridView2), Tipo:=GetType(ModifcaFact),
                                                                         AlAbrir:=Sub(M)
                                                                                      CType(M, ModifcaFact).TextBox4.Text = Total
                                                                                      CType(M, ModifcaFact).Button1.PerformClick()
                                                                                  End Sub)
                                                           End Sub
-                                           Corregir("300000")
+                                           Corregir("300000", 1)
                                            Assert.Equal({"895.000", "-57.000"}, {V.TextBox4.Text, V.Label6.Text})
                                            Assert.False(V.Button3.Enabled)
-                                           Corregir("357000")
+                                           Corregir("357000", 1)
+                                           ' -195.000 está a 595.000 del 400.000 y a 552.000 del 357.000.
+                                           Corregir("400000", 0)
+                                           DobleClicControl(V.Label6)
+                                           Assert.Equal(1, V.DataGridView2.CurrentRow.Index)
+                                           Corregir("595000", 0)
                                            Assert.True(V.Button3.Enabled)
                                            V.Button3.PerformClick()
                                            Assert.True(CBool(L.DataGridView1.CurrentRow.Cells(4).Value))
