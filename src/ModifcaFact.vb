@@ -18,16 +18,7 @@ Public Class ModifcaFact
         Documento.Cells(2).Value = TextBox2.Text
         Documento.Cells(4).Value = TextBox3.Text
         Documento.Cells(5).Value = CInt(Val(TextBox4.Text))
-        With VerCuenta
-            Dim TotalEx As Integer = 0
-            For Each filaEX As DataGridViewRow In .DataGridView2.Rows
-                TotalEx += filaEX.Cells("ValorColumn5").Value
-            Next
-            .TextBox4.Text = FormatNumber(TotalEx, 0)
-            .Label6.Text = FormatNumber(CInt(.TextBox4.Text) - CInt(.TextBox3.Text), 0)
-            .Label6.ForeColor = If(CInt(.Label6.Text) <> 0, Color.Red, Color.GreenYellow)
-            .CuadrarExp()
-        End With
+        VerCuenta.SumarExp()
         Close()
     End Sub
 

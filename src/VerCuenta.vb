@@ -543,24 +543,7 @@ Public Class VerCuenta
             ' Removing a row recomputes the sum, the difference and the balance check the same way
             ' an import does.
             DataGridView2.Rows.Remove(DataGridView2.CurrentRow)
-
-            ' ************** Importa SUMA en TOTAL FORMATEADO *************************
-            Dim TotalEx As Integer = 0
-            For Each filaEX As DataGridViewRow In DataGridView2.Rows
-
-                TotalEx += filaEX.Cells("ValorColumn5").Value
-            Next
-            TextBox4.Text = FormatNumber(TotalEx, 0)
-            Label6.Text = FormatNumber(CInt(TextBox4.Text) - CInt(TextBox3.Text), 0)
-
-            If CInt(Label6.Text) <> 0 Then
-                Label6.ForeColor = Color.Red
-            Else
-                Label6.ForeColor = Color.GreenYellow
-
-            End If
-            CuadrarExp()
-            ' ***********************************************************************************
+            SumarExp()
 
         End If
 
@@ -569,6 +552,30 @@ Public Class VerCuenta
             Button4.Enabled = False
         End If
 
+    End Sub
+
+    ''' <summary>
+    ''' Recomputes the imported sum, the difference and the balance check from the rows of
+    ''' DataGridView2, after a row is removed here or changed in ModifcaFact.
+    ''' </summary>
+    Friend Sub SumarExp()
+        ' ************** Importa SUMA en TOTAL FORMATEADO *************************
+        Dim TotalEx As Integer = 0
+        For Each filaEX As DataGridViewRow In DataGridView2.Rows
+
+            TotalEx += filaEX.Cells("ValorColumn5").Value
+        Next
+        TextBox4.Text = FormatNumber(TotalEx, 0)
+        Label6.Text = FormatNumber(CInt(TextBox4.Text) - CInt(TextBox3.Text), 0)
+
+        If CInt(Label6.Text) <> 0 Then
+            Label6.ForeColor = Color.Red
+        Else
+            Label6.ForeColor = Color.GreenYellow
+
+        End If
+        CuadrarExp()
+        ' ***********************************************************************************
     End Sub
 
     ''' <summary>
