@@ -379,29 +379,7 @@ Public Class VerCuenta
 
                             End While
 
-                            ' ************** Importa SUMA en TOTAL FORMATEADO *************************
-                            Dim TotalEx As Integer = 0
-                            ' The sum is recomputed from every grid row, not from suma2, because
-                            ' the grid is never cleared and a second import adds its rows to the
-                            ' first. TotalEx is an Integer, so a sum above 2,147,483,647 throws
-                            ' OverflowException.
-                            For Each filaEX As DataGridViewRow In DataGridView2.Rows
-
-                                TotalEx += filaEX.Cells("ValorColumn5").Value
-                            Next
-                            TextBox4.Text = FormatNumber(TotalEx, 0)
-                            CuadrarExp()
-                            ' ***********************************************************************************
-
-                            Label6.Text = FormatNumber(CInt(TextBox4.Text) - CInt(TextBox3.Text), 0)
-                            ' Label6 is Suma minus Saldo. A file total of 1,250 against a balance
-                            ' of 1,100 shows 150 in red, and only an exact match turns it green.
-                            If CInt(Label6.Text) <> 0 Then
-                                Label6.ForeColor = Color.Red
-                            Else
-                                Label6.ForeColor = Color.GreenYellow
-
-                            End If
+                            SumarExp()
                         Else
                             MsgBox("Archivo Sin Registros", MsgBoxStyle.Information, "CSV NULO")
                         End If
@@ -471,23 +449,7 @@ Public Class VerCuenta
 
                             End While
 
-                            ' ************** Importa SUMA en TOTAL FORMATEADO *************************
-                            Dim TotalEx As Integer = 0
-                            For Each filaEX As DataGridViewRow In DataGridView2.Rows
-
-                                TotalEx += filaEX.Cells("ValorColumn5").Value
-                            Next
-                            TextBox4.Text = FormatNumber(TotalEx, 0)
-                            CuadrarExp()
-                            ' ***********************************************************************************     
-
-                            Label6.Text = FormatNumber(CInt(TextBox4.Text) - CInt(TextBox3.Text), 0)
-
-                            If CInt(Label6.Text) <> 0 Then
-                                Label6.ForeColor = Color.Red
-                            Else
-                                Label6.ForeColor = Color.GreenYellow
-                            End If
+                            SumarExp()
                         Else
                             MsgBox("Archivo Sin Registros", MsgBoxStyle.Information, "CSV NULO")
                         End If
@@ -556,18 +518,22 @@ Public Class VerCuenta
 
     ''' <summary>
     ''' Recomputes the imported sum, the difference and the balance check from the rows of
-    ''' DataGridView2, after a row is removed here or changed in ModifcaFact.
+    ''' DataGridView2, after an import, after a row is removed here or changed in ModifcaFact.
     ''' </summary>
     Friend Sub SumarExp()
         ' ************** Importa SUMA en TOTAL FORMATEADO *************************
         Dim TotalEx As Integer = 0
+        ' The sum is recomputed from every grid row, because the grid is never cleared and a
+        ' second import adds its rows to the first. TotalEx is an Integer, so a sum above
+        ' 2,147,483,647 throws OverflowException.
         For Each filaEX As DataGridViewRow In DataGridView2.Rows
 
             TotalEx += filaEX.Cells("ValorColumn5").Value
         Next
         TextBox4.Text = FormatNumber(TotalEx, 0)
         Label6.Text = FormatNumber(CInt(TextBox4.Text) - CInt(TextBox3.Text), 0)
-
+        ' Label6 is Suma minus Saldo. A file total of 1,250 against a balance of 1,100 shows 150
+        ' in red, and only an exact match turns it green.
         If CInt(Label6.Text) <> 0 Then
             Label6.ForeColor = Color.Red
         Else
