@@ -13,7 +13,7 @@ Public Class ComprasDelMes
     Private Sub ComprasDelMes_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Dim Fecha As Date = IngresoCD.DateTimePicker1.Value
         Label1.Text = "Compras del Mes " & Month(Fecha) & "-" & Year(Fecha)
-        Dim Cn As New OleDbConnection("Provider=Microsoft.ACE.OLEDB.12.0;Data Source=" & Vprincipal.Strip2.Text)
+        Dim Cn As OleDbConnection = Conexion()
         Dim Ad As New OleDbDataAdapter("Select Cod, Descr, Cm from PCuenta ORDER BY Descr ASC", Cn)
         Ad.Fill(Cuentas)
         ComboBox1.ValueMember = "Cod"

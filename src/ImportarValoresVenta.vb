@@ -10,7 +10,7 @@ Public Class ImportarValoresVenta
     Private Sub ImportarValoresVenta_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Dim Fecha As Date = IngresoCD.DateTimePicker1.Value
         Label1.Text = "Ventas del Mes " & Month(Fecha) & "-" & Year(Fecha)
-        Dim Cn As New OleDbConnection("Provider=Microsoft.ACE.OLEDB.12.0;Data Source=" & Vprincipal.Strip2.Text)
+        Dim Cn As OleDbConnection = Conexion()
         Dim Ds As New DataSet
         Dim Cuentas As New OleDbDataAdapter("Select Cod, Descr from PCuenta Where Cod LIKE ? ORDER BY Descr ASC", Cn)
         Cuentas.SelectCommand.Parameters.AddWithValue("@Cod", "4%")

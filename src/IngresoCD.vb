@@ -5,10 +5,6 @@ Imports System.Data.OleDb
 ''' </summary>
 Public Class IngresoCD
 
-    Private Function Conexion() As OleDbConnection
-        Return New OleDbConnection("Provider=Microsoft.ACE.OLEDB.12.0;Data Source=" & Vprincipal.Strip2.Text)
-    End Function
-
     Private Sub IngresoCD_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Dim Tabla As New OleDbDataAdapter("Select Cod, Descr From PCuenta ORDER BY Descr ASC", Conexion())
         Dim Ds As New DataSet

@@ -7,10 +7,6 @@ Imports System.Data.OleDb
 ''' </summary>
 Public Class LibroInventario
 
-    Private Function Conexion() As OleDbConnection
-        Return New OleDbConnection("Provider=Microsoft.ACE.OLEDB.12.0;Data Source=" & Vprincipal.Strip2.Text)
-    End Function
-
     ' El primer día del mes elegido: la fecha de las líneas de Inventario del mes.
     Private Function Periodo() As Date
         Return DateSerial(CInt(Vprincipal.TextBox9.Text), CInt(ComboBox1.Text), 1)

@@ -124,7 +124,7 @@ Partial Public Class Liquidaciones
     End Function
 
     Private Sub Liquidaciones_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        Dim Ad As New OleDbDataAdapter("Select * From Trabajadores ORDER BY Nombre", New OleDbConnection("Provider=Microsoft.ACE.OLEDB.12.0;Data Source=" & Vprincipal.Strip2.Text))
+        Dim Ad As New OleDbDataAdapter("Select * From Trabajadores ORDER BY Nombre", Conexion())
         Dim Trabajadores As New DataTable
         Ad.Fill(Trabajadores)
         ComboBox1.ValueMember = "Rut"
@@ -205,7 +205,7 @@ Partial Public Class Liquidaciones
             Exit Sub
         End If
         Button2_Click(Button2, EventArgs.Empty)
-        Using Cn As New OleDbConnection("Provider=Microsoft.ACE.OLEDB.12.0;Data Source=" & Vprincipal.Strip2.Text),
+        Using Cn As OleDbConnection = Conexion(),
               Cmd As New OleDbCommand("INSERT INTO Liquidaciones (Mes, Rut, Imponible, Liquido) VALUES (@Mes, @Rut, @Imponible, @Liquido)", Cn)
             Cmd.Parameters.AddWithValue("@Mes", AnoMes())
             Cmd.Parameters.AddWithValue("@Rut", ComboBox1.SelectedValue)

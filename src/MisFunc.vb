@@ -75,7 +75,7 @@ Module MisFunc
     ''' Dice si el diario de la empresa abierta tiene asientos de corrección monetaria (Cm = "1").
     ''' </summary>
     Public Function HayCM() As String
-        Using Cn As New OleDbConnection("Provider=Microsoft.ACE.OLEDB.12.0;Data Source=" & Vprincipal.Strip2.Text)
+        Using Cn As OleDbConnection = Conexion()
             Cn.Open()
             Dim Cmd As New OleDbCommand("SELECT COUNT(*) FROM CompDiario WHERE Cm = ?", Cn)
             Cmd.Parameters.AddWithValue("@Cm", "1")
@@ -86,13 +86,17 @@ Module MisFunc
         End Using
     End Function
 
+    ''' <summary>Una conexión, sin abrir, a la empresa abierta.</summary>
+    Public Function Conexion() As OleDbConnection
+        Return New OleDbConnection("Provider=Microsoft.ACE.OLEDB.12.0;Data Source=" & Vprincipal.Strip2.Text)
+    End Function
+
     ''' <summary>
     ''' Saldo grabado de Caja (1101101): Debe menos Haber del año de la empresa abierta hasta la
     ''' fecha, sin el comprobante SinNumCD.
     ''' </summary>
     Public Function SaldoCaja(ByVal Hasta As Date, ByVal SinNumCD As Integer) As Integer
-        Dim Ad As New OleDbDataAdapter("SELECT SUM(Debe) AS Debe, SUM(Haber) AS Haber FROM CompDiario WHERE CodCuenta = ? AND NumCD <> ? AND FechaCD BETWEEN ? AND ?",
-            New OleDbConnection("Provider=Microsoft.ACE.OLEDB.12.0;Data Source=" & Vprincipal.Strip2.Text))
+        Dim Ad As New OleDbDataAdapter("SELECT SUM(Debe) AS Debe, SUM(Haber) AS Haber FROM CompDiario WHERE CodCuenta = ? AND NumCD <> ? AND FechaCD BETWEEN ? AND ?", Conexion())
         Ad.SelectCommand.Parameters.AddWithValue("@Cod", "1101101")
         Ad.SelectCommand.Parameters.AddWithValue("@NumCD", SinNumCD)
         Ad.SelectCommand.Parameters.Add("@Desde", OleDbType.Date).Value = DateSerial(CInt(Vprincipal.TextBox9.Text), 1, 1)

@@ -10,10 +10,6 @@ Public Class ModificaCD
     Private Origen As String
     Private Apertura As String
 
-    Private Function Conexion() As OleDbConnection
-        Return New OleDbConnection("Provider=Microsoft.ACE.OLEDB.12.0;Data Source=" & Vprincipal.Strip2.Text)
-    End Function
-
     Private Sub ModificaCD_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         TextBox4.Text = Vprincipal.TextBox9.Text
     End Sub

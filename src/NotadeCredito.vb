@@ -10,10 +10,6 @@ Public Class NotadeCredito
 
     Private Cuentas As New DataTable
 
-    Private Function Conexion() As OleDbConnection
-        Return New OleDbConnection("Provider=Microsoft.ACE.OLEDB.12.0;Data Source=" & Vprincipal.Strip2.Text)
-    End Function
-
     Private Sub NotadeCredito_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Dim Ad As New OleDbDataAdapter("Select Cod, Descr, Cm from PCuenta ORDER BY Descr ASC", Conexion())
         Ad.Fill(Cuentas)
