@@ -86,8 +86,12 @@ Partial Public Class Liquidaciones
         ' OLE DB binds parameters by position, not by name, so the order of Add calls must match
         ' the order of placeholders in Sql4.
         QRYSS.Parameters.AddWithValue("@MesAno", AnoMes)
-        Dim linerecord As Integer = QRYSS.ExecuteScalar() 'recogemos el dato
-        MiConexion21.Close()
+        Dim linerecord As Integer
+        Try
+            linerecord = QRYSS.ExecuteScalar() 'recogemos el dato
+        Finally
+            MiConexion21.Close()
+        End Try
         If linerecord = 0 Then
             encontrado = False
         Else
