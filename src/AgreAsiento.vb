@@ -162,7 +162,12 @@ Public Class AgreAsiento
         TablaEmpresas21.SelectCommand = New OleDbCommand("Select * from PCuenta Where Cod LIKE '1%' ORDER BY Descr ASC", MiConexion21)
         DataEmpresas21 = New DataSet
         DataEmpresas21.Tables.Add("Empresas")
-        TablaEmpresas21.Fill(DataEmpresas21.Tables("Empresas"))
+        Try
+            TablaEmpresas21.Fill(DataEmpresas21.Tables("Empresas"))
+        Finally
+            ' Si la lectura falla, la conexión no queda abierta.
+            MiConexion21.Close()
+        End Try
 
         ' ValueMember and DisplayMember are set before DataSource so that the selection change
         ' raised by binding already sees Cod as SelectedValue.
@@ -181,7 +186,12 @@ Public Class AgreAsiento
         TablaAuto.SelectCommand = New OleDbCommand("Select * From Auto", MiConexion2)
         DataAuto = New DataSet
         DataAuto.Tables.Add("Auto")
-        TablaAuto.Fill(DataAuto.Tables("Auto"))
+        Try
+            TablaAuto.Fill(DataAuto.Tables("Auto"))
+        Finally
+            ' Si la lectura falla, la conexión no queda abierta.
+            MiConexion2.Close()
+        End Try
         For Each row As DataRow In DataAuto.Tables("Auto").Rows
             ' Only the first column of each Auto row is used as a suggestion for the glosa.
             TextBox1.AutoCompleteCustomSource.Add(row(0).ToString)

@@ -18,7 +18,12 @@ Public Class Ccaf
         TablaAuto.SelectCommand = New OleDbCommand("Select * From RemuCCAF", MiConexion2)
         DataAuto = New DataSet
         DataAuto.Tables.Add("RemuCCAF")
-        TablaAuto.Fill(DataAuto.Tables("RemuCCAF"))
+        Try
+            TablaAuto.Fill(DataAuto.Tables("RemuCCAF"))
+        Finally
+            ' Si la lectura falla, la conexión no queda abierta.
+            MiConexion2.Close()
+        End Try
         ' A second binding on Text would throw, so existing bindings are cleared first.
         TextBox1.DataBindings.Clear()
         TextBox2.DataBindings.Clear()

@@ -17,7 +17,12 @@ Public Class Salud
         TablaAuto.SelectCommand = New OleDbCommand("Select * From RemuSalud", MiConexion2)
         DataAuto = New DataSet
         DataAuto.Tables.Add("RemuSalud")
-        TablaAuto.Fill(DataAuto.Tables("RemuSalud"))
+        Try
+            TablaAuto.Fill(DataAuto.Tables("RemuSalud"))
+        Finally
+            ' Si la lectura falla, la conexión no queda abierta.
+            MiConexion2.Close()
+        End Try
         ' A second binding on Text throws, so bindings are cleared first in case Rellenar runs
         ' again.
         TextBox1.DataBindings.Clear(): TextBox2.DataBindings.Clear()
