@@ -29,7 +29,7 @@ Partial Class Vprincipal
         Me.ToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
         Me.IngresoCDToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripSeparator3 = New System.Windows.Forms.ToolStripSeparator()
-        Me.EliminarToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ModificarCDToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.LibrosContablesToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.LibroCajaToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripSeparator15 = New System.Windows.Forms.ToolStripSeparator()
@@ -110,7 +110,7 @@ Partial Class Vprincipal
         Me.TextBox30 = New System.Windows.Forms.TextBox()
         Me.TextBox14 = New System.Windows.Forms.TextBox()
         Me.TextBox15 = New System.Windows.Forms.TextBox()
-        Me.puentaContableToolStripMenuItem = New System.Windows.Forms.ToolStrip()
+        Me.ToolStrip1 = New System.Windows.Forms.ToolStrip()
         Me.BtnAbrir = New System.Windows.Forms.ToolStripButton()
         Me.BtnCrear = New System.Windows.Forms.ToolStripButton()
         Me.BtnCerrar = New System.Windows.Forms.ToolStripButton()
@@ -138,7 +138,7 @@ Partial Class Vprincipal
         Me.StatusStrip1.SuspendLayout()
         Me.GroupBox1.SuspendLayout()
         Me.GroupBox2.SuspendLayout()
-        Me.puentaContableToolStripMenuItem.SuspendLayout()
+        Me.ToolStrip1.SuspendLayout()
         Me.GroupBox4.SuspendLayout()
         Me.GroupBox3.SuspendLayout()
         CType(Me.PictureBox2, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -303,7 +303,7 @@ Partial Class Vprincipal
         '
         'ToolStripMenuItem1
         '
-        Me.ToolStripMenuItem1.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.IngresoCDToolStripMenuItem, Me.ToolStripSeparator3, Me.EliminarToolStripMenuItem1})
+        Me.ToolStripMenuItem1.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.IngresoCDToolStripMenuItem, Me.ToolStripSeparator3, Me.ModificarCDToolStripMenuItem})
         Me.ToolStripMenuItem1.Name = "ToolStripMenuItem1"
         Me.ToolStripMenuItem1.Size = New System.Drawing.Size(164, 25)
         Me.ToolStripMenuItem1.Text = "Comprobante Diario"
@@ -322,14 +322,14 @@ Partial Class Vprincipal
         Me.ToolStripSeparator3.Name = "ToolStripSeparator3"
         Me.ToolStripSeparator3.Size = New System.Drawing.Size(159, 6)
         '
-        'EliminarToolStripMenuItem1
+        'ModificarCDToolStripMenuItem
         '
-        Me.EliminarToolStripMenuItem1.Enabled = False
-        Me.EliminarToolStripMenuItem1.Image = My.Resources.Resources.DocumentEditCD_32
-        Me.EliminarToolStripMenuItem1.ImageScaling = System.Windows.Forms.ToolStripItemImageScaling.None
-        Me.EliminarToolStripMenuItem1.Name = "EliminarToolStripMenuItem1"
-        Me.EliminarToolStripMenuItem1.Size = New System.Drawing.Size(162, 38)
-        Me.EliminarToolStripMenuItem1.Text = "Modificar"
+        Me.ModificarCDToolStripMenuItem.Enabled = False
+        Me.ModificarCDToolStripMenuItem.Image = My.Resources.Resources.DocumentEditCD_32
+        Me.ModificarCDToolStripMenuItem.ImageScaling = System.Windows.Forms.ToolStripItemImageScaling.None
+        Me.ModificarCDToolStripMenuItem.Name = "ModificarCDToolStripMenuItem"
+        Me.ModificarCDToolStripMenuItem.Size = New System.Drawing.Size(162, 38)
+        Me.ModificarCDToolStripMenuItem.Text = "Modificar"
         '
         'LibrosContablesToolStripMenuItem
         '
@@ -1141,22 +1141,22 @@ Partial Class Vprincipal
         Me.TextBox15.TabIndex = 7
         Me.TextBox15.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
-        'puentaContableToolStripMenuItem
+        'ToolStrip1
         '
-        Me.puentaContableToolStripMenuItem.AutoSize = False
-        Me.puentaContableToolStripMenuItem.BackColor = System.Drawing.SystemColors.Control
-        Me.puentaContableToolStripMenuItem.GripMargin = New System.Windows.Forms.Padding(0)
-        Me.puentaContableToolStripMenuItem.GripStyle = System.Windows.Forms.ToolStripGripStyle.Hidden
-        Me.puentaContableToolStripMenuItem.ImageScalingSize = New System.Drawing.Size(32, 32)
-        Me.puentaContableToolStripMenuItem.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.BtnAbrir, Me.BtnCrear, Me.BtnCerrar, Me.ToolStripSeparator8, Me.BtnCD, Me.ToolStripSeparator9, Me.BtnDiario, Me.BtnMayor, Me.BtnBalance, Me.ToolStripSeparator10, Me.ToolStripButton1, Me.BtnAcerca})
-        Me.puentaContableToolStripMenuItem.Location = New System.Drawing.Point(0, 29)
-        Me.puentaContableToolStripMenuItem.Margin = New System.Windows.Forms.Padding(5)
-        Me.puentaContableToolStripMenuItem.Name = "puentaContableToolStripMenuItem"
-        Me.puentaContableToolStripMenuItem.Padding = New System.Windows.Forms.Padding(9, 3, 3, 3)
-        Me.puentaContableToolStripMenuItem.RenderMode = System.Windows.Forms.ToolStripRenderMode.Professional
-        Me.puentaContableToolStripMenuItem.Size = New System.Drawing.Size(1250, 52)
-        Me.puentaContableToolStripMenuItem.TabIndex = 13
-        Me.puentaContableToolStripMenuItem.Text = "ToolStrip1"
+        Me.ToolStrip1.AutoSize = False
+        Me.ToolStrip1.BackColor = System.Drawing.SystemColors.Control
+        Me.ToolStrip1.GripMargin = New System.Windows.Forms.Padding(0)
+        Me.ToolStrip1.GripStyle = System.Windows.Forms.ToolStripGripStyle.Hidden
+        Me.ToolStrip1.ImageScalingSize = New System.Drawing.Size(32, 32)
+        Me.ToolStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.BtnAbrir, Me.BtnCrear, Me.BtnCerrar, Me.ToolStripSeparator8, Me.BtnCD, Me.ToolStripSeparator9, Me.BtnDiario, Me.BtnMayor, Me.BtnBalance, Me.ToolStripSeparator10, Me.ToolStripButton1, Me.BtnAcerca})
+        Me.ToolStrip1.Location = New System.Drawing.Point(0, 29)
+        Me.ToolStrip1.Margin = New System.Windows.Forms.Padding(5)
+        Me.ToolStrip1.Name = "ToolStrip1"
+        Me.ToolStrip1.Padding = New System.Windows.Forms.Padding(9, 3, 3, 3)
+        Me.ToolStrip1.RenderMode = System.Windows.Forms.ToolStripRenderMode.Professional
+        Me.ToolStrip1.Size = New System.Drawing.Size(1250, 52)
+        Me.ToolStrip1.TabIndex = 13
+        Me.ToolStrip1.Text = "ToolStrip1"
         '
         'BtnAbrir
         '
@@ -1407,7 +1407,7 @@ Partial Class Vprincipal
         Me.Controls.Add(Me.Label1)
         Me.Controls.Add(Me.GroupBox4)
         Me.Controls.Add(Me.GroupBox3)
-        Me.Controls.Add(Me.puentaContableToolStripMenuItem)
+        Me.Controls.Add(Me.ToolStrip1)
         Me.Controls.Add(Me.GroupBox2)
         Me.Controls.Add(Me.GroupBox1)
         Me.Controls.Add(Me.StatusStrip1)
@@ -1428,8 +1428,8 @@ Partial Class Vprincipal
         Me.GroupBox1.PerformLayout()
         Me.GroupBox2.ResumeLayout(False)
         Me.GroupBox2.PerformLayout()
-        Me.puentaContableToolStripMenuItem.ResumeLayout(False)
-        Me.puentaContableToolStripMenuItem.PerformLayout()
+        Me.ToolStrip1.ResumeLayout(False)
+        Me.ToolStrip1.PerformLayout()
         Me.GroupBox4.ResumeLayout(False)
         Me.GroupBox3.ResumeLayout(False)
         CType(Me.PictureBox2, System.ComponentModel.ISupportInitialize).EndInit()

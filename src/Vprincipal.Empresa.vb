@@ -100,7 +100,7 @@ Partial Public Class Vprincipal
                         Me.FoliaciónHojasDeContabilidadToolStripMenuItem.Enabled = True
                         Me.CuentaContableToolStripMenuItem.Enabled = True
                         Me.IngresoCDToolStripMenuItem.Enabled = True
-                        Me.EliminarToolStripMenuItem1.Enabled = True
+                        Me.ModificarCDToolStripMenuItem.Enabled = True
                         Me.LibroDiarioToolStripMenuItem.Enabled = True
                         Me.anualLibroDiarioToolStripMenuItem.Enabled = True
                         Me.LibroMayorToolStripMenuItem.Enabled = True
@@ -150,7 +150,7 @@ Partial Public Class Vprincipal
                         Me.FoliaciónHojasDeContabilidadToolStripMenuItem.Enabled = False
                         Me.CuentaContableToolStripMenuItem.Enabled = False
                         Me.IngresoCDToolStripMenuItem.Enabled = False
-                        Me.EliminarToolStripMenuItem1.Enabled = False
+                        Me.ModificarCDToolStripMenuItem.Enabled = False
                         Me.LibroDiarioToolStripMenuItem.Enabled = False
                         Me.anualLibroDiarioToolStripMenuItem.Enabled = False
                         Me.LibroMayorToolStripMenuItem.Enabled = False
@@ -192,7 +192,7 @@ Partial Public Class Vprincipal
                     Me.ModificarToolStripMenuItem.Enabled = False
                     Me.FoliaciónHojasDeContabilidadToolStripMenuItem.Enabled = False
                     Me.IngresoCDToolStripMenuItem.Enabled = False
-                    Me.EliminarToolStripMenuItem1.Enabled = False
+                    Me.ModificarCDToolStripMenuItem.Enabled = False
                     Me.LibroDiarioToolStripMenuItem.Enabled = False
                     Me.anualLibroDiarioToolStripMenuItem.Enabled = False
                     Me.LibroMayorToolStripMenuItem.Enabled = False
@@ -226,7 +226,7 @@ Partial Public Class Vprincipal
                 Me.ModificarToolStripMenuItem.Enabled = False
                 Me.FoliaciónHojasDeContabilidadToolStripMenuItem.Enabled = False
                 Me.IngresoCDToolStripMenuItem.Enabled = False
-                Me.EliminarToolStripMenuItem1.Enabled = False
+                Me.ModificarCDToolStripMenuItem.Enabled = False
                 Me.LibroDiarioToolStripMenuItem.Enabled = False
                 Me.anualLibroDiarioToolStripMenuItem.Enabled = False
                 Me.LibroMayorToolStripMenuItem.Enabled = False
@@ -337,7 +337,7 @@ Partial Public Class Vprincipal
         Me.AbrirToolStripMenuItem.Enabled = True
         Me.CrearToolStripMenuItem.Enabled = True
         For Each Item As ToolStripMenuItem In {CerrarToolStripMenuItem, ModificarToolStripMenuItem, FoliaciónHojasDeContabilidadToolStripMenuItem,
-            IngresoCDToolStripMenuItem, EliminarToolStripMenuItem1, LibroDiarioToolStripMenuItem, anualLibroDiarioToolStripMenuItem,
+            IngresoCDToolStripMenuItem, ModificarCDToolStripMenuItem, LibroDiarioToolStripMenuItem, anualLibroDiarioToolStripMenuItem,
             LibroMayorToolStripMenuItem, anualLibroMayorToolStripMenuItem, BalanceGeneralToolStripMenuItem, LibroDeInventarioToolStripMenuItem,
             CuentaContableToolStripMenuItem, CuentasContablesToolStripMenuItem1, CajaToolStripMenuItem, AsientosSuplementariosToolStripMenuItem,
             LibroCajaToolStripMenuItem, CPropioInicialToolStripMenuItem, AsientosCMToolStripMenuItem, ParámetrosToolStripMenuItem1,
@@ -372,7 +372,7 @@ Partial Public Class Vprincipal
         If EmpresaAbierta() Then IngresoCD.ShowDialog()
     End Sub
 
-    Private Sub EliminarToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles EliminarToolStripMenuItem1.Click
+    Private Sub EliminarToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles ModificarCDToolStripMenuItem.Click
         If EmpresaAbierta() Then ModificaCD.ShowDialog()
     End Sub
 

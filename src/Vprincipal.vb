@@ -79,7 +79,7 @@ Partial Public Class Vprincipal
     Friend WithEvents SistemaToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripSeparator2 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents AcercaDeDorroTroToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents EliminarToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ModificarCDToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripSeparator3 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents CuentasContablesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripSeparator4 As System.Windows.Forms.ToolStripSeparator
@@ -116,11 +116,7 @@ Partial Public Class Vprincipal
     Friend WithEvents ToolStripSeparator7 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents CerrarToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents AutocompletarGlosaToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    ''' <summary>
-    ''' The type here is ToolStrip, not ToolStripMenuItem, whatever the name says. Code that treats
-    ''' this field as a menu item, for example by reading DropDownItems, will not compile.
-    ''' </summary>
-    Friend WithEvents puentaContableToolStripMenuItem As System.Windows.Forms.ToolStrip
+    Friend WithEvents ToolStrip1 As System.Windows.Forms.ToolStrip
     Friend WithEvents BtnAbrir As System.Windows.Forms.ToolStripButton
     Friend WithEvents BtnCrear As System.Windows.Forms.ToolStripButton
     Friend WithEvents BtnCerrar As System.Windows.Forms.ToolStripButton

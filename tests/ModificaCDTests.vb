@@ -15,7 +15,7 @@ Public Class ModificaCDTests
     <Fact>
     Sub AgregarEditarYGrabar()
         EnHilo(Sub()
-                   ConFormulario(Of ModificaCD)(Function() Formularios.Vprincipal.EliminarToolStripMenuItem1,
+                   ConFormulario(Of ModificaCD)(Function() Formularios.Vprincipal.ModificarCDToolStripMenuItem,
                        Sub(M)
                            Cargar(M, "8")
                            Assert.Equal({"1101101", "Caja", "20-03-2026", "1", "Intereses ganados", "40.000", "0", "No"}, Filas(M.DataGridView1)(0))
@@ -64,7 +64,7 @@ Public Class ModificaCDTests
 
     <Fact>
     Sub ControlesDeAgreAsiento()
-        EnHilo(Sub() ConFormulario(Of ModificaCD)(Function() Formularios.Vprincipal.EliminarToolStripMenuItem1,
+        EnHilo(Sub() ConFormulario(Of ModificaCD)(Function() Formularios.Vprincipal.ModificarCDToolStripMenuItem,
             Sub(M)
                 Cargar(M, "8")
                 Dim Probar = Sub(Debe As String, Haber As String, Glosa As String, Mensaje As String)
