@@ -132,7 +132,7 @@ Public Class AgreAsiento
         '*******************************
         Close()
     End Sub
-    Private Function UltimoDia()
+    Private Function UltimoDia() As Date
         Dim FD As Date
         ' Day 0 of the following month is the last day of the selected month. For example, month
         ' 12 gives DateSerial(year, 13, 0), which is 31 December of that year.

@@ -294,8 +294,8 @@ Public Class BalanceGeneral
         End If
     End Sub
 
-    Private Function UltimoDia()
-        Dim ultimo
+    Private Function UltimoDia() As Date
+        Dim ultimo As Date
         ' DateSerial with day 0 gives the last day of the month before the one passed, so month +
         ' 1 yields the last day of the chosen month. For example, month 2 of 2024 gives
         ' DateSerial(2024, 3, 0), which is 29 Feb 2024, and month 12 rolls over to 31 Dec.

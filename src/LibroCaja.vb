@@ -19,17 +19,17 @@ Public Class LibroCaja
     Private paso As Integer = 60
     Private Fila As Integer = 0
 
-    Private Function UltimoDia() As Object
+    Private Function UltimoDia() As Date
         ' Day 0 of the next month is the last day of the chosen month, e.g. month 2 of 2023 gives
         ' 28/02/2023. Month 12 rolls over to 31/12 of the same year.
         Dim Fecha As Date = DateSerial(CInt(Vprincipal.TextBox9.Text), CInt(ComboBox1.Text) + 1, 0)
         Return Fecha
     End Function
 
-    Private Function UltimoDiaA() As Object
-        ' The -1 and +1 cancel out, so day 0 of the chosen month gives the last day of the
-        ' previous month, e.g. month 3 of 2024 gives 29/02/2024.
-        Dim Fecha As Date = DateSerial(CInt(Vprincipal.TextBox9.Text), CInt(ComboBox1.Text) - 1 + 1, 0)
+    Private Function UltimoDiaA() As Date
+        ' Day 0 of the chosen month gives the last day of the previous month, e.g. month 3 of
+        ' 2024 gives 29/02/2024.
+        Dim Fecha As Date = DateSerial(CInt(Vprincipal.TextBox9.Text), CInt(ComboBox1.Text), 0)
         Return Fecha
     End Function
 
@@ -46,8 +46,8 @@ Public Class LibroCaja
             Dim Adaptador As New OleDbDataAdapter
             Dim Data As New DataSet
             Dim Inicio As Date = DateSerial(Vprincipal.TextBox9.Text, 1, 1)
-            Dim Final As Date = CDate(UltimoDia)
-            Dim FinalA As Date = CDate(UltimoDiaA)
+            Dim Final As Date = UltimoDia()
+            Dim FinalA As Date = UltimoDiaA()
             Dim Ejer As String = Vprincipal.TextBox1.Text
             Dim conn As String
             conn = "Provider=Microsoft.ACE.OLEDB.12.0;Data Source=" & Vprincipal.Strip2.Text

@@ -39,7 +39,7 @@ Public Class LibroMayor
         Label1.Text = HayCM()
     End Sub
 
-    Private Function UltimoDia() 'funcion que determina el ultimo dia del mes
+    Private Function UltimoDia() As Date 'funcion que determina el ultimo dia del mes
         Dim dtmFecha5 As Date
         ' DateSerial with day 0 gives the last day of the month before the one passed, so month +
         ' 1 yields the last day of the selected month; for month 12 the month 13 rolls over and
@@ -48,12 +48,12 @@ Public Class LibroMayor
         Return dtmFecha5
     End Function
 
-    Private Function UltimoDiaA() 'funcion que determina el ultimo dia del mes anterior
+    Private Function UltimoDiaA() As Date 'funcion que determina el ultimo dia del mes anterior
         Dim dtmFecha5 As Date
-        ' (m - 1) + 1 is m, so this gives the last day of the month before the selected one; for
-        ' month 1 it would be 31 December of the prior year, but CriterioLM skips the
-        ' prior-balance query in January.
-        dtmFecha5 = DateSerial(Vprincipal.TextBox9.Text, (CInt(ComboBox1.Text) - 1) + 1, 0)
+        ' Day 0 of the selected month is the last day of the month before it; for month 1 it
+        ' would be 31 December of the prior year, but CriterioLM skips the prior-balance query in
+        ' January.
+        dtmFecha5 = DateSerial(Vprincipal.TextBox9.Text, CInt(ComboBox1.Text), 0)
         Return dtmFecha5
     End Function
 
@@ -119,7 +119,7 @@ Public Class LibroMayor
             Dim CantReg As Long = 0
             Dim CantReg2 As Long = 0
             Dim CuentaIn As String
-            Dim SaldoIni As Long = 0
+            Dim CantCuentas As Long = 0
 
             Dim mesBusq As String = ComboBox1.Text
             Dim anoBusq As String = Vprincipal.TextBox9.Text
@@ -134,9 +134,7 @@ Public Class LibroMayor
             End If
             '************************************************************Impresión del Detalle de un LIBRO MAYOR***************************************************************************
             ProgressBar1.Maximum = RecorreLM.Count
-            ' SaldoIni counts the accounts already processed and drives the outer loop over
-            ' RecorreLM.
-            While SaldoIni < RecorreLM.Count
+            While CantCuentas < RecorreLM.Count
                 CuentaIn = RecorreLM.Current("CodCuenta")
                 ' OLE DB binds the ? markers by position, not by name, so the three AddWithValue
                 ' calls below must stay in this order.
@@ -227,8 +225,8 @@ Public Class LibroMayor
 
                 DebeM = 0
                 HaberM = 0
-                SaldoIni = SaldoIni + 1
-                ProgressBar1.Value = SaldoIni
+                CantCuentas = CantCuentas + 1
+                ProgressBar1.Value = CantCuentas
                 RecorreLM.MoveNext()
 
                 DebeAnt = 0
@@ -353,8 +351,8 @@ Public Class LibroMayor
             Dim xlLibro As Microsoft.Office.Interop.Excel.Workbook
             Dim oSheet As Microsoft.Office.Interop.Excel.Worksheet
             '***********************************Para exportar el listado del studio*************************************************************
-            Dim numfilas As Integer = DataGridView1.ColumnCount   'numero de columna
-            Dim numcolumnas As Integer = DataGridView1.RowCount 'NUMERO DE FILAS
+            Dim numfilas As Integer = DataGridView1.RowCount 'NUMERO DE FILAS
+            Dim numcolumnas As Integer = DataGridView1.ColumnCount   'numero de columna
             xlLibro = xlAplicacion.Workbooks.Add
             oSheet = xlLibro.Worksheets.Add
             ProgressBar1.Maximum = DataGridView1.RowCount
@@ -370,8 +368,8 @@ Public Class LibroMayor
             oSheet.Cells(1, 7) = "Haber"
             oSheet.Cells(1, 8) = "Saldo"
 
-            For f As Integer = 0 To numcolumnas - 1 ' Recorremosn las filas en positivas para recorrer las lineas de los registros arrojados
-                For C As Integer = 0 To numfilas - 1 '''''''estos 2 for, recorren cada una de los datos de las columnas del grid en orden.
+            For f As Integer = 0 To numfilas - 1 ' Recorremosn las filas en positivas para recorrer las lineas de los registros arrojados
+                For C As Integer = 0 To numcolumnas - 1 '''''''estos 2 for, recorren cada una de los datos de las columnas del grid en orden.
                     If C = 5 Or C = 6 Or C = 7 Then               ''''''''' llenamos con los valores las filas de exel y creamos cada registro subido en las dilas
                         ' Blank separator and total-label cells are empty strings, which CInt
                         ' cannot convert, so they are written as they are.
