@@ -108,8 +108,6 @@ Public Class AgreAsiento
             SumaDebe += row.Cells("column6").Value
             SumaHaber += row.Cells("column7").Value
         Next
-        Dim Deficit As Double
-        Deficit = SumaHaber - SumaDebe
 
         ' Only a balanced voucher (total Debe equal to total Haber) leaves ModificaCD.Button3 and
         ' Button4 enabled and shows PictureBox1.
@@ -601,8 +599,6 @@ Public Class AgreAsiento
             SumaDebe += row.Cells("column6").Value
             SumaHaber += row.Cells("column7").Value
         Next
-        Dim Deficit As Double
-        Deficit = SumaHaber - SumaDebe
 
         If SumaDebe = SumaHaber Then
             ModificaCD.PictureBox1.Visible = True

@@ -22,11 +22,9 @@ Public Class BalanceGeneral
         Dim Data2 As New DataSet
         Dim BindingSource1 As New BindingSource
         Dim SQL As String
-        Dim Mes As String = ComboBox1.Text
-        ' TextBox9 must hold a numeric year; DateSerial fails on any other text.
-        Dim Anno As String = Vprincipal.TextBox9.Text
-        ' The range always starts on 1 January of the year in TextBox9, so every figure is
-        ' cumulative up to the chosen month, not that month alone.
+        ' TextBox9 must hold a numeric year; DateSerial fails on any other text. The range always
+        ' starts on 1 January of the year in TextBox9, so every figure is cumulative up to the
+        ' chosen month, not that month alone.
         Dim Desde As Date = DateSerial(Vprincipal.TextBox9.Text, 1, 1)
         Dim Hasta As Date = UltimoDia()
         SQL = "Select  DISTINCT CodCuenta From CompDiario Where (FechaCD BETWEEN ? And ?) Order By CodCuenta"
@@ -40,7 +38,6 @@ Public Class BalanceGeneral
 
         BindingSource1.DataSource = Data2.Tables.Item("CompDiario1")
 
-        Dim NombreTabla As String = Vprincipal.TextBox1.Text
         Dim Conexion As String
         '--- Declaración Conexion ---
         Dim Cn As OleDbConnection
@@ -235,9 +232,6 @@ Public Class BalanceGeneral
     End Sub
     Private Sub BalanceGeneral_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
-        Dim NombreTabla As String = Vprincipal.TextBox1.Text
-
-
         Label1.Text = HayCM()
 
         conexion1.ConnectionString = "Provider=Microsoft.ACE.OLEDB.12.0;Data Source=" + Vprincipal.Strip2.Text
@@ -319,17 +313,13 @@ Public Class BalanceGeneral
         Dim myPen As Pen = New Pen(Drawing.Color.Black, 1)
         Dim Pag As Font = New Font("Arial", 7, FontStyle.Regular)
         Dim Letras As New SolidBrush(Color.Black)
-        Dim r As Integer = Math.Ceiling(DataGridView1.Rows.Count / 60)
         Dim Renglon As Integer = 210
-        Dim Titulo As String = ""
-        Titulo = UCase(MonthName(ComboBox1.Text)) + " " + Vprincipal.TextBox9.Text
+        Dim Titulo As String = UCase(MonthName(ComboBox1.Text)) + " " + Vprincipal.TextBox9.Text
 
         Do Until Fila > x
             If paso = 60 Then
-                Dim Mes As String
-                Mes = Titulo
                 e.Graphics.DrawString("BALANCE GENERAL", New Font("Arial", 9, FontStyle.Bold), Brushes.Black, 425, 150, CF)
-                e.Graphics.DrawString(Mes, New Font("Arial", 9, FontStyle.Bold), Brushes.Black, 425, 167, CF)
+                e.Graphics.DrawString(Titulo, New Font("Arial", 9, FontStyle.Bold), Brushes.Black, 425, 167, CF)
                 e.Graphics.DrawLine(myPen, 39, 185, 811, 185)
                 e.Graphics.DrawString("Nº", Pag, Letras, 51, 190, CF)
                 e.Graphics.DrawString("Cuenta", Pag, Letras, 85, 190, CF)

@@ -125,12 +125,6 @@ Public Class EditDatgridCD
                         TextBox5.Text = ""
                         TextBox4.Select()
 
-
-                        IngresoCD.TextBox6.Text = suma1
-                        IngresoCD.TextBox6.Text = FormatNumber(IngresoCD.TextBox6.Text, 0)
-                        IngresoCD.TextBox7.Text = suma2
-                        IngresoCD.TextBox7.Text = FormatNumber(IngresoCD.TextBox7.Text, 0)
-
                         Close()
                     End If
 

@@ -261,7 +261,7 @@ Public Class IngresoPorVentas
             Me.Cursor = Cursors.Default
             ' On success Connection8 was already closed after the commit. This only closes it,
             ' undoing what was not committed, when an exception left it open.
-            If Connection8.State = ConnectionState.Open = True Then
+            If Connection8.State = ConnectionState.Open Then
                 Connection8.Close()
                 Connection8.Dispose()
             End If

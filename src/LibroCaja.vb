@@ -311,18 +311,15 @@ Public Class LibroCaja
         '
         Hojast = Math.Ceiling((DataGridView1.Rows.Count / 60))
         Dim Alinear As Integer = 210
-        Dim TextoDelaH As String = ""
-        Dim Mesineta As String
-        TextoDelaH = UCase(MonthName(ComboBox1.Text)) + " " + Vprincipal.TextBox9.Text
+        Dim TextoDelaH As String = UCase(MonthName(ComboBox1.Text)) + " " + Vprincipal.TextBox9.Text
         Dim Empresa As String = TipoLic()
 
         ' TotalReg is the last row index, so every grid row is printed, summary rows included.
         While Fila <= TotalReg
             If Paso = 60 Then
-                Mesineta = TextoDelaH
                 e.Graphics.DrawString(Hoja & "/" & Hojast, New Font("Arial", 12, FontStyle.Regular), Brushes.Black, 760, 30, sf1)
                 e.Graphics.DrawString("LIBRO CAJA", New Font("Arial", 9, FontStyle.Bold), Brushes.Black, 425, 150, sf)
-                e.Graphics.DrawString(Mesineta, New Font("Arial", 9, FontStyle.Bold), Brushes.Black, 425, 167, sf)
+                e.Graphics.DrawString(TextoDelaH, New Font("Arial", 9, FontStyle.Bold), Brushes.Black, 425, 167, sf)
                 e.Graphics.DrawLine(LPen, 45, 185, 805, 185)
 
                 e.Graphics.DrawString("CUENTA", MFont, SbBlack, 75, 190, sf)

@@ -59,7 +59,6 @@ Public Class LibroDiarioAnual
         '-----------------------
         'CONEXION A BASE DE DATOS PARA TRABAJAR CON LOS DATOS
         '-----------------------
-        Dim CuentaC As Integer = 0
         Con = "Provider=Microsoft.ACE.OLEDB.12.0;Data Source=" & Vprincipal.Strip2.Text
         'establecemos conexion con la BD
         MiConexion = New OleDbConnection(Con)
@@ -120,7 +119,6 @@ Public Class LibroDiarioAnual
                     ' OLE DB binds ? markers by position, not by name, so this value fills the
                     ' only ? in the query.
                     TablaCD1.SelectCommand.Parameters.AddWithValue("@CodCuenta", DatoDevi)
-                    Dim DataCD1 As New DataTable("OtraTabla")
                     TablaCD1.Fill(DataCD, "OtraTabla")
                     Dim FilasC1 As Integer = DataCD.Tables("OtraTabla").Rows.Count
 

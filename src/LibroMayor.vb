@@ -93,9 +93,6 @@ Public Class LibroMayor
             RecorreLM.MoveFirst()
             If conexion1.State = ConnectionState.Open Then conexion1.Close()
 
-            'busqueda de acuerdo al criterio, en este único caso es el mes.
-            Dim num1 As String = Vprincipal.TextBox1.Text
-
             'crear conexion para buscar un cuenta y "Copiar" la cabecera en la nueva hoja del libro Mayor
             Dim strConexionLM As String
             strConexionLM = "Provider=Microsoft.ACE.OLEDB.12.0;Data Source=" & Vprincipal.Strip2.Text
@@ -279,17 +276,15 @@ Public Class LibroMayor
 
         Dim CantPags As Int32 = Math.Ceiling(DataGridView1.Rows.Count / 60) ''''calculo de la cantidad total de paginas que se puede necesitar.
         Dim YPos As Integer = 210        'Altura a partir de la cual comienzan los datos en la primera página.
-        Dim LibroMayor As String = ""
-        LibroMayor = UCase(MonthName(CInt(ComboBox1.Text), False)) & " " & Vprincipal.TextBox9.Text
+        Dim LibroMayor As String = UCase(MonthName(CInt(ComboBox1.Text), False)) & " " & Vprincipal.TextBox9.Text
         ' Fila, paso and Hoja are fields, so each PrintPage call resumes at the row where the
         ' previous page stopped.
         While Not Fila > linea1
             ' paso starts at 60, so the first page always draws the title and column headers, and
             ' every page after a break does too.
             If paso = 60 Then
-                Dim LM1 As String = LibroMayor
                 e.Graphics.DrawString("LIBRO MAYOR", New Font("Arial", 9, FontStyle.Bold), Brushes.Black, 425, 150, centro)
-                e.Graphics.DrawString(LM1, New Font("Arial", 9, FontStyle.Bold), Brushes.Black, 425, 167, centro)
+                e.Graphics.DrawString(LibroMayor, New Font("Arial", 9, FontStyle.Bold), Brushes.Black, 425, 167, centro)
                 e.Graphics.DrawLine(lapizRecDelgado, 45, 185, 805, 185)
 
                 e.Graphics.DrawString("CUENTA", Fuente, pincel, 75, 190, centro)

@@ -106,10 +106,8 @@ Public Class PagoClientes
 
 
     Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
-        Dim msg As String
         Dim title As String
         Dim buttons As MessageBoxButtons
-        Dim [of] As Integer = 0
 
 
         title = "Error De Ingreso"  ' Establecer el titulo.
@@ -225,7 +223,7 @@ Public Class PagoClientes
                 ' The old binding is cleared first, so that adding the new one below does not fail
                 ' on a Text property that is already bound.
                 IngresoCD.Label3.DataBindings.Clear()
-                Dim cadena, nombre As String
+                Dim cadena As String
                 cadena = "Provider=Microsoft.ACE.OLEDB.12.0;Data Source=" & Vprincipal.Strip2.Text
 
                 Dim conn As New OleDb.OleDbConnection(cadena)
@@ -436,7 +434,6 @@ Public Class PagoClientes
 
     Private Sub Button5_Click(sender As Object, e As EventArgs) Handles Button5.Click
         Dim row2 As DataGridViewRow
-        Dim row3 As DataGridViewRow
         Dim rowid2 As DataGridViewRow = DataGridView1.CurrentRow
         If DataGridView1.CurrentRow Is Nothing Then
         Else
@@ -454,8 +451,6 @@ Public Class PagoClientes
         Label9.Text = 0
         Label11.Text = 0
         Label10.Text = 0
-
-        row3 = DataGridView1.CurrentRow
 
         For Each row4 As DataGridViewRow In DataGridView1.Rows
             If row4.Cells(0).Value = True Then

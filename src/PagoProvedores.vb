@@ -382,9 +382,6 @@ SALIR:
 
         End If
 
-        Dim row1_ As DataGridViewRow
-        row1_ = Me.DataGridView1.CurrentRow
-
         Label6.Text = 0
         Label8.Text = 0
         Label9.Text = 0
@@ -426,8 +423,6 @@ SALIR:
 
         Titulo_ = "Error De Ingreso"    ' Define title.        
         Style_ = MessageBoxButtons.OK    ' Define buttons.    
-
-        Dim intNumeroFilasModificadas As Integer = 0
 
 
         If Trim(TextBox1.Text) = "" Then

@@ -91,13 +91,11 @@ Public Class VerCuenta
         Dim MiConexion2 As New OleDbConnection
         Dim MyBindinsource2 As New BindingSource
         Try
-            Dim Fila = 0
 
             Dim suma2debe As Long = 0
             Dim suma2haber As Long = 0
 
             Dim contadorb As Long = 0
-            Dim RutEmpresa As String = Vprincipal.TextBox1.Text
 
             CadenadeConexion = "Provider=Microsoft.ACE.OLEDB.12.0;" + "Data Source=" & Vprincipal.Strip2.Text
 
@@ -108,7 +106,6 @@ Public Class VerCuenta
 
             Dim Dat As New OleDbDataAdapter
 
-            Dim Periodo As String = LibroInventario.ComboBox1.Text
             Dim Anno As String = Vprincipal.TextBox9.Text
             If MiConexion2.State = ConnectionState.Closed Then
                 MiConexion2.Open()
@@ -161,8 +158,6 @@ Public Class VerCuenta
             If suma2haber = suma2debe Then
                 TextBox3.Text = FormatNumber(suma2haber - suma2debe, 0)
             End If
-            Dim contadorex As Long = 0
-            Dim suma_exp As Long = 0
 
             If MiConexion2.State = ConnectionState.Open Then
                 MiConexion2.Close()
@@ -241,7 +236,6 @@ Public Class VerCuenta
 
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
         Try
-            Dim Fila = 0
             Dim NombreArchivo As String = ""
 
             Dim Tipo As String = ""
@@ -303,7 +297,6 @@ Public Class VerCuenta
                     If Tipo = "VENTA" Then
                         '1*****/*****TIPO VENTA****************
 
-                        Dim ArchivoV As String
                         Dim L_Separador As String = ";"
                         Dim LineasV As String = ""
                         Dim LineasV2 As String = ""
@@ -390,7 +383,6 @@ Public Class VerCuenta
                     If Tipo = "COMPRA" Then
                         '2*****/*****TIPO COMPRA****************
 
-                        Dim ArchivoV As String
                         Dim L_Separador As String = ";"
                         Dim LineasV As String = ""
                         Dim LineasV2 As String = ""

@@ -1,4 +1,3 @@
-Imports System.IO 'Para FileInfo
 Imports System.Data.OleDb 'Para la conexión con la base de datos
 Imports VB = Microsoft.VisualBasic
 Imports iTextSharp.text   'Para PDF
@@ -48,8 +47,6 @@ Partial Public Class Vprincipal
                         ' Strip2 must be set before the connection string, because the connection
                         ' string reads the path back from Strip2.Text.
                         Me.Strip2.Text = Me.Label1.Text
-                        Dim fi As New FileInfo(Label1.Text)
-                        Dim mega As String = Math.Round((fi.Length / 1024) / 1024, 2).ToString
                         Con2 = "Provider=Microsoft.ACE.OLEDB.12.0;Data Source=" & Me.Strip2.Text
                         MiConexion2 = New System.Data.OleDb.OleDbConnection(Con2)
 
@@ -96,8 +93,6 @@ Partial Public Class Vprincipal
                         Me.CerrarToolStripMenuItem.Enabled = True
                         Me.ModificarToolStripMenuItem.Enabled = True
                         Me.FoliaciónHojasDeContabilidadToolStripMenuItem.Enabled = True
-                        Me.ModificarToolStripMenuItem.Enabled = True
-                        Me.FoliaciónHojasDeContabilidadToolStripMenuItem.Enabled = True
                         Me.CuentaContableToolStripMenuItem.Enabled = True
                         Me.IngresoCDToolStripMenuItem.Enabled = True
                         Me.ModificarCDToolStripMenuItem.Enabled = True
@@ -122,7 +117,7 @@ Partial Public Class Vprincipal
                         Me.ImpAdicionalesToolStripMenuItem.Enabled = True
                         ' The connection is closed before the same path is passed to Actualizar3.
                         If MiConexion2.State = ConnectionState.Open Then MiConexion2.Close()
-                        Dim BD As String = Actualizar3(Label1.Text)
+                        Actualizar3(Label1.Text)
                         Me.Cursor = Cursors.Default
                     Else
                         ' Clearing Label1 keeps the rejected path from being shown as the active
