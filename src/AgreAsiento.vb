@@ -73,19 +73,19 @@ Public Class AgreAsiento
             DatoADD = 1
 
         End If
-        Dim NumAsiento As String
+        Dim Cm As String
         ' Label7 holds the Cm field of the selected account, set in ListBox2_SelectedIndexChanged.
         ' "1" is stored as "Si" in the last column.
         If Label7.Text = "1" Then
-            NumAsiento = "Si"
+            Cm = "Si"
         Else
-            NumAsiento = "No"
+            Cm = "No"
         End If
 
         ' Column order is code, description, date, sequence, glosa, Debe, Haber, Si/No. The edit
         ' path and Button1_Click read cells 0, 1, 4, 5 and 6 by position, so this order must not
         ' change.
-        ModificaCD.DataGridView1.Rows.Add(ListBox2.SelectedValue, ListBox2.Text, Label3.Text, DatoADD, TextBox1.Text, FormatNumber(TextBox4.Text, 0), FormatNumber(TextBox5.Text, 0), NumAsiento)
+        ModificaCD.DataGridView1.Rows.Add(ListBox2.SelectedValue, ListBox2.Text, Label3.Text, DatoADD, TextBox1.Text, FormatNumber(TextBox4.Text, 0), FormatNumber(TextBox5.Text, 0), Cm)
         ModificaCD.Label4.Text = ModificaCD.DataGridView1.RowCount
         '*****************************
         '*****Totaliza Columnas Saldos****

@@ -83,29 +83,26 @@ Public Class LibroDiarioAnual
             ProgressBar1.Minimum = 0
 
             'Variables Que controlan Las Subtotales
-            Dim FirstDevi As String
+            Dim GrupoActual As String
             '---------------------------------POR AÑO ----------------------
             'Primera Vuelta comprovamos la primera cuenta de la consulta para inicial el IF
-            FirstDevi = 1
+            GrupoActual = 1
             '---Cuerpo de la Función---
             'RECORREMOS TABLA CODIGOS
 
             For Each row As DataRow In DataCD.Tables("Codigos").Rows
-                Dim DatoDevi As String = row("CodCuenta")
-                Dim Rut_DeptoO As String
-                'CARGAMOS DATOS DEVIDO
-                Rut_DeptoO = DatoDevi
+                Dim CodCuenta As String = row("CodCuenta")
                 ' The first character of the code is the group. Accounts come ordered by
                 ' CodCuenta, so each group is contiguous. For codes 1101, 1102, 2101, a Total row
                 ' goes in before 2101.
-                Dim Rut_DeptoS As String = Rut_DeptoO.Substring(0, 1)
+                Dim Grupo As String = CodCuenta.Substring(0, 1)
                 '----------COMPARACION CON SUBTOTALES
-                If Not (Rut_DeptoS = FirstDevi) Then
+                If Not (Grupo = GrupoActual) Then
                     ' Total rows carry only the label; no amounts are summed into them.
                     DataGridView1.Rows.Add("Total")
                     DataGridView1.Rows(DataGridView1.Rows.Count() - 1).DefaultCellStyle.Font = New Font(DataGridView1.Font, FontStyle.Bold)
                     DataGridView1.Rows(DataGridView1.Rows.Count() - 1).Cells(0).Style.Alignment = DataGridViewContentAlignment.MiddleRight
-                    FirstDevi = Rut_DeptoS
+                    GrupoActual = Grupo
                 End If
                 ' The row is filled while detached and is added to the grid only after all twelve
                 ' months.
@@ -118,7 +115,7 @@ Public Class LibroDiarioAnual
                     Dim TablaCD1 As New OleDbDataAdapter("Select * FROM CompDiario WHERE CodCuenta = ? and MONTH(FechaCD)='" & x & "' ORDER BY FechaCD ASC;", MiConexion)
                     ' OLE DB binds ? markers by position, not by name, so this value fills the
                     ' only ? in the query.
-                    TablaCD1.SelectCommand.Parameters.AddWithValue("@CodCuenta", DatoDevi)
+                    TablaCD1.SelectCommand.Parameters.AddWithValue("@CodCuenta", CodCuenta)
                     TablaCD1.Fill(DataCD, "OtraTabla")
                     Dim FilasC1 As Integer = DataCD.Tables("OtraTabla").Rows.Count
 

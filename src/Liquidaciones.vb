@@ -81,14 +81,14 @@ Partial Public Class Liquidaciones
                         "WHERE Mes = @MesAno"
         MiConexion21 = New OleDb.OleDbConnection(Con21)
         MiConexion21.Open()
-        Dim QRYSS As OleDb.OleDbCommand = New OleDb.OleDbCommand(Sql4, MiConexion21)
+        Dim Consulta As OleDb.OleDbCommand = New OleDb.OleDbCommand(Sql4, MiConexion21)
 
         ' OLE DB binds parameters by position, not by name, so the order of Add calls must match
         ' the order of placeholders in Sql4.
-        QRYSS.Parameters.AddWithValue("@MesAno", AnoMes)
+        Consulta.Parameters.AddWithValue("@MesAno", AnoMes)
         Dim linerecord As Integer
         Try
-            linerecord = QRYSS.ExecuteScalar() 'recogemos el dato
+            linerecord = Consulta.ExecuteScalar() 'recogemos el dato
         Finally
             MiConexion21.Close()
         End Try
