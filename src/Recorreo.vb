@@ -60,7 +60,7 @@ Public Class Recorreo
                     ' La clave de la cuenta de envío es un ajuste de la instalación, no del programa.
                     envios.Credentials = New NetworkCredential("soporte@accounting.example", My.Settings.ClaveCorreo)
                     envios.Host = "mail.accounting.example"
-                    envios.Port = 587
+                    envios.Port = My.Settings.PuertoP
                     envios.EnableSsl = True
 
                     envios.Send(correos)
